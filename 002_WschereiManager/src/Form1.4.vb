@@ -128,12 +128,11 @@ Partial Public Class Form1
         End If
 
 
-        ' Requires beschriftungstext to be filled with at least 47 entries before this call; there
-        ' is no error handling here.
-        datensatzlogdatei = datensatzlogdatei & beschriftungstext(46).ToString & Environment.NewLine
         ' The configuration is reloaded from the file just written, so the fields set above are
         ' replaced by what the loader reads.
         funktionconfigladen()
+        ' funktionconfigladen has filled beschriftungstext through sprache().
+        datensatzlogdatei = datensatzlogdatei & beschriftungstext(46).ToString & Environment.NewLine
     End Sub
     ''' <summary>
     ''' postenstopp suspends both copies. Each copy returns early on its own when its export file is

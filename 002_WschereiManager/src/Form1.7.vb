@@ -283,7 +283,7 @@ Partial Public Class Form1
         ' The setting chooses between the Access database list and the plain cart list. The menu
         ' entry at ToolStripMenuItem8 makes the same choice.
         If My.Settings.AccessDatenbanken = True Then
-            AccessDatenbankWagenliste.Show()
+            wäschewagenliste.Show()
         Else
             wäschewagenliste.Show()
         End If
@@ -450,7 +450,7 @@ Partial Public Class Form1
 
     Private Sub ToolStripMenuItem8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem8.Click
         If My.Settings.AccessDatenbanken = True Then
-            AccessDatenbankWagenliste.Show()
+            wäschewagenliste.Show()
         Else
             wäschewagenliste.Show()
         End If

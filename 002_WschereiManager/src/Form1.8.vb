@@ -16,7 +16,7 @@ Partial Public Class Form1
         ' If the class-library form cannot be created or shown, the built-in GehaltRechner form
         ' opens instead.
         Try
-            Dim test As New ObriNix.VerdienstrechnerStartseite
+            Dim test As New GehaltRechner
             test.Show()
         Catch ex As Exception
             GehaltRechner.Show()

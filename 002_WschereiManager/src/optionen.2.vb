@@ -75,7 +75,7 @@ Partial Public Class optionen
     Private Sub Button9_Click(ByVal sender As System.Object, ByVal e As EventArgs) Handles Button9.Click
         Try
 
-            Dim form = New ObriNix.AppForm1
+            Dim form = New ObriNix.AppTextEditor
             ' Modal, so this dialog closes only after the add-on form is closed.
             form.ShowDialog()
             Me.Close()
@@ -90,7 +90,7 @@ Partial Public Class optionen
     Private Sub PictureBox15_Click(ByVal sender As System.Object, ByVal e As EventArgs) Handles PictureBox15.Click
         Try
 
-            Dim form = New ObriNix.AppForm1
+            Dim form = New ObriNix.AppTextEditor
             form.ShowDialog()
             Me.Close()
         Catch ex As DllNotFoundException
