@@ -134,6 +134,19 @@ Partial Public Class Form1
         ' funktionconfigladen has filled beschriftungstext through sprache().
         datensatzlogdatei = datensatzlogdatei & beschriftungstext(46).ToString & Environment.NewLine
     End Sub
+
+    ''' <summary>
+    ''' Writes the 24 config lines from the fields, in the order of funktionerstelleconfig, and
+    ''' loads them again. The settings windows call this after changing a field.
+    ''' </summary>
+    Public Sub configschreiben()
+        Dim sr As IO.StreamWriter = My.Computer.FileSystem.OpenTextFileWriter(My.Application.Info.DirectoryPath & "\config.txt", False, System.Text.Encoding.Default)
+        For Each zeile As String In {dateipfadposten, dateipfadstoerungen, dateipfadpostenpowertrans, dateipfadfehlerpowertrans, dateipfadwagenliste, dateipfadwartungsdaten, dateipfadinfomeldungen, CStr(configidnummer), pswexit, kundennamen, farbekunden, datenbankbeschriftung, backupeinstellungen, reservevariable3, nameliste1, produktnamen, farbenprodukte, beschriftungliste2, farbenliste2, reservevariable6, reservevariable7, reservevariable8, reservevariable9, datenbankbeschriftung0}
+            sr.WriteLine(zeile)
+        Next
+        sr.Close()
+        funktionconfigladen()
+    End Sub
     ''' <summary>
     ''' postenstopp suspends both copies. Each copy returns early on its own when its export file is
     ''' missing, so one missing export does not stop the other.
