@@ -7,8 +7,9 @@ Partial Public Class optionen
     Friend WithEvents HilfeDatenbankToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents HilfeKonfigInExportToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents LinkLabel1 As System.Windows.Forms.LinkLabel
+    Public Bsperren As Boolean = False
 
-    Private Sub optionen_Load(sender As Object, e As EventArgs)
+    Private Sub optionen_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Me.MaximumSize = New Size(565, 366)
         ' Checking a radio button fires its CheckedChanged handler. Opening the dialog therefore
         ' re-applies the current border style, and for Fixed3D, FixedDialog and FixedSingle it
@@ -67,9 +68,9 @@ Partial Public Class optionen
         Button10.Enabled = False
     End Sub
     Sub init()
-        ' Checking CheckBox4 here fires its handler, which stores ComboBox1.Text as the language
-        ' before the list is filled.
-        If My.Settings.anderesprache = True Then CheckBox4.Checked = True
+        ' Checking CheckBox4 here fires its handler, which stores ComboBox1.Text as the language:
+        ' the stored language goes into ComboBox1 first, so it is kept.
+        If My.Settings.anderesprache = True Then ComboBox1.Text = My.Settings.sprache : CheckBox4.Checked = True
         Me.BackColor = My.Settings.farbe1
 
         'hinweistexte
