@@ -49,7 +49,7 @@ Partial Public Class optionen
         Next
         Try
 
-            Dim werte As Array = betrunk.Split(Environment.NewLine)
+            Dim werte As Array = betrunk.Split(vbCr)
 
             My.Settings.hashwertpasswörter = werte(0).ToString
 
