@@ -324,7 +324,7 @@ Partial Public Class Form1
 
             If powertranscsv = True Then
                 Dim sr76 As IO.StreamWriter
-                sr76 = My.Computer.FileSystem.OpenTextFileWriter(dateipfadposten & dateiname, True, System.Text.Encoding.Default)
+                sr76 = My.Computer.FileSystem.OpenTextFileWriter(dateipfadstoerungen & Today.Month & "." & Today.Year & ".txt", True, System.Text.Encoding.Default)
                 sr76.Write(text5)
                 sr76.Close()
                 My.Computer.FileSystem.DeleteFile(dateipfadfehlerpowertrans)

@@ -264,9 +264,8 @@ Partial Public Class Form1
         ' logdaten4.2025.log.
         Dim monatstagbackuplog As String = jetzt.Month.ToString & "." & jetzt.Year.ToString
 
-        ' Tests quartalsbackup, not heutquartalsanfang, so this runs on every call in January,
-        ' April, July and October, not only on the first day.
-        If statusbackuplog = True And quartalsbackup = True Then
+        ' Runs only on the first day of a quarter.
+        If statusbackuplog = True And heutquartalsanfang = True Then
             ' The copy must come before the delete, or the log would be lost.
             My.Computer.FileSystem.CopyFile(My.Application.Info.DirectoryPath & "\logdaten.log", ordnerbackup & "\logdaten" & monatstagbackuplog & ".log", Microsoft.VisualBasic.FileIO.UIOption.OnlyErrorDialogs, Microsoft.VisualBasic.FileIO.UICancelOption.DoNothing)
             My.Computer.FileSystem.DeleteFile(My.Application.Info.DirectoryPath & "\logdaten.log")

@@ -21,11 +21,11 @@ Partial Public Class Form1
             Dim g As Integer
             ' Weekday with FirstDayOfWeek 1 counts Sunday as 1 and Saturday as 7. The offset g
             ' moves Today back to the Monday of the current week, so Wednesday (4) gives g = -2.
-            ' On Sunday g is +1, so the base date is the following Monday.
+            ' On Sunday g is -6, so the base date is the Monday of the week ending today.
             Dim Wochentag As Object = Weekday(Today, 1)
             Dim WochentagNr As String = Wochentag
             If (Wochentag = 1) Then
-                g = 1
+                g = -6
             End If
             If (Wochentag = 2) Then
                 g = 0

@@ -71,7 +71,7 @@ Public Class liste1
 
             'Sonntag?
             If wochentag = 1 Then
-                ausgleich = 1
+                ausgleich = -6
             End If
 
 
@@ -619,7 +619,7 @@ Public Class liste1
 
             'Sonntag?
             If wochentag = 1 Then
-                ausgleich = 1
+                ausgleich = -6
             End If
 
             'Montag?

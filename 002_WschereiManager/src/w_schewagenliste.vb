@@ -59,7 +59,7 @@ Public Class wäschewagenliste
             Dim wochentagtext As String = wochentag
             Dim tagvergleich As Integer
             If wochentag = 1 Then
-                tagvergleich = 1
+                tagvergleich = -6
             End If
             If wochentag = 2 Then
                 tagvergleich = 0
@@ -649,7 +649,7 @@ Public Class wäschewagenliste
             Dim tagvergleich As Integer
             Dim wochentagtext As String = wochentag
             If wochentag = 1 Then
-                tagvergleich = 1
+                tagvergleich = -6
             End If
             If wochentag = 2 Then
                 tagvergleich = 0
@@ -900,7 +900,7 @@ Public Class wäschewagenliste
             zeile = zeile + 14
         Next
         Dim linie As String = "---------------------------------------------------------------------------------------------------------------"
-        inhalt &= Text.ToString & Environment.NewLine & Environment.NewLine
+        inhalt = Text.ToString & Environment.NewLine & Environment.NewLine
         inhalt &= "                    " & komma & Environment.NewLine
         inhalt = inhalt & TextBoxTabBox(0).Text & " : " & montag & Environment.NewLine & TextBoxTabBox(2).Text & " : " & dienstag & Environment.NewLine & TextBoxTabBox(4).Text & " : " & mittwoch & Environment.NewLine & TextBoxTabBox(6).Text & " : " & donnerstag & Environment.NewLine & TextBoxTabBox(8).Text & " : " & freitag & Environment.NewLine & TextBoxTabBox(10).Text & " : " & samstag & Environment.NewLine & TextBoxTabBox(12).Text & " : " & sonntag & Environment.NewLine
         inhalt = inhalt & linie & Environment.NewLine & "Gesamt:          " & gesamta.Replace(",", trenner)
