@@ -84,7 +84,7 @@ Partial Public Class Form1
                 If Today.Month = 1 Then lastmonat = 12
 
                 zielliste = ordnerbackup & "postenliste" & kalenderjahr.ToString & "\" & lastmonat.ToString & "." & kalenderjahr.ToString & ".txt"
-                My.Computer.FileSystem.CopyFile(dateipfadposten & lastmonat.ToString & "." & kalenderjahr.ToString & ".txt", zielliste, Microsoft.VisualBasic.FileIO.UIOption.OnlyErrorDialogs, Microsoft.VisualBasic.FileIO.UICancelOption.DoNothing)
+                My.Computer.FileSystem.CopyFile(dateipfadposten & lastmonat.ToString & "." & kalenderjahr.ToString & ".txt", zielliste, True)
                 ' This copy does not raise statusbackupfälligkeit, so on its own it produces no
                 ' record in datensatzlogdatei.
                 backupzeiten = backupzeiten + Environment.NewLine + beschriftungstext(49).ToString + jetzt.ToString
@@ -117,7 +117,7 @@ Partial Public Class Form1
             End If
 
             If ausgestiegen = False Then
-                My.Computer.FileSystem.CopyFile(dateipfadwagenliste & kalenderjahr.ToString & ".txt", ordnerbackup & "\wagenliste" & kalenderjahr.ToString & "\" & kalenderjahr.ToString & ".txt", Microsoft.VisualBasic.FileIO.UIOption.OnlyErrorDialogs, Microsoft.VisualBasic.FileIO.UICancelOption.DoNothing)
+                My.Computer.FileSystem.CopyFile(dateipfadwagenliste & kalenderjahr.ToString & ".txt", ordnerbackup & "\wagenliste" & kalenderjahr.ToString & "\" & kalenderjahr.ToString & ".txt", True)
                 backupzeiten = backupzeiten + Environment.NewLine + beschriftungstext(50).ToString + jetzt.ToString
                 statusbackupfälligkeit = statusbackupfälligkeit + 1
                 PictureBox4.Visible = True
@@ -159,7 +159,7 @@ Partial Public Class Form1
             End If
 
             If ausgestiegen2 = False Then
-                My.Computer.FileSystem.CopyFile(My.Application.Info.DirectoryPath & "\liste1\" & kalenderjahr.ToString & ".txt", ordnerbackup & "\waschmittelliste" & kalenderjahr.ToString & "\" & kalenderjahr.ToString & ".txt", Microsoft.VisualBasic.FileIO.UIOption.OnlyErrorDialogs, Microsoft.VisualBasic.FileIO.UICancelOption.DoNothing)
+                My.Computer.FileSystem.CopyFile(My.Application.Info.DirectoryPath & "\liste1\" & kalenderjahr.ToString & ".txt", ordnerbackup & "\waschmittelliste" & kalenderjahr.ToString & "\" & kalenderjahr.ToString & ".txt", True)
                 backupzeiten = backupzeiten + Environment.NewLine + beschriftungstext(51).ToString + jetzt.ToString
                 statusbackupfälligkeit = statusbackupfälligkeit + 1
                 PictureBox4.Visible = True
@@ -267,7 +267,7 @@ Partial Public Class Form1
         ' Runs only on the first day of a quarter.
         If statusbackuplog = True And heutquartalsanfang = True Then
             ' The copy must come before the delete, or the log would be lost.
-            My.Computer.FileSystem.CopyFile(My.Application.Info.DirectoryPath & "\logdaten.log", ordnerbackup & "\logdaten" & monatstagbackuplog & ".log", Microsoft.VisualBasic.FileIO.UIOption.OnlyErrorDialogs, Microsoft.VisualBasic.FileIO.UICancelOption.DoNothing)
+            My.Computer.FileSystem.CopyFile(My.Application.Info.DirectoryPath & "\logdaten.log", ordnerbackup & "\logdaten" & monatstagbackuplog & ".log", True)
             My.Computer.FileSystem.DeleteFile(My.Application.Info.DirectoryPath & "\logdaten.log")
             backupzeiten = backupzeiten + Environment.NewLine + beschriftungstext(54).ToString + jetzt.ToString
             statusbackupfälligkeit = statusbackupfälligkeit + 1
