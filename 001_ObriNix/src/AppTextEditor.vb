@@ -21,8 +21,8 @@ Public Class AppTextEditor
     ''' </summary>
     Public pfadgeladenebilder(My.Settings.maximalseitenzahl) As String
     ''' <summary>
-    ''' File paths loaded into RichTextBox1 and RichTextBox2. The split-view save items write to
-    ''' these.
+    ''' File paths loaded into RichTextBox1 and RichTextBox2. The plain save in split view writes
+    ''' to these.
     ''' </summary>
     Public pfadsplitt1 As String = ""
     Public pfadsplitt2 As String = ""
@@ -146,6 +146,13 @@ Public Class AppTextEditor
         End If
         If TabControl1.TabPages.Count = 1 Then
         Else
+            ' Later slots move down one, so slot i stays the box and path of the tab at index i,
+            ' and the freed last slot keeps no path for the next new page.
+            For i = TabControl1.SelectedIndex To PageCount - 2
+                TextBoxTabBox(i) = TextBoxTabBox(i + 1)
+                pfadgeladenebilder(i) = pfadgeladenebilder(i + 1)
+            Next
+            pfadgeladenebilder(PageCount - 1) = ""
             TabControl1.TabPages.RemoveAt(TabControl1.SelectedIndex)
             PageCount = PageCount - 1
         End If
@@ -195,16 +202,19 @@ Public Class AppTextEditor
             SaveFileDialog1.Filter = "Alle Dateien (*.*)|*.*|Textdateien (*.txt)|*.txt|Textdateien (*.rtf)|*.rtf|HTML Dateien (*.html)|*.html|HTM Dateien (*.htm)|*.htm"
             SaveFileDialog1.DefaultExt = My.Settings.dateiendung
             SaveFileDialog1.FileName = dateiname
-            SaveFileDialog1.ShowDialog()
+            If SaveFileDialog1.ShowDialog() <> DialogResult.OK Then Exit Sub
+            ' Mono gives the focus back to the split box only after this handler, so it is given
+            ' back here for the Focused checks below (the open items do the same).
+            ActiveControl.Focus()
             ' InitialDirectory and OverwritePrompt set after ShowDialog take effect only the next
             ' time the dialog is shown.
             SaveFileDialog1.InitialDirectory = My.Application.Info.DirectoryPath
             SaveFileDialog1.OverwritePrompt = True
             Dim tempText As String = ""
             Dim tempDatenPfad As String = ""
-            ' If neither split box has focus, the path stays empty and OpenTextFileWriter throws.
-            If RichTextBox1.Focused Then tempDatenPfad = pfadsplitt1
-            If RichTextBox2.Focused Then tempDatenPfad = pfadsplitt2
+            ' The focused side's text goes to the file chosen in the dialog. If neither split box
+            ' has focus, an empty text is written.
+            tempDatenPfad = SaveFileDialog1.FileName
             If RichTextBox1.Focused Then tempText = RichTextBox1.Text
             If RichTextBox2.Focused Then tempText = RichTextBox2.Text
 
@@ -223,7 +233,7 @@ Public Class AppTextEditor
             ' Bestimmt die Standartdateiendung
             SaveFileDialog1.DefaultExt = My.Settings.dateiendung
             SaveFileDialog1.FileName = TabControl1.TabPages(TabControl1.SelectedIndex).Text
-            SaveFileDialog1.ShowDialog()
+            If SaveFileDialog1.ShowDialog() <> DialogResult.OK Then Exit Sub 'wenn auf abbrechen gedrückt wird
             SaveFileDialog1.InitialDirectory = My.Application.Info.DirectoryPath
             SaveFileDialog1.OverwritePrompt = True
             Dim tempDatenPfad As String
@@ -251,13 +261,13 @@ Public Class AppTextEditor
             SaveFileDialog1.Filter = "Alle Dateien (*.*)|*.*|Textdateien (*.txt)|*.txt|Textdateien (*.rtf)|*.rtf|HTML Dateien (*.html)|*.html|HTM Dateien (*.htm)|*.htm"
             SaveFileDialog1.DefaultExt = My.Settings.dateiendung
             SaveFileDialog1.FileName = dateiname
-            SaveFileDialog1.ShowDialog()
+            If SaveFileDialog1.ShowDialog() <> DialogResult.OK Then Exit Sub 'wenn auf abbrechen gedrückt wird
+            ActiveControl.Focus()
             SaveFileDialog1.InitialDirectory = My.Application.Info.DirectoryPath
             SaveFileDialog1.OverwritePrompt = True
             Dim tempText As String = ""
             Dim tempDatenPfad As String = ""
-            If RichTextBox1.Focused Then tempDatenPfad = pfadsplitt1
-            If RichTextBox2.Focused Then tempDatenPfad = pfadsplitt2
+            tempDatenPfad = SaveFileDialog1.FileName
             If RichTextBox1.Focused Then tempText = RichTextBox1.Text
             If RichTextBox2.Focused Then tempText = RichTextBox2.Text
 
@@ -275,7 +285,7 @@ Public Class AppTextEditor
             ' Bestimmt die Standartdateiendung
             SaveFileDialog1.DefaultExt = My.Settings.dateiendung
             SaveFileDialog1.FileName = TabControl1.TabPages(TabControl1.SelectedIndex).Text
-            SaveFileDialog1.ShowDialog()
+            If SaveFileDialog1.ShowDialog() <> DialogResult.OK Then Exit Sub 'wenn auf abbrechen gedrückt wird
             SaveFileDialog1.InitialDirectory = My.Application.Info.DirectoryPath
             SaveFileDialog1.OverwritePrompt = True
             Dim tempDatenPfad As String
@@ -303,13 +313,13 @@ Public Class AppTextEditor
             SaveFileDialog1.Filter = "Alle Dateien (*.*)|*.*|Textdateien (*.txt)|*.txt|Textdateien (*.rtf)|*.rtf|HTML Dateien (*.html)|*.html|HTM Dateien (*.htm)|*.htm"
             SaveFileDialog1.DefaultExt = My.Settings.dateiendung
             SaveFileDialog1.FileName = dateiname
-            SaveFileDialog1.ShowDialog()
+            If SaveFileDialog1.ShowDialog() <> DialogResult.OK Then Exit Sub 'wenn auf abbrechen gedrückt wird
+            ActiveControl.Focus()
             SaveFileDialog1.InitialDirectory = My.Application.Info.DirectoryPath
             SaveFileDialog1.OverwritePrompt = True
             Dim tempText As String = ""
             Dim tempDatenPfad As String = ""
-            If RichTextBox1.Focused Then tempDatenPfad = pfadsplitt1
-            If RichTextBox2.Focused Then tempDatenPfad = pfadsplitt2
+            tempDatenPfad = SaveFileDialog1.FileName
             If RichTextBox1.Focused Then tempText = RichTextBox1.Text
             If RichTextBox2.Focused Then tempText = RichTextBox2.Text
 
@@ -327,7 +337,7 @@ Public Class AppTextEditor
             ' Bestimmt die Standartdateiendung
             SaveFileDialog1.DefaultExt = My.Settings.dateiendung
             SaveFileDialog1.FileName = TabControl1.TabPages(TabControl1.SelectedIndex).Text
-            SaveFileDialog1.ShowDialog()
+            If SaveFileDialog1.ShowDialog() <> DialogResult.OK Then Exit Sub 'wenn auf abbrechen gedrückt wird
             SaveFileDialog1.InitialDirectory = My.Application.Info.DirectoryPath
             SaveFileDialog1.OverwritePrompt = True
             Dim tempDatenPfad As String
@@ -371,28 +381,41 @@ Public Class AppTextEditor
                 Timer1.Start()
             End If
         Else
+            seitespeichern(TabControl1.SelectedIndex)
+        End If
+    End Sub
 
-            Dim tempText = TextBoxTabBox(TabControl1.SelectedIndex).Text
-            Dim tempDatenPfad As String
-            Dim mywriter As System.IO.StreamWriter
-            tempDatenPfad = pfadgeladenebilder(TabControl1.SelectedIndex)
+    ''' <summary>
+    ''' Plain save of the page at tab index seite to the path it was opened from, for "speichern"
+    ''' and "alle Seiten speichern".
+    ''' </summary>
+    Public Sub seitespeichern(ByVal seite As Integer)
+        Dim tempText = TextBoxTabBox(seite).Text
+        Dim tempDatenPfad As String
+        Dim mywriter As System.IO.StreamWriter
+        tempDatenPfad = pfadgeladenebilder(seite)
 
-            ' Slots never assigned are Nothing, and in VB Nothing = "" is True, so this also
-            ' catches pages that never had a file opened.
-            If tempDatenPfad = "" Then
-                MsgBox("kein Dateipfad vorhanden!") ' wird geladen bevor eine Datei geöffnet wurde
-
-            End If
-            If tempDatenPfad = "" Then
-                Exit Sub
-            End If
-            mywriter = My.Computer.FileSystem.OpenTextFileWriter(tempDatenPfad, My.Settings.textanhängen, System.Text.Encoding.Default)
-            mywriter.Write(tempText)
-            mywriter.Close()
-            Label4.Visible = True
-            Timer1.Start()
+        ' Slots never assigned are Nothing, and in VB Nothing = "" is True, so this also
+        ' catches pages that never had a file opened.
+        If tempDatenPfad = "" Then
+            MsgBox("kein Dateipfad vorhanden!") ' wird geladen bevor eine Datei geöffnet wurde
 
         End If
+        If tempDatenPfad = "" Then
+            Exit Sub
+        End If
+        mywriter = My.Computer.FileSystem.OpenTextFileWriter(tempDatenPfad, My.Settings.textanhängen, System.Text.Encoding.Default)
+        mywriter.Write(tempText)
+        mywriter.Close()
+        Label4.Visible = True
+        Timer1.Start()
+    End Sub
+
+    Private Sub ToolStripMenuItem3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem3.Click
+        ' Pages without a remembered path are skipped, so no message is shown for them.
+        For i = 0 To TabControl1.TabPages.Count - 1
+            If pfadgeladenebilder(i) <> "" Then seitespeichern(i)
+        Next
     End Sub
 
     ''' <summary>
@@ -596,6 +619,7 @@ Public Class AppTextEditor
             Dim tempDatenPfad As String
             Dim myReader As System.IO.StreamReader
             OpenFileDialog1.ShowDialog()
+            ActiveControl.Focus()
             tempDatenPfad = OpenFileDialog1.FileName
             If My.Computer.FileSystem.FileExists(tempDatenPfad) Then
                 myReader = My.Computer.FileSystem.OpenTextFileReader(tempDatenPfad, System.Text.Encoding.Default)
@@ -617,12 +641,9 @@ Public Class AppTextEditor
                 myReader = My.Computer.FileSystem.OpenTextFileReader(tempDatenPfad, System.Text.Encoding.Default)
                 TextBoxTabBox(TabControl1.SelectedIndex).Text = myReader.ReadToEnd
                 myReader.Close()
-                ' The tab title is the file name minus its last four characters, meant to drop a
-                ' ".txt"-style extension. Example: "C:\t\brief.txt" has length 14 and its last
-                ' backslash at 4, so the start is 5 and the length is 14-4-5=5, giving "brief". A
-                ' name shorter than four characters makes the length negative, and Substring
-                ' throws after the text has already been replaced.
-                TabControl1.TabPages(TabControl1.SelectedIndex).Text = OpenFileDialog1.FileName.Substring(tempDatenPfad.LastIndexOf("\") + 1, tempDatenPfad.Length - tempDatenPfad.LastIndexOf("\") - 5)
+                ' The tab title is the file name without its extension, on Windows and Unix paths
+                ' alike. Example: "/home/t/brief.txt" gives "brief".
+                TabControl1.TabPages(TabControl1.SelectedIndex).Text = Path.GetFileNameWithoutExtension(tempDatenPfad)
                 Label3.Text = TabControl1.TabPages(TabControl1.SelectedIndex).Text  'Tab Titel ändern!!
                 ' The plain "speichern" item writes back to this path with Encoding.Default,
                 ' whatever encoding the file was opened with.
@@ -637,6 +658,7 @@ Public Class AppTextEditor
             Dim tempDatenPfad As String
             Dim myReader As System.IO.StreamReader
             OpenFileDialog1.ShowDialog()
+            ActiveControl.Focus()
             tempDatenPfad = OpenFileDialog1.FileName
             If My.Computer.FileSystem.FileExists(tempDatenPfad) Then
                 myReader = My.Computer.FileSystem.OpenTextFileReader(tempDatenPfad, System.Text.Encoding.Unicode)
@@ -655,9 +677,8 @@ Public Class AppTextEditor
                 myReader = My.Computer.FileSystem.OpenTextFileReader(tempDatenPfad, System.Text.Encoding.Unicode)
                 TextBoxTabBox(TabControl1.SelectedIndex).Text = myReader.ReadToEnd
                 myReader.Close()
-                ' Same title rule as the default-encoding open: the last four characters are
-                ' dropped.
-                TabControl1.TabPages(TabControl1.SelectedIndex).Text = OpenFileDialog1.FileName.Substring(tempDatenPfad.LastIndexOf("\") + 1, tempDatenPfad.Length - tempDatenPfad.LastIndexOf("\") - 5)
+                ' Same title rule as the default-encoding open: the extension is dropped.
+                TabControl1.TabPages(TabControl1.SelectedIndex).Text = Path.GetFileNameWithoutExtension(tempDatenPfad)
                 Label3.Text = TabControl1.TabPages(TabControl1.SelectedIndex).Text  'Tab Titel ändern!!
                 pfadgeladenebilder(TabControl1.SelectedIndex) = tempDatenPfad
             End If
@@ -671,6 +692,7 @@ Public Class AppTextEditor
             Dim tempDatenPfad As String
             Dim myReader As System.IO.StreamReader
             OpenFileDialog1.ShowDialog()
+            ActiveControl.Focus()
             tempDatenPfad = OpenFileDialog1.FileName
             If My.Computer.FileSystem.FileExists(tempDatenPfad) Then
                 myReader = My.Computer.FileSystem.OpenTextFileReader(tempDatenPfad, System.Text.Encoding.ASCII)
@@ -689,7 +711,7 @@ Public Class AppTextEditor
                 myReader = My.Computer.FileSystem.OpenTextFileReader(tempDatenPfad, System.Text.Encoding.ASCII)
                 TextBoxTabBox(TabControl1.SelectedIndex).Text = myReader.ReadToEnd
                 myReader.Close()
-                TabControl1.TabPages(TabControl1.SelectedIndex).Text = OpenFileDialog1.FileName.Substring(tempDatenPfad.LastIndexOf("\") + 1, tempDatenPfad.Length - tempDatenPfad.LastIndexOf("\") - 5)
+                TabControl1.TabPages(TabControl1.SelectedIndex).Text = Path.GetFileNameWithoutExtension(tempDatenPfad)
                 Label3.Text = TabControl1.TabPages(TabControl1.SelectedIndex).Text  'Tab Titel ändern!!
                 pfadgeladenebilder(TabControl1.SelectedIndex) = tempDatenPfad
             End If
@@ -703,6 +725,7 @@ Public Class AppTextEditor
             Dim tempDatenPfad As String
             Dim myReader As System.IO.StreamReader
             OpenFileDialog1.ShowDialog()
+            ActiveControl.Focus()
             tempDatenPfad = OpenFileDialog1.FileName
             If My.Computer.FileSystem.FileExists(tempDatenPfad) Then
                 myReader = My.Computer.FileSystem.OpenTextFileReader(tempDatenPfad, System.Text.Encoding.UTF32)
@@ -721,7 +744,7 @@ Public Class AppTextEditor
                 myReader = My.Computer.FileSystem.OpenTextFileReader(tempDatenPfad, System.Text.Encoding.UTF32)
                 TextBoxTabBox(TabControl1.SelectedIndex).Text = myReader.ReadToEnd
                 myReader.Close()
-                TabControl1.TabPages(TabControl1.SelectedIndex).Text = OpenFileDialog1.FileName.Substring(tempDatenPfad.LastIndexOf("\") + 1, tempDatenPfad.Length - tempDatenPfad.LastIndexOf("\") - 5)
+                TabControl1.TabPages(TabControl1.SelectedIndex).Text = Path.GetFileNameWithoutExtension(tempDatenPfad)
                 Label3.Text = TabControl1.TabPages(TabControl1.SelectedIndex).Text  'Tab Titel ändern!!
                 pfadgeladenebilder(TabControl1.SelectedIndex) = tempDatenPfad
             End If
@@ -735,6 +758,7 @@ Public Class AppTextEditor
             Dim tempDatenPfad As String
             Dim myReader As System.IO.StreamReader
             OpenFileDialog1.ShowDialog()
+            ActiveControl.Focus()
             tempDatenPfad = OpenFileDialog1.FileName
             If My.Computer.FileSystem.FileExists(tempDatenPfad) Then
                 ' The menu text for this item reads "Als BigEndianUnicode", matching the encoding
@@ -755,7 +779,7 @@ Public Class AppTextEditor
                 myReader = My.Computer.FileSystem.OpenTextFileReader(tempDatenPfad, System.Text.Encoding.BigEndianUnicode)
                 TextBoxTabBox(TabControl1.SelectedIndex).Text = myReader.ReadToEnd
                 myReader.Close()
-                TabControl1.TabPages(TabControl1.SelectedIndex).Text = OpenFileDialog1.FileName.Substring(tempDatenPfad.LastIndexOf("\") + 1, tempDatenPfad.Length - tempDatenPfad.LastIndexOf("\") - 5)
+                TabControl1.TabPages(TabControl1.SelectedIndex).Text = Path.GetFileNameWithoutExtension(tempDatenPfad)
                 Label3.Text = TabControl1.TabPages(TabControl1.SelectedIndex).Text  'Tab Titel ändern!!
                 pfadgeladenebilder(TabControl1.SelectedIndex) = tempDatenPfad
             End If
@@ -769,6 +793,7 @@ Public Class AppTextEditor
             Dim tempDatenPfad As String
             Dim myReader As System.IO.StreamReader
             OpenFileDialog1.ShowDialog()
+            ActiveControl.Focus()
             tempDatenPfad = OpenFileDialog1.FileName
             If My.Computer.FileSystem.FileExists(tempDatenPfad) Then
                 ' Despite the item's name, its menu text reads "Als UTF8", matching Encoding.UTF8
@@ -789,7 +814,7 @@ Public Class AppTextEditor
                 myReader = My.Computer.FileSystem.OpenTextFileReader(tempDatenPfad, System.Text.Encoding.UTF8)
                 TextBoxTabBox(TabControl1.SelectedIndex).Text = myReader.ReadToEnd
                 myReader.Close()
-                TabControl1.TabPages(TabControl1.SelectedIndex).Text = OpenFileDialog1.FileName.Substring(tempDatenPfad.LastIndexOf("\") + 1, tempDatenPfad.Length - tempDatenPfad.LastIndexOf("\") - 5)
+                TabControl1.TabPages(TabControl1.SelectedIndex).Text = Path.GetFileNameWithoutExtension(tempDatenPfad)
                 Label3.Text = TabControl1.TabPages(TabControl1.SelectedIndex).Text  'Tab Titel ändern!!
                 pfadgeladenebilder(TabControl1.SelectedIndex) = tempDatenPfad
             End If
@@ -803,6 +828,7 @@ Public Class AppTextEditor
             Dim tempDatenPfad As String
             Dim myReader As System.IO.StreamReader
             OpenFileDialog1.ShowDialog()
+            ActiveControl.Focus()
             tempDatenPfad = OpenFileDialog1.FileName
             If My.Computer.FileSystem.FileExists(tempDatenPfad) Then
                 ' Despite the item's name, its menu text reads "Als UTF7", matching Encoding.UTF7
@@ -823,7 +849,7 @@ Public Class AppTextEditor
                 myReader = My.Computer.FileSystem.OpenTextFileReader(tempDatenPfad, System.Text.Encoding.UTF7)
                 TextBoxTabBox(TabControl1.SelectedIndex).Text = myReader.ReadToEnd
                 myReader.Close()
-                TabControl1.TabPages(TabControl1.SelectedIndex).Text = OpenFileDialog1.FileName.Substring(tempDatenPfad.LastIndexOf("\") + 1, tempDatenPfad.Length - tempDatenPfad.LastIndexOf("\") - 5)
+                TabControl1.TabPages(TabControl1.SelectedIndex).Text = Path.GetFileNameWithoutExtension(tempDatenPfad)
                 Label3.Text = TabControl1.TabPages(TabControl1.SelectedIndex).Text  'Tab Titel ändern!!
                 pfadgeladenebilder(TabControl1.SelectedIndex) = tempDatenPfad
             End If
