@@ -5,7 +5,8 @@ Partial Public Class Form1
 #Region "FormClosed"
 
     Private Sub Form1_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
-
+        ' Form1 is closing: beenden then asks nothing and ends the program.
+        beendenB = True
         beenden.Show()
 
     End Sub
