@@ -111,13 +111,13 @@ Public Class liste1Statistik
                 For iProdukt = 0 To produkte.Length
                     DataGridView2.Columns.Item(iProdukt).Width = 70
                     DataGridView2.Rows(iCol).Cells(iProdukt).Value = strzerlegt(iProdukt).ToString()
-                    If iProdukt > 0 And strzerlegt(iProdukt) > 0 Then
+                    If iProdukt > 0 AndAlso strzerlegt(iProdukt) > 0 Then
                         DataGridView2.Rows(iCol).Cells(iProdukt).Style.BackColor = Color.LightSlateGray
                     End If
                     ' Totals add up across loads until Button1 clears the array.
-                    ergebnisprodukte(iProdukt) += strzerlegt(iProdukt)
+                    If iProdukt > 0 Then ergebnisprodukte(iProdukt) += strzerlegt(iProdukt)
 
-                    If iProdukt > 0 And strzerlegt(iProdukt) = 0 Then
+                    If iProdukt > 0 AndAlso strzerlegt(iProdukt) = 0 Then
                         DataGridView2.Rows(iCol).Cells(iProdukt).Value = keinedaten
                     End If
 
@@ -125,7 +125,7 @@ Public Class liste1Statistik
 
                 Next
             Next
-            DataGridView2.Rows.Add(3)
+            DataGridView2.Rows.Add(4)
 
             ' iRow equals the number of data rows. Rows iRow, iRow+1, iRow+2 and iRow+3 hold the
             ' separator, totals, litres and remaining stock.

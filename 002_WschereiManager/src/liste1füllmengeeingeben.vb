@@ -1,0 +1,14 @@
+Public Class liste1füllmengeeingeben
+
+    Private Sub liste1füllmengeeingeben_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        liste1Bestandeingeben.felderzeigen(Me, Panel1, 0, False)
+    End Sub
+
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click ' speichern
+        If liste1Bestandeingeben.statistikspeichern(Panel1, 0, False) Then Close()
+    End Sub
+
+    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click ' zurück
+        Close()
+    End Sub
+End Class
