@@ -19,7 +19,7 @@ Partial Public Class Form1
         dateipfadwartungsdaten = pfad & "\wartungsdaten\"
         dateipfadinfomeldungen = "Wäscherei Manager beta,360,0,true,false,0,0,false,DateipfadHTML-Datei,Dateipfad-js-Datei,false,60000,true,-4144960,-4144960,-16564996,test17,test18,test19,test20,"
         pswexit = "-1274154872,000002,000003,000004,000005,000006,000007,000008,000009,0000010,"
-        kundennamen = "Kunde1,Kunde2,Kunde3,Kunde4,Kunde5,Kunde6,Kunde7,"
+        kundennamen = "Kunde1,Kunde2,Kunde3,Kunde4,Kunde5,Kunde6,Kunde7"
         farbekunden = "0,0,0,0,0,0,0"
         datenbankbeschriftung = "datenbank~Bezeichnung:_____,Maschine:___________,Hersteller:___________,Artikelnummer:_,Preis:___________________,Pos.Nr. :_______________,Gerät/Ersatzt.:____,Typen Nr.:___________,Elektrisch/Mechanisch:,Kommentar:,ID-Nummer:_______~bezeichnung.kvdb,maschine.kvdb,hersteller.kvdb,artikelnummer.kvdb,preis.kvdb,kategorie1.kvdb,kategorie2.kvdb,kategorie3.kvdb,kategorie4.kvdb,kommentar.kvdb,link.kvdb~box1.box1b.bezeichnung,box2.maschine,box3.hersteller,box4.artikelNR,box5.preis,box6.kategorie1,box7.Gerät,box8.typ,box9.box9b.elektr"
         backupeinstellungen = "False,False,True,False,False,False,True,False,False,False,True,False,False,False,True,False,True,True,,True"

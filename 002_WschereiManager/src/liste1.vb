@@ -52,7 +52,7 @@ Public Class liste1
                 MsgBox("Es müssen mindestens zwei Produkte eingegeben werden!")
             End If
             If Form1.produktnamen.IndexOf(",") < 1 Then
-                einstellungenwagenliste.Show()
+                liste1einstellungen.Show()
             End If
             If Form1.produktnamen.IndexOf(",") < 1 Then
                 Me.Close()

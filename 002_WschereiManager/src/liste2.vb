@@ -31,7 +31,7 @@ Public Class liste2
         End If
 
         If Form1.beschriftungliste2.IndexOf(",") < 1 Then
-            einstellungenwagenliste.Show()
+            einstellungenliste2.Show()
         End If
 
         If Form1.beschriftungliste2.IndexOf(",") < 1 Then
