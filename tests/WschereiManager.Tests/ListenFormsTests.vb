@@ -38,14 +38,12 @@ Public Class ListenFormsTests
         File.WriteAllLines(datei, zeilen, Encoding.Default)
     End Sub
 
-    Private Function Felder(fenster As Form) As List(Of TextBox)
-        Return fenster.Controls("Panel1").Controls.OfType(Of TextBox)().ToList
-    End Function
-
+    ''' <summary>One number per product in a statistik.txt window, then speichern.</summary>
     Private Sub Eingeben(fenster As Form, ParamArray werte As String())
         fenster.Show()
+        Dim felder = fenster.Controls("Panel1").Controls.OfType(Of TextBox)().ToList
         For i As Integer = 0 To werte.Length - 1
-            Felder(fenster)(i).Text = werte(i)
+            felder(i).Text = werte(i)
         Next
         CType(fenster.Controls("Button1"), Button).PerformClick()
     End Sub
@@ -156,6 +154,10 @@ Public Class ListenFormsTests
 
     <Fact>
     Public Sub Listennamen_geaendert_und_in_den_Listen_gesehen()
+        ' No week file of this week with other names.
+        For Each ordner In {"\wagenliste", "\liste1", "\liste2"}
+            If Directory.Exists(App & ordner) Then Directory.Delete(App & ordner, True)
+        Next
         NeueKonfiguration()
         ' The default customer list opens without an error (no empty eighth customer).
         Assert.Equal(8, Geoeffnet(Forms.wäschewagenliste).Length)
