@@ -790,9 +790,6 @@ Public Class Wartungsdaten
         ' longer than the page is not continued.
         e.Graphics.DrawString(ausgabe, New Font("Arial", 10, FontStyle.Regular), Brushes.Black, 50, 10)
 
-        ' This runs each time the page is rendered, including when the preview is built.
-        PrintDialog1.ShowDialog()
-
     End Sub
 
     Private Sub HilfeToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles HilfeToolStripMenuItem.Click
