@@ -258,30 +258,6 @@ Public Class Datenbank
         My.Settings.idnummerdatenbank = idnummer
         My.Settings.Save()
 
-        ' Both branches leave idnummer at the stored ID plus one. For example, if 42 was just
-        ' saved, the form shows 43.
-        If Me.CheckBoxspeichern.Checked Then
-
-            idnummer = My.Settings.idnummerdatenbank
-            idnummer += 1
-            Me.TextBox1.Text = ""
-            Me.TextBox2.Text = ""
-            Me.TextBox3.Text = ""
-            Me.TextBox4.Text = ""
-            Me.TextBox5.Text = ""
-            Me.TextBox6.Text = ""
-            Me.TextBox7.Text = idnummer
-            Me.TextBox8.Text = ""
-            Me.TextBox9.Text = ""
-            Me.TextBox10.Text = ""
-            Me.TextBox11.Text = ""
-            Me.TextBoxKommentar.Text = ""
-        Else
-            idnummer += 1
-            Me.TextBox7.Text = idnummer
-        End If
-
-        Me.Labelgespeichert.Visible = True
         ' Any one of the nine boxes is enough to trigger rewriting config.txt.
         If Me.CheckBox1.Checked Then
             auflistung = True
@@ -315,6 +291,31 @@ Public Class Datenbank
         If auflistung Then
             auflistungspeichern()
         End If
+        ' The fields are cleared only after the lists above have taken their texts. Both branches
+        ' leave idnummer at the stored ID plus one. For example, if 42 was just saved, the form
+        ' shows 43.
+        If Me.CheckBoxspeichern.Checked Then
+
+            idnummer = My.Settings.idnummerdatenbank
+            idnummer += 1
+            Me.TextBox1.Text = ""
+            Me.TextBox2.Text = ""
+            Me.TextBox3.Text = ""
+            Me.TextBox4.Text = ""
+            Me.TextBox5.Text = ""
+            Me.TextBox6.Text = ""
+            Me.TextBox7.Text = idnummer
+            Me.TextBox8.Text = ""
+            Me.TextBox9.Text = ""
+            Me.TextBox10.Text = ""
+            Me.TextBox11.Text = ""
+            Me.TextBoxKommentar.Text = ""
+        Else
+            idnummer += 1
+            Me.TextBox7.Text = idnummer
+        End If
+
+        Me.Labelgespeichert.Visible = True
         ' idnummer has already moved on, so subtracting one gives the ID that was just saved.
         Dim idliste As Integer = idnummer - 1
         If My.Settings.datenbankloggen Then
@@ -439,7 +440,7 @@ Public Class Datenbank
             Dim befehlt As String = My.Application.Info.DirectoryPath & "\config.txt"
             ' The backup is copied only after the config writer has been closed above.
             Dim befehlg As String = Form1.ordnerbackup & "\" & "configurationsdateien" & "\" & "config" & Form1.configidnummer.ToString & ".txt"
-            My.Computer.FileSystem.CopyFile(befehlt, befehlg, Microsoft.VisualBasic.FileIO.UIOption.OnlyErrorDialogs, Microsoft.VisualBasic.FileIO.UICancelOption.DoNothing)
+            My.Computer.FileSystem.CopyFile(befehlt, befehlg, True)
         End If
 
         ' Form1 rereads the file that was just written.

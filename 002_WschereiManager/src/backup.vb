@@ -170,9 +170,9 @@ Public Class backup
         ' named config5.txt.
         If Form1.statusbackupconfig = True Then Form1.configidnummer += 1
 
-        ' The copy runs only after sw.Close, so the whole file is copied; errors show a dialog and
-        ' cancelling does nothing.
-        If Form1.statusbackupconfig = True Then My.Computer.FileSystem.CopyFile(My.Application.Info.DirectoryPath + "\config.txt", Form1.ordnerbackup + "\configurationsdateien\config" + Form1.configidnummer.ToString + ".txt", FileIO.UIOption.OnlyErrorDialogs, FileIO.UICancelOption.DoNothing)
+        ' The copy runs only after sw.Close, so the whole file is copied; an older copy of the same
+        ' number is overwritten.
+        If Form1.statusbackupconfig = True Then My.Computer.FileSystem.CopyFile(My.Application.Info.DirectoryPath + "\config.txt", Form1.ordnerbackup + "\configurationsdateien\config" + Form1.configidnummer.ToString + ".txt", True)
         Label1.Visible = True
 
         ' Runs after the file is closed and copied.
