@@ -235,40 +235,7 @@ Partial Public Class Form1
                 Dim ergebnisposten0 As String
                 ergebnisposten0 = ""
                 If My.Computer.FileSystem.FileExists(My.Application.Info.DirectoryPath & "\temp.txt") Then
-                    Dim srorginal As IO.StreamReader
-                    srorginal = My.Computer.FileSystem.OpenTextFileReader(My.Application.Info.DirectoryPath & "\temp.txt", System.Text.Encoding.Default)
-                    Dim textdatenbank As String
-                    Dim dec1 As String
-                    Dim i As Integer = 0
-                    For i = 0 To 10000
-
-                        textdatenbank = srorginal.ReadLine
-                        ' ReadLine returns Nothing at end of file, which VB treats as equal to "",
-                        ' so the loop ends at the first blank line or at end of file, and after at
-                        ' most 10001 lines.
-                        If textdatenbank = "" Then Exit For
-                        ' Each line loses its first 10 characters. A line shorter than 42
-                        ' characters throws here; the catch records the error, and because the
-                        ' export is already deleted, its data then remains only in temp.txt until
-                        ' the next run overwrites it.
-                        textdatenbank = textdatenbank.Remove(0, 10)
-                        ' These four pairs are UTF-8 umlauts and ß read with the ANSI code page;
-                        ' mapping them back keeps names readable in the ANSI log files.
-                        textdatenbank = textdatenbank.Replace("Ã¤", "ä")
-                        textdatenbank = textdatenbank.Replace("Ã¼", "ü")
-                        textdatenbank = textdatenbank.Replace("Ã¶", "ö")
-                        textdatenbank = textdatenbank.Replace("ÃŸ", "ß")
-                        ' Only the first 32 characters, the fixed-width leading fields, have
-                        ' spaces turned into commas; the rest of the line keeps its spaces. A
-                        ' 60-character line after the trim keeps its last 28 characters untouched.
-                        dec1 = textdatenbank.Substring(0, 32)
-                        dec1 = dec1.Replace(" ", ",")
-                        textdatenbank = textdatenbank.Remove(0, 32)
-                        textdatenbank = dec1 & textdatenbank
-                        ergebnisposten0 = ergebnisposten0 & textdatenbank & System.Environment.NewLine
-                    Next
-
-                    srorginal.Close()
+                    ergebnisposten0 = exportumwandeln(My.Application.Info.DirectoryPath & "\temp.txt", 32)
                 Else
                     Exit Sub
                 End If
@@ -357,32 +324,9 @@ Partial Public Class Form1
                 Dim ergebnisfehler0 As String
                 ergebnisfehler0 = ""
                 If My.Computer.FileSystem.FileExists(My.Application.Info.DirectoryPath & "\tempF.txt") Then
-                    Dim srorginal As IO.StreamReader
-                    srorginal = My.Computer.FileSystem.OpenTextFileReader(My.Application.Info.DirectoryPath & "\tempF.txt", System.Text.Encoding.Default)
-                    Dim textdatenbank As String
-                    Dim dec1 As String
-                    Dim i As Integer = 0
-                    For i = 0 To 10000
-
-                        textdatenbank = srorginal.ReadLine
-                        If textdatenbank = "" Then Exit For
-                        ' A fault line shorter than 30 characters throws here; the catch records
-                        ' it, and the data then remains only in tempF.txt.
-                        textdatenbank = textdatenbank.Remove(0, 10)
-                        textdatenbank = textdatenbank.Replace("Ã¤", "ä")
-                        textdatenbank = textdatenbank.Replace("Ã¼", "ü")
-                        textdatenbank = textdatenbank.Replace("Ã¶", "ö")
-                        textdatenbank = textdatenbank.Replace("ÃŸ", "ß")
-                        ' Fault lines have a narrower fixed-width head than batch lines: only the
-                        ' first 20 characters get commas.
-                        dec1 = textdatenbank.Substring(0, 20)
-                        dec1 = dec1.Replace(" ", ",")
-                        textdatenbank = textdatenbank.Remove(0, 20)
-                        textdatenbank = dec1 & textdatenbank
-                        ergebnisfehler0 = ergebnisfehler0 & textdatenbank & System.Environment.NewLine
-                    Next
-
-                    srorginal.Close()
+                    ' Fault lines have a narrower fixed-width head than batch lines: only the
+                    ' first 20 characters get commas.
+                    ergebnisfehler0 = exportumwandeln(My.Application.Info.DirectoryPath & "\tempF.txt", 20)
                 Else
                     Exit Sub
                 End If
@@ -417,4 +361,48 @@ Partial Public Class Form1
         End Try
 
     End Sub
+
+    ''' <summary>
+    ''' Reshapes the lines of a washing-machine export file into comma-separated form, as the batch
+    ''' and fault copies and Dateikonvertieren need it. kopfbreite is the fixed-width head whose
+    ''' spaces become commas: 32 for batches, 20 for faults.
+    ''' </summary>
+    Public Function exportumwandeln(ByVal datei As String, ByVal kopfbreite As Integer) As String
+        Dim ergebnis As String = ""
+        Dim srorginal As IO.StreamReader
+        srorginal = My.Computer.FileSystem.OpenTextFileReader(datei, System.Text.Encoding.Default)
+        Dim textdatenbank As String
+        Dim dec1 As String
+        Dim i As Integer = 0
+        For i = 0 To 10000
+
+            textdatenbank = srorginal.ReadLine
+            ' ReadLine returns Nothing at end of file, which VB treats as equal to "",
+            ' so the loop ends at the first blank line or at end of file, and after at
+            ' most 10001 lines.
+            If textdatenbank = "" Then Exit For
+            ' Each line loses its first 10 characters. A line shorter than 10 + kopfbreite
+            ' characters (42 for batches, 30 for faults) throws here or below; the caller's catch
+            ' records the error, and because the export is already deleted, its data then remains
+            ' only in temp.txt or tempF.txt until the next run overwrites it.
+            textdatenbank = textdatenbank.Remove(0, 10)
+            ' These four pairs are UTF-8 umlauts and ß read with the ANSI code page;
+            ' mapping them back keeps names readable in the ANSI log files.
+            textdatenbank = textdatenbank.Replace("Ã¤", "ä")
+            textdatenbank = textdatenbank.Replace("Ã¼", "ü")
+            textdatenbank = textdatenbank.Replace("Ã¶", "ö")
+            textdatenbank = textdatenbank.Replace("ÃŸ", "ß")
+            ' Only the first kopfbreite characters, the fixed-width leading fields, have
+            ' spaces turned into commas; the rest of the line keeps its spaces. A
+            ' 60-character batch line after the trim keeps its last 28 characters untouched.
+            dec1 = textdatenbank.Substring(0, kopfbreite)
+            dec1 = dec1.Replace(" ", ",")
+            textdatenbank = textdatenbank.Remove(0, kopfbreite)
+            textdatenbank = dec1 & textdatenbank
+            ergebnis = ergebnis & textdatenbank & System.Environment.NewLine
+        Next
+
+        srorginal.Close()
+        Return ergebnis
+    End Function
 End Class

@@ -132,9 +132,7 @@ Partial Public Class Form1
                 groesse = fiWagen.Length
                 hashwertstr = lastaccess & groesse
 
-                If My.Settings.hashwertlistewagen = hashwertstr.GetHashCode.ToString Then
-                    My.Settings.hashwertlistewagen = hashwertstr.GetHashCode.ToString
-                End If
+                My.Settings.hashwertlistewagen = hashwertstr.GetHashCode.ToString
 
             End If
         End If
@@ -175,9 +173,7 @@ Partial Public Class Form1
                 hashwertstr2 = lastaccess2 & groesse2
 
 
-                If My.Settings.hashwertlisteprodukt = hashwertstr2.GetHashCode.ToString Then
-                    My.Settings.hashwertlisteprodukt = hashwertstr2.GetHashCode.ToString
-                End If
+                My.Settings.hashwertlisteprodukt = hashwertstr2.GetHashCode.ToString
 
 
             End If
@@ -213,9 +209,7 @@ Partial Public Class Form1
                     hashmachen3 = lastaccess3
 
 
-                    If My.Settings.hashwertlistewartung = hashmachen3.GetHashCode.ToString Then
-                        My.Settings.hashwertlistewartung = hashmachen3.GetHashCode.ToString
-                    End If
+                    My.Settings.hashwertlistewartung = hashmachen3.GetHashCode.ToString
 
 
                 End If
@@ -251,9 +245,7 @@ Partial Public Class Form1
                     lastaccess4 = fiDatenbank.LastAccessTime.Ticks
                     hashmachen4 = lastaccess4
 
-                    If My.Settings.hashwertdatenbank = hashmachen4.GetHashCode.ToString Then
-                        My.Settings.hashwertdatenbank = hashmachen4.GetHashCode.ToString
-                    End If
+                    My.Settings.hashwertdatenbank = hashmachen4.GetHashCode.ToString
 
 
                 End If

@@ -75,7 +75,7 @@ Partial Public Class Form1
                 archivname.Write(text)
                 archivname.Close()
                 textwochenlisten += beschriftungstext(56).ToString & jetzt.ToString & Environment.NewLine
-                Dim datei = My.Computer.FileSystem.GetFileInfo(dateipfadwagenliste + dateiname)
+                Dim datei = My.Computer.FileSystem.GetFileInfo(dateipfadwagenliste & Today.Year.ToString & ".txt")
                 Dim wert2 As String = datei.LastAccessTime.Ticks
                 Dim wert4 As String = datei.Length
                 ' Both values are strings, so + joins the digits of the access ticks and the file
@@ -84,9 +84,7 @@ Partial Public Class Form1
                 ' only matches one computed the same way.
                 Dim zusammenfügen4 As String = wert2 + wert4
 
-                If My.Settings.hashwertlistewagen = zusammenfügen4.GetHashCode.ToString Then
-                    My.Settings.hashwertlistewagen = zusammenfügen4.GetHashCode.ToString
-                End If
+                My.Settings.hashwertlistewagen = zusammenfügen4.GetHashCode.ToString
 
             End If
 
@@ -110,9 +108,7 @@ Partial Public Class Form1
                 Dim wert4 As String = datei.Length
                 Dim zusammenfügen4 As String = wert2 + wert4
 
-                If My.Settings.hashwertlisteprodukt = zusammenfügen4.GetHashCode.ToString Then
-                    My.Settings.hashwertlisteprodukt = zusammenfügen4.GetHashCode.ToString
-                End If
+                My.Settings.hashwertlisteprodukt = zusammenfügen4.GetHashCode.ToString
 
             End If
 
@@ -135,9 +131,7 @@ Partial Public Class Form1
                 Dim wert4 As String = datei.Length
                 Dim zusammenfügen4 As String = wert2 + wert4
 
-                If My.Settings.hashwertliste2 = zusammenfügen4.GetHashCode.ToString Then
-                    My.Settings.hashwertliste2 = zusammenfügen4.GetHashCode.ToString
-                End If
+                My.Settings.hashwertliste2 = zusammenfügen4.GetHashCode.ToString
 
             End If
             ' Settings are saved on every call, even when none of the three week files existed.

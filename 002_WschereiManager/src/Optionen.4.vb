@@ -49,7 +49,11 @@ Partial Public Class optionen
         Next
         Try
 
-            Dim werte As Array = betrunk.Split(Environment.NewLine)
+            ' Split takes only the first character of the separator, so on Windows every value
+            ' after the first keeps the line feed of its CrLf, which the Substring(1) calls below
+            ' drop. Where the line break is a lone line feed, it is made a CrLf first, so that
+            ' the values look the same there.
+            Dim werte As Array = betrunk.Replace(Environment.NewLine, vbCrLf).Split(vbCr)
 
             My.Settings.hashwertpasswörter = werte(0).ToString
 

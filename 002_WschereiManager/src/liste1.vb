@@ -709,7 +709,7 @@ Public Class liste1
         Dim dateidatum As Date
         Dim datumsstring As String
 
-        If My.Computer.FileSystem.FileExists(Form1.dateipfadwagenliste & Today.Year.ToString + ".txt") Then
+        If My.Computer.FileSystem.FileExists(My.Application.Info.DirectoryPath & "\liste1\" + Today.Year.ToString + ".txt") Then
 
             dateigroesse = My.Computer.FileSystem.GetFileInfo((My.Application.Info.DirectoryPath & "\liste1\" + Today.Year.ToString + ".txt"))
             datum = dateigroesse.LastAccessTime

@@ -209,7 +209,9 @@ Partial Public Class optionen
 
             config = config & breite & Environment.NewLine & status & Environment.NewLine & fehlermeldungen & Environment.NewLine & autotagesauswahl & Environment.NewLine & quickende & Environment.NewLine & seite1 & Environment.NewLine & seite2 & Environment.NewLine & seite3 & Environment.NewLine & seite4 & Environment.NewLine & seite5 & Environment.NewLine
 
-            config = config & seite6 & Environment.NewLine & seite7 & Environment.NewLine & seite8 & Environment.NewLine & seite9 & Environment.NewLine & seite10 & Environment.NewLine & browser & Environment.NewLine & betafunktionen & Environment.NewLine & Environment.NewLine & fehlermeldungenanzeigen & Environment.NewLine & startnummer & "-----ende Daten 1 -----" & Environment.NewLine & version
+            ' Line 57 is fehlermeldungenanzeigen, 58 startnummer and 60 the version, where import
+            ' reads them.
+            config = config & seite6 & Environment.NewLine & seite7 & Environment.NewLine & seite8 & Environment.NewLine & seite9 & Environment.NewLine & seite10 & Environment.NewLine & browser & Environment.NewLine & betafunktionen & Environment.NewLine & fehlermeldungenanzeigen & Environment.NewLine & startnummer & Environment.NewLine & "-----ende Daten 1 -----" & Environment.NewLine & version
 
 
             If CheckBox21.Checked = True Then
