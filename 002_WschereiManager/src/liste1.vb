@@ -814,7 +814,6 @@ Public Class liste1
 
     Private Sub PrintDocument1_PrintPage(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocument1.PrintPage
 
-        PrintDialog1.ShowDialog()
         Dim montag As String = "  "
         Dim dienstag As String = "  "
         Dim mittwoch = "  "

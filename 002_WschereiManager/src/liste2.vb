@@ -708,7 +708,6 @@ Public Class liste2
     End Sub
 
     Private Sub PrintDocument1_PrintPage(ByVal sender As System.Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocument1.PrintPage
-        PrintDialog1.ShowDialog()
         Dim z1 As String = "  "
         Dim z2 As String = "  "
         Dim z3 As String = "  "

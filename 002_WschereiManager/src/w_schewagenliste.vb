@@ -821,7 +821,6 @@ Public Class wäschewagenliste
 
     Private Sub PrintDocument1_PrintPage(ByVal sender As System.Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocument1.PrintPage
 
-        PrintDialog1.ShowDialog()
 
         Dim montag As String = "  "
         Dim dienstag As String = "  "
