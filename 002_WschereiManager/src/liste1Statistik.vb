@@ -114,8 +114,8 @@ Public Class liste1Statistik
                     If iProdukt > 0 And strzerlegt(iProdukt) > 0 Then
                         DataGridView2.Rows(iCol).Cells(iProdukt).Style.BackColor = Color.LightSlateGray
                     End If
-                    ' Totals add up across loads until Button1 clears the array.
-                    ergebnisprodukte(iProdukt) += strzerlegt(iProdukt)
+                    ' Totals add up across loads until Button1 clears the array; the date column 0 is not added.
+                    If iProdukt > 0 Then ergebnisprodukte(iProdukt) += strzerlegt(iProdukt)
 
                     If iProdukt > 0 And strzerlegt(iProdukt) = 0 Then
                         DataGridView2.Rows(iCol).Cells(iProdukt).Value = keinedaten
@@ -125,7 +125,7 @@ Public Class liste1Statistik
 
                 Next
             Next
-            DataGridView2.Rows.Add(3)
+            DataGridView2.Rows.Add(4)
 
             ' iRow equals the number of data rows. Rows iRow, iRow+1, iRow+2 and iRow+3 hold the
             ' separator, totals, litres and remaining stock.
@@ -251,12 +251,16 @@ Public Class liste1Statistik
         For y = 0 To liter.Length - 1
             gesamt += liter(y)
         Next y
+        ' Without litres (no year loaded, or only zeros) there is no chart: the angles would divide by 0.
+        If gesamt = 0 Then Exit Sub
 
         For x = 0 To liter.Length - 1
             widder(x) = CInt(liter(x) * 360 / gesamt)
         Next x
 
-        ' Drawing through CreateGraphics is lost on the next repaint.
+        ' Drawing through CreateGraphics is lost on the next repaint, so the repaint of the hidden
+        ' table is done first.
+        Application.DoEvents()
         formGraphics = Me.CreateGraphics
         myBrush = Brushes.Coral
         formGraphics.DrawEllipse(Pens.Black, w, h, x1, x1)
@@ -302,6 +306,11 @@ Public Class liste1Statistik
         ' ergebnisprodukte adds up inside datenladen, so it is set back to zero before each load.
         Array.Clear(ergebnisprodukte, 0, ergebnisprodukte.Length)
         datenladen()
+    End Sub
+
+    Private Sub DataGridView2_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles DataGridView2.KeyDown
+        ' Ctrl+C copies the selection with its headers (ClipboardCopyMode); Mono's grid does not copy by itself.
+        If e.Control AndAlso e.KeyCode = Keys.C Then Clipboard.SetDataObject(DataGridView2.GetClipboardContent())
     End Sub
 
     Private Sub PictureBox1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox1.Click
