@@ -49,7 +49,7 @@ Public Class WochenlistenTests
 
     ''' <summary>The controls the three lists share by name.</summary>
     Private Class Liste
-        Public Form As Form, Ordner As String, Boxen As TextBox(), Tabs As TabControl
+        Public Form As Form, Boxen As TextBox(), Tabs As TabControl
         Public Heute, Speichern, Zurück, Vor, PasswortOk As Button
         Public Panel As Panel, Passwort As MaskedTextBox, Gespeichert As Label, Warnung As PictureBox, Druck As PrintDocument
         Public Inhalt As Func(Of String)
@@ -82,7 +82,6 @@ Public Class WochenlistenTests
                     .Zurück = f.Button2, .Vor = f.Button3, .PasswortOk = f.Button6, .Panel = f.Panel1, .Passwort = f.MaskedTextBox1,
                     .Gespeichert = f.Labelgespeichert, .Warnung = f.PictureBox1, .Druck = f.PrintDocument1, .Inhalt = Function() f.inhalt}
         End Select
-        l.Ordner = name
         Return l
     End Function
 
