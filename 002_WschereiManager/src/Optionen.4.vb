@@ -49,19 +49,20 @@ Partial Public Class optionen
         Next
         Try
 
+            ' Every line but the first starts with the LF of the CR LF before it: text values drop it.
             Dim werte As Array = betrunk.Split(vbCr)
 
             My.Settings.hashwertpasswörter = werte(0).ToString
 
             My.Settings.farbe1 = Color.FromArgb(werte(1))
 
-            My.Settings.hashwertpswlöschen = werte(2).ToString
+            My.Settings.hashwertpswlöschen = werte(2).ToString.Substring(1)
 
-            My.Settings.hashwertpswadmin = werte(3).ToString
+            My.Settings.hashwertpswadmin = werte(3).ToString.Substring(1)
 
-            My.Settings.hashwertpswlisten = werte(4).ToString
+            My.Settings.hashwertpswlisten = werte(4).ToString.Substring(1)
 
-            My.Settings.hashwertpswexit = werte(5).ToString
+            My.Settings.hashwertpswexit = werte(5).ToString.Substring(1)
 
             My.Settings.installdatum = CDate(werte(6))
 
@@ -71,7 +72,7 @@ Partial Public Class optionen
 
             My.Settings.aktiviert = Convert.ToBoolean(werte(9))
 
-            My.Settings.aktivierungsdatum = werte(10).ToString
+            My.Settings.aktivierungsdatum = werte(10).ToString.Substring(1)
 
             My.Settings.testversion = Convert.ToBoolean(werte(11))
 

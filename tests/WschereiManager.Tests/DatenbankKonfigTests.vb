@@ -5,6 +5,7 @@ Imports System.Text
 ''' and the fingerprints after the program's own writes.
 ''' </summary>
 Public Class DatenbankKonfigTests
+    Implements IDisposable
 
     Private ReadOnly Property Einstellungen As Wäscherei_Manager.My.MySettings
         Get
@@ -14,22 +15,25 @@ Public Class DatenbankKonfigTests
 
     ''' <summary>A config.txt of test folders, written and loaded by the program's own writer.</summary>
     Private Sub KonfigAnlegen()
-        Dim f = Forms.Form1
-        f.dateipfadposten = App & "\postenliste\"
-        f.dateipfadstoerungen = App & "\stoerungen\"
-        f.dateipfadpostenpowertrans = App & "\konfigtest\ProcFile.bak"
-        f.dateipfadfehlerpowertrans = App & "\konfigtest\errFile.bak"
-        f.dateipfadwagenliste = App & "\konfigtest\wagenliste\"
-        f.dateipfadwartungsdaten = App & "\wartungsdaten\"
-        f.dateipfadinfomeldungen = "Wäscherei Manager beta,360,0,true,true,0,0,false,DateipfadHTML-Datei,Dateipfad-js-Datei,false,60000,false,-4144960,-4144960,-16564996,test17,test18,test19,test20,"
-        f.pswexit = "" : f.kundennamen = "Kunde1,Kunde2" : f.farbekunden = "0,0"
-        f.datenbankbeschriftung = "datenbanktest~Bezeichnung:_____,Maschine:___,Hersteller:___,Artikelnummer:_,Preis:___,Pos.Nr. :___,Gerät/Ersatzt.:___,Typen Nr.:___,Elektrisch/Mechanisch:,Kommentar:,ID-Nummer:___~bezeichnung.kvdb,maschine.kvdb,hersteller.kvdb,artikelnummer.kvdb,preis.kvdb,kategorie1.kvdb,kategorie2.kvdb,kategorie3.kvdb,kategorie4.kvdb,kommentar.kvdb,link.kvdb~box1.filter,box2,box3,box4,box5,box6,box7,box8,box9"
-        f.backupeinstellungen = "False,False,False,False,False,False,False,False,False,False,False,False,False,False,False,False,False,False," & App & "\konfigtest\backup,False"
-        f.reservevariable3 = "" : f.nameliste1 = "Liste 1" : f.produktnamen = "Produkt1" : f.farbenprodukte = "0"
-        f.beschriftungliste2 = "B1" : f.farbenliste2 = "0"
-        f.reservevariable6 = "" : f.reservevariable7 = "" : f.reservevariable8 = "" : f.reservevariable9 = "" : f.datenbankbeschriftung0 = ""
-        ' Loading shows a message when no language file is there.
-        MitMeldungen(Sub() f.configschreiben())
+        KonfigSchreiben(Sub(f)
+                            f.dateipfadposten = App & "\postenliste\"
+                            f.dateipfadstoerungen = App & "\stoerungen\"
+                            f.dateipfadpostenpowertrans = App & "\konfigtest\ProcFile.bak"
+                            f.dateipfadfehlerpowertrans = App & "\konfigtest\errFile.bak"
+                            f.dateipfadwagenliste = App & "\konfigtest\wagenliste\"
+                            f.dateipfadwartungsdaten = App & "\wartungsdaten\"
+                            f.dateipfadinfomeldungen = "Wäscherei Manager beta,360,0,true,true,0,0,false,DateipfadHTML-Datei,Dateipfad-js-Datei,false,60000,false,-4144960,-4144960,-16564996,test17,test18,test19,test20,"
+                            f.pswexit = "" : f.kundennamen = "Kunde1,Kunde2" : f.farbekunden = "0,0"
+                            f.datenbankbeschriftung = "datenbanktest~Bezeichnung:_____,Maschine:___,Hersteller:___,Artikelnummer:_,Preis:___,Pos.Nr. :___,Gerät/Ersatzt.:___,Typen Nr.:___,Elektrisch/Mechanisch:,Kommentar:,ID-Nummer:___~bezeichnung.kvdb,maschine.kvdb,hersteller.kvdb,artikelnummer.kvdb,preis.kvdb,kategorie1.kvdb,kategorie2.kvdb,kategorie3.kvdb,kategorie4.kvdb,kommentar.kvdb,link.kvdb~box1.filter,box2,box3,box4,box5,box6,box7,box8,box9"
+                            f.backupeinstellungen = "False,False,False,False,False,False,False,False,False,False,False,False,False,False,False,False,False,False," & App & "\konfigtest\backup,False"
+                            f.reservevariable3 = "" : f.nameliste1 = "Liste 1" : f.produktnamen = "Produkt1" : f.farbenprodukte = "0"
+                            f.beschriftungliste2 = "B1" : f.farbenliste2 = "0"
+                            f.reservevariable6 = "" : f.reservevariable7 = "" : f.reservevariable8 = "" : f.reservevariable9 = "" : f.datenbankbeschriftung0 = ""
+                        End Sub)
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        FensterZu()
     End Sub
 
     Private Sub OrdnerLeeren(ordner As String)
@@ -203,9 +207,9 @@ Public Class DatenbankKonfigTests
         d.Show()
         d.TextBoxSchlüssel.Text = "321"
         Assert.Empty(MitMeldungen(Sub() d.ButtonExport.PerformClick()))
-        ' The first character of the export is that of the password hash line, shifted by the key.
+        ' The first character of the export is that of the password hash line (lines end in CR LF), shifted by the key.
         Dim export1 = File.ReadAllText(App & "/export1")
-        Assert.Equal(AscW((Einstellungen.hashwertpasswörter & Environment.NewLine)(0)) + 321, CInt(export1.Substring(0, 4)))
+        Assert.Equal(AscW((Einstellungen.hashwertpasswörter & vbCrLf)(0)) + 321, CInt(export1.Substring(0, 4)))
 
         Einstellungen.nameliste2 = "anders"
         Einstellungen.sprache = "englisch"
@@ -249,9 +253,7 @@ Public Class DatenbankKonfigTests
     Sub ArchivierteListenGeltenNichtAlsManipuliert()
         KonfigAnlegen()
         ' The week files are named by the culture's short date, as in the program's German use.
-        Dim kultur = Threading.Thread.CurrentThread.CurrentCulture
-        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("de-DE")
-        Try
+        Using New DeutscheKultur
             Dim montag = Today.AddDays(1 - Today.DayOfWeek)
             Dim woche = montag & "bis" & montag.AddDays(6) & ".txt"
             Dim jahr = Today.Year
@@ -282,8 +284,6 @@ Public Class DatenbankKonfigTests
             w.prüfemanipulation()
             Assert.NotEqual(System.Drawing.Color.Red, w.BackColor)
             Forms.wäschewagenliste = Nothing
-        Finally
-            Threading.Thread.CurrentThread.CurrentCulture = kultur
-        End Try
+        End Using
     End Sub
 End Class

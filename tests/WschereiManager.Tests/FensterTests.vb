@@ -5,28 +5,22 @@ Imports System.Reflection
 ''' settings, note and salary calculator.
 ''' </summary>
 Public Class FensterTests
+    Implements IDisposable
 
-    ''' <summary>Loads config.txt (made on first use), sets the given fields and writes it again.</summary>
-    Private Sub Einrichten(Optional felder As Action = Nothing)
-        MitMeldungen(Sub()
-                         If IO.File.Exists(App & "\config.txt") Then Forms.Form1.funktionconfigladen() Else Forms.Form1.funktionerstelleconfig()
-                         With Forms.Form1
-                             .dateipfadwartungsdaten = App & "\wartungsdaten\"
-                             .datenbankbeschriftung = "datenbank~Bezeichnung:_____,Maschine:___,Hersteller:___,Artikelnummer:_,Preis:___,Pos.Nr. :___,Gerät/Ersatzt.:____,Typen Nr.:___,Elektrisch/Mechanisch:,Kommentar:,ID-Nummer:_______~bezeichnung.kvdb,maschine.kvdb,hersteller.kvdb,artikelnummer.kvdb,preis.kvdb,kategorie1.kvdb,kategorie2.kvdb,kategorie3.kvdb,kategorie4.kvdb,kommentar.kvdb,link.kvdb~box1.bezeichnung,box2,box3,box4,box5,box6,box7,box8,box9"
-                             .backupeinstellungen = "False,False,True,False,False,False,True,False,False,False,True,False,False,False,True,False,True,True," & App & "\sicherung,True"
-                             .dateipfadconfig = App
-                             .DMJ = CStr(Today)
-                         End With
-                         If felder IsNot Nothing Then felder()
-                         Forms.Form1.configschreiben()
-                         ' The trial timer started by the load ticks once soon after it.
-                         Threading.Thread.Sleep(200)
-                         Application.DoEvents()
-                     End Sub)
+    Public Sub Dispose() Implements IDisposable.Dispose
+        FensterZu()
     End Sub
 
-    Private Sub Klick(c As Control)
-        GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, {EventArgs.Empty})
+    ''' <summary>Writes config.txt with the test folders and the given fields, and loads it.</summary>
+    Private Sub Einrichten(Optional felder As Action = Nothing)
+        KonfigSchreiben(Sub(f)
+                            f.dateipfadwartungsdaten = App & "\wartungsdaten\"
+                            f.datenbankbeschriftung = "datenbank~Bezeichnung:_____,Maschine:___,Hersteller:___,Artikelnummer:_,Preis:___,Pos.Nr. :___,Gerät/Ersatzt.:____,Typen Nr.:___,Elektrisch/Mechanisch:,Kommentar:,ID-Nummer:_______~bezeichnung.kvdb,maschine.kvdb,hersteller.kvdb,artikelnummer.kvdb,preis.kvdb,kategorie1.kvdb,kategorie2.kvdb,kategorie3.kvdb,kategorie4.kvdb,kommentar.kvdb,link.kvdb~box1.bezeichnung,box2,box3,box4,box5,box6,box7,box8,box9"
+                            f.backupeinstellungen = "False,False,True,False,False,False,True,False,False,False,True,False,False,False,True,False,True,True," & App & "\sicherung,True"
+                            f.dateipfadconfig = App
+                            f.DMJ = CStr(Today)
+                            If felder IsNot Nothing Then felder()
+                        End Sub)
     End Sub
 
     Private Sub Taste(c As Control, k As Keys)

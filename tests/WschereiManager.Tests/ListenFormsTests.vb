@@ -9,24 +9,18 @@ Imports System.Text
 Public Class ListenFormsTests
     Implements IDisposable
     Private ReadOnly Einstellung As Wäscherei_Manager.My.MySettings = Wäscherei_Manager.My.MySettings.Default
-    Private ReadOnly Kultur As Globalization.CultureInfo = Threading.Thread.CurrentThread.CurrentCulture
-
-    ''' <summary>German dates, as the program names its day and week files.</summary>
-    Public Sub New()
-        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("de-DE")
-    End Sub
+    Private ReadOnly Kultur As New DeutscheKultur
 
     Public Sub Dispose() Implements IDisposable.Dispose
-        Threading.Thread.CurrentThread.CurrentCulture = Kultur
+        FensterZu()
+        Kultur.Dispose()
     End Sub
 
     ''' <summary>A fresh config.txt and init.txt, as the first start writes them.</summary>
     Private Sub NeueKonfiguration()
-        My.Computer.FileSystem.CreateDirectory(App & "\postenliste")
-        File.Delete(App & "\postenliste\init.txt")
         Einstellung.manipulationprüfen = False
         Einstellung.bilderplus = False
-        MitMeldungen(Sub() Forms.Form1.funktionerstelleconfig())
+        KonfigSchreiben()
     End Sub
 
     ''' <summary>A record as kopierepostenausBAKordner leaves it: 7 weight, 4 batch no., 5 programme.</summary>

@@ -3,6 +3,11 @@
 ''' backup passwords.
 ''' </summary>
 Public Class LizenzPasswortTests
+    Implements IDisposable
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        FensterZu()
+    End Sub
 
     Private Sub LizenzStand(testdatum As Date, installdatum As Date, registriert As Boolean, lizenzgültigbis As Date)
         With Wäscherei_Manager.My.Settings

@@ -16,10 +16,7 @@ Public Class MeldungenFormsTests
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
-        For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
-            f.Dispose()
-        Next
-        Forms.Form1 = Nothing
+        FensterZu()
     End Sub
 
     <Fact>

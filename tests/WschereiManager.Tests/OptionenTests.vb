@@ -6,7 +6,12 @@ Imports System.Drawing
 ''' The options dialog (optionen), opened as Form1's menu opens it, driven through its controls.
 ''' </summary>
 Public Class OptionenTests
+    Implements IDisposable
     Private ReadOnly Einstellungen As Wäscherei_Manager.My.MySettings = Wäscherei_Manager.My.MySettings.Default
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        FensterZu()
+    End Sub
 
     ''' <summary>Shows the dialog (optionen.Show(), as Programm → Optionen does), runs the steps, closes it.</summary>
     Private Sub MitOptionen(schritte As Action(Of Wäscherei_Manager.optionen))
@@ -32,11 +37,6 @@ Public Class OptionenTests
             Next
             Einstellungen.Save()
         End Try
-    End Sub
-
-    ''' <summary>A mouse click on a control without PerformClick (the picture boxes).</summary>
-    Private Sub Klick(c As Control)
-        GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c, {EventArgs.Empty})
     End Sub
 
     <Fact>
@@ -228,6 +228,7 @@ Public Class OptionenTests
                 Einstellungen.startnummer = 7
                 Einstellungen.logdaten = "log"
                 Einstellungen.fehlermeldungen = "# Form: x"
+                Einstellungen.hashwertpswadmin = "-42"
                 MitOptionen(Sub(o)
                                 o.TabPage.SelectedIndex = 4
                                 Klick(o.PictureBox16)
@@ -242,6 +243,7 @@ Public Class OptionenTests
                                 Einstellungen.startnummer = 0
                                 Einstellungen.logdaten = ""
                                 Einstellungen.fehlermeldungen = ""
+                                Einstellungen.hashwertpswadmin = ""
                                 Assert.Empty(MitMeldungen(Sub() o.Button13.PerformClick()))
                                 Assert.True(o.Label22.Visible)
                                 Assert.Equal("Wäsche A", Einstellungen.nameliste1)
@@ -251,6 +253,7 @@ Public Class OptionenTests
                                 Assert.Equal(7, Einstellungen.startnummer)
                                 Assert.Equal("log", Einstellungen.logdaten)
                                 Assert.Equal("# Form: x", Einstellungen.fehlermeldungen)
+                                Assert.Equal("-42", Einstellungen.hashwertpswadmin)
                                 Assert.Contains("Version:", o.Label23.Text)
                                 ' Another key cannot read the file.
                                 o.TextBox10.Text = "124"

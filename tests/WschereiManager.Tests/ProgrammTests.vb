@@ -1,4 +1,3 @@
-Imports System.Globalization
 Imports System.Linq
 Imports System.Threading
 
@@ -11,12 +10,11 @@ Imports System.Threading
 Public Class ProgrammTests
     Implements IDisposable
 
-    Private ReadOnly Kultur As CultureInfo = Thread.CurrentThread.CurrentCulture
+    Private ReadOnly Kultur As New DeutscheKultur
     Private ReadOnly S As Wäscherei_Manager.My.MySettings = Wäscherei_Manager.My.MySettings.Default
     Private ReadOnly Programmordner As String() = {"postenliste", "stoerungen", "wagenliste", "wartungsdaten", "infomeldungen", "liste1", "liste2", "datenbank", "maschine"}
 
     Public Sub New()
-        Thread.CurrentThread.CurrentCulture = New CultureInfo("de-DE")
         S.fehlermeldungenanzeigen = False
         S.programmstartpsw = False
         S.sprache = "deutsch"
@@ -26,11 +24,8 @@ Public Class ProgrammTests
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
-        For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
-            f.Dispose()
-        Next
-        Forms.Form1 = Nothing
-        Thread.CurrentThread.CurrentCulture = Kultur
+        FensterZu()
+        Kultur.Dispose()
     End Sub
 
     Private Function Datei(ParamArray teile As String()) As String
@@ -322,6 +317,7 @@ Public Class ProgrammTests
 
     <Fact>
     Public Sub Tasten_F7_F8_StrgE_StrgO()
+        KonfigSchreiben() ' the first start's customers and products: the lists open
         Dim f As Form1 = Starten()
         MitMeldungen(Sub()
                          f.Form1_KeyDown(f, New KeyEventArgs(Keys.F7))
