@@ -23,23 +23,27 @@ Public Class WochenlistenTests
 
     Public Sub New()
         Thread.CurrentThread.CurrentCulture = New CultureInfo("de-DE")
-        Dim h = Forms.Form1
-        h.kundennamen = "Hotel Adler,Klinik Süd"
-        h.farbekunden = "-2031617,-1286"
-        h.produktnamen = "Waschmittel,Weichspüler"
-        h.farbenprodukte = "-2031617,-1286"
-        h.beschriftungliste2 = "Etikett rot,Etikett blau"
-        h.farbenliste2 = "-2031617,-1286"
-        h.dateipfadwagenliste = Path.Combine(App, "wagenliste") & "\"
-        For Each ordner In {"wagenliste", "liste1", "liste2"}
-            Directory.CreateDirectory(Path.Combine(App, ordner))
-        Next
         Einstellungen.manipulationprüfen = False
         Einstellungen.betafunktionen = True
         Einstellungen.hashwertpswlisten = CStr("geheim".GetHashCode)
+        KonfigSchreiben(Sub(h)
+                            h.kundennamen = "Hotel Adler,Klinik Süd"
+                            h.farbekunden = "-2031617,-1286"
+                            h.produktnamen = "Waschmittel,Weichspüler"
+                            h.farbenprodukte = "-2031617,-1286"
+                            h.beschriftungliste2 = "Etikett rot,Etikett blau"
+                            h.farbenliste2 = "-2031617,-1286"
+                            h.dateipfadwagenliste = Path.Combine(App, "wagenliste") & "\"
+                        End Sub)
+        ' Each test starts without a week file of this week (another test writes one of three items).
+        For Each ordner In {"wagenliste", "liste1", "liste2"}
+            Directory.CreateDirectory(Path.Combine(App, ordner))
+            File.Delete(Datei(ordner, Montag))
+        Next
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
+        FensterZu()
         Thread.CurrentThread.CurrentCulture = Kultur
         Einstellungen.hashwertpswlisten = AltesPasswort
         Einstellungen.betafunktionen = AlteBeta
