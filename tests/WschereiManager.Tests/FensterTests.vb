@@ -93,6 +93,27 @@ Public Class FensterTests
     End Sub
 
     <Fact>
+    Public Sub WartungsdatenEintragDrucken()
+        Wäscherei_Manager.My.Settings.manipulationprüfen = False
+        Einrichten()
+        Dim ordner = App & "\wartungsdaten\"
+        IO.File.WriteAllLines(ordner & "indexmaschinen.txt", {Maschine("Faltmaschine", "Kategorie C", "Walze")}, Text.Encoding.Default)
+        IO.File.Delete(ordner & "Faltmaschine.txt")
+        Forms.Form1.ToolStripMenuItem9.PerformClick()
+        With Forms.Wartungsdaten
+            .ListBoxMaschine.SelectedIndex = 0
+            .TextBox1.Text = "neu bespannt"
+            MitMeldungen(Sub() .ButtonSpeichern.PerformClick())
+            .Button1.PerformClick()
+            .ListBoxMaschine.SelectedIndex = 0
+            .ListBoxDatum.SelectedIndex = 0
+            Assert.Equal("neu bespannt", .TextBox1.Text)
+            Assert.True(SeiteBedruckt(.PrintDocument1))
+            .Close()
+        End With
+    End Sub
+
+    <Fact>
     Public Sub WartungsdatenMaschineLöschenNurMitPasswort()
         Wäscherei_Manager.My.Settings.manipulationprüfen = False
         Einrichten()

@@ -1,5 +1,5 @@
 ''' <summary>
-''' Steps several test classes share: config.txt, German dates, clicks and closing the windows.
+''' Steps several test classes share: config.txt, German dates, clicks, printing and closing the windows.
 ''' </summary>
 Public Module TestHilfen
     ''' <summary>
@@ -24,6 +24,24 @@ Public Module TestHilfen
     Public Sub Klick(c As Control)
         GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c, {EventArgs.Empty})
     End Sub
+
+    ''' <summary>
+    ''' Prints a window's document as its menu item's preview does (a preview controller, on the
+    ''' default printer) and tells whether the page holds anything drawn in black.
+    ''' </summary>
+    Public Function SeiteBedruckt(dokument As Drawing.Printing.PrintDocument) As Boolean
+        Dim vorschau As New Drawing.Printing.PreviewPrintController
+        dokument.PrintController = vorschau
+        dokument.Print()
+        Using seite As New Drawing.Bitmap(vorschau.GetPreviewPageInfo().Single().Image)
+            For x = 0 To seite.Width - 1
+                For y = 0 To seite.Height - 1
+                    If seite.GetPixel(x, y).GetBrightness() < 0.5 Then Return True
+                Next
+            Next
+        End Using
+        Return False
+    End Function
 
     ''' <summary>
     ''' Disposes every open window and every default instance, shown or not, so the next test gets

@@ -196,10 +196,7 @@ Public Class WochenlistenTests
         Woche(name, Montag, "5,0,", "0,12,", "0,0,", "0,0,", "0,0,", "0,0,", "0,0,")
         Dim l = Öffnen(name)
         Try
-            Using bild As New Bitmap(850, 1100), g = Graphics.FromImage(bild)
-                Dim seite As New PrintPageEventArgs(g, New Rectangle(50, 50, 750, 1000), New Rectangle(0, 0, 850, 1100), Nothing)
-                Auslösen(l.Druck, "OnPrintPage", seite)
-            End Using
+            Assert.True(SeiteBedruckt(l.Druck))
             Dim zeilen = l.Inhalt().Split({Environment.NewLine}, StringSplitOptions.None)
             Dim abstand = Space(16)
             Assert.Equal(l.Form.Text, zeilen(0))
