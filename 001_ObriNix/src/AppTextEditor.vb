@@ -168,9 +168,9 @@ Public Class AppTextEditor
 
     Private Sub BeiAllenSeitenÄndernToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BeiAllenSeitenÄndernToolStripMenuItem.Click
         ' The dialog result is ignored, and on Cancel the dialog's current Font is applied. One
-        ' Font object is shared by all boxes.
+        ' copy of it is shared by all boxes (Mono's dialog spoils its own Font on the next pick).
         FontDialog1.ShowDialog()
-        schrift = FontDialog1.Font
+        schrift = New Font(FontDialog1.Font, FontDialog1.Font.Style)
         ' Assumes slots 0..Count-1 all hold boxes.
         For i = 0 To TabControl1.TabPages.Count - 1 Step 1
             TextBoxTabBox(i).Font = schrift
@@ -181,7 +181,7 @@ Public Class AppTextEditor
 
     Private Sub NurBeiAktiviertenSeiteÄndernToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NurBeiAktiviertenSeiteÄndernToolStripMenuItem.Click
         FontDialog1.ShowDialog()
-        schrift = FontDialog1.Font
+        schrift = New Font(FontDialog1.Font, FontDialog1.Font.Style)
         TextBoxTabBox(TabControl1.SelectedIndex).Font = schrift
         Label1.Text = TextBoxTabBox(TabControl1.SelectedIndex).Font.Name.ToString()
         Label2.Text = TextBoxTabBox(TabControl1.SelectedIndex).Font.Size.ToString()

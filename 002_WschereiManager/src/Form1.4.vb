@@ -302,6 +302,8 @@ Partial Public Class Form1
                 sr2 = My.Computer.FileSystem.OpenTextFileWriter(My.Application.Info.DirectoryPath & "\stoerungen\" & allg.year.ToString & ".txt", True, System.Text.Encoding.Default)
                 sr2.Write(text5)
                 sr2.Close()
+                meldungenpowertrans = meldungenpowertrans & text5
+                PictureBox5.Visible = True
 
                 Dim fi25 As System.IO.FileInfo
                 fi25 = My.Computer.FileSystem.GetFileInfo(My.Application.Info.DirectoryPath & "\stoerungen\" & allg.year.ToString & ".txt")
@@ -342,6 +344,8 @@ Partial Public Class Form1
                 sr3 = My.Computer.FileSystem.OpenTextFileWriter(My.Application.Info.DirectoryPath & "\stoerungen\" & allg.year.ToString & ".txt", True, System.Text.Encoding.Default)
                 sr3.Write(ergebnisfehler0)
                 sr3.Close()
+                meldungenpowertrans = meldungenpowertrans & ergebnisfehler0
+                PictureBox5.Visible = True
 
                 Dim fi25 As System.IO.FileInfo
                 fi25 = My.Computer.FileSystem.GetFileInfo(My.Application.Info.DirectoryPath & "\stoerungen\" & allg.year.ToString & ".txt")

@@ -157,6 +157,53 @@ Partial Public Class Form1
         End Try
     End Sub
 
+    ''' <summary>
+    ''' Captions the main window's menus with beschriftungstext. With listennamen, items 6 and 7 keep
+    ''' the list names of the settings, as funktionconfigladen gives them.
+    ''' </summary>
+    Sub menübeschriften(Optional ByVal listennamen As Boolean = False)
+        '###################################################################################################################################################################################################################
+        '########################################  HAUPTFORMFORM1   ##################################################################################################################################################
+        MenüToolStripMenuItem.Text = beschriftungstext(0)
+        PostenlisteToolStripMenuItem.Text = beschriftungstext(1)
+        ToolStripMenuItem8.Text = beschriftungstext(2)
+        ToolStripMenuItem6.Text = beschriftungstext(3)
+        ToolStripMenuItem7.Text = beschriftungstext(4)
+        ToolStripMenuItem9.Text = beschriftungstext(5)
+        ToolStripMenuItem21.Text = beschriftungstext(6)
+        ToolStripMenuItem15.Text = beschriftungstext(7)
+        ToolStripMenuItem12.Text = beschriftungstext(8)
+        InfoMeldungenToolStripMenuItem.Text = beschriftungstext(9)
+        ToolStripMenuItem3.Text = beschriftungstext(10)
+        ToolStripMenuItem4.Text = beschriftungstext(11)
+        ToolStripMenuItem17.Text = beschriftungstext(12)
+        ToolStripMenuItem2.Text = beschriftungstext(13)
+        ProgrammBeendenToolStripMenuItem.Text = beschriftungstext(14)
+        ToolStripMenuItem1.Text = beschriftungstext(15)
+        ToolStripMenuItem10.Text = beschriftungstext(16)
+        DatenImportierenToolStripMenuItem.Text = beschriftungstext(18)
+        TransparenzAnToolStripMenuItem.Text = beschriftungstext(19)
+        TransparenzAusToolStripMenuItem.Text = beschriftungstext(20)
+        ToolStripMenuItem16.Text = beschriftungstext(21)
+        ProgrammToolStripMenuItem.Text = beschriftungstext(22)
+        KonfigurationToolStripMenuItem.Text = beschriftungstext(23)
+        ToolStripMenuItem20.Text = beschriftungstext(24)
+        NeueEinstellungenÜbernehmenToolStripMenuItem.Text = beschriftungstext(25)
+        ToolStripMenuItem13.Text = beschriftungstext(26)
+        ToolStripMenuItem11.Text = beschriftungstext(27)
+        InfoToolStripMenuItem.Text = beschriftungstext(28)
+        ProgrammInfoToolStripMenuItem.Text = beschriftungstext(29)
+        ToolStripMenuItem14.Text = beschriftungstext(30)
+        ToolStripMenuItem28.Text = beschriftungstext(31)
+        ÜberToolStripMenuItem.Text = beschriftungstext(32)
+        ToolStripMenuItem30.Text = beschriftungstext(33)
+        ToolStripMenuItem29.Text = beschriftungstext(34)
+        If listennamen Then
+            ToolStripMenuItem6.Text = My.Settings.nameliste1
+            ToolStripMenuItem7.Text = My.Settings.nameliste2
+        End If
+    End Sub
+
     Sub sprache()
         Try
             ' An empty language setting falls back to "deutsch", and that value is kept for later
@@ -183,42 +230,7 @@ Partial Public Class Form1
                 Next
                 objReader.Close()
 
-                '###################################################################################################################################################################################################################
-                '########################################  HAUPTFORMFORM1   ##################################################################################################################################################
-                MenüToolStripMenuItem.Text = beschriftungstext(0)
-                PostenlisteToolStripMenuItem.Text = beschriftungstext(1)
-                ToolStripMenuItem8.Text = beschriftungstext(2)
-                ToolStripMenuItem6.Text = beschriftungstext(3)
-                ToolStripMenuItem7.Text = beschriftungstext(4)
-                ToolStripMenuItem9.Text = beschriftungstext(5)
-                ToolStripMenuItem21.Text = beschriftungstext(6)
-                ToolStripMenuItem15.Text = beschriftungstext(7)
-                ToolStripMenuItem12.Text = beschriftungstext(8)
-                InfoMeldungenToolStripMenuItem.Text = beschriftungstext(9)
-                ToolStripMenuItem3.Text = beschriftungstext(10)
-                ToolStripMenuItem4.Text = beschriftungstext(11)
-                ToolStripMenuItem17.Text = beschriftungstext(12)
-                ToolStripMenuItem2.Text = beschriftungstext(13)
-                ProgrammBeendenToolStripMenuItem.Text = beschriftungstext(14)
-                ToolStripMenuItem1.Text = beschriftungstext(15)
-                ToolStripMenuItem10.Text = beschriftungstext(16)
-                DatenImportierenToolStripMenuItem.Text = beschriftungstext(18)
-                TransparenzAnToolStripMenuItem.Text = beschriftungstext(19)
-                TransparenzAusToolStripMenuItem.Text = beschriftungstext(20)
-                ToolStripMenuItem16.Text = beschriftungstext(21)
-                ProgrammToolStripMenuItem.Text = beschriftungstext(22)
-                KonfigurationToolStripMenuItem.Text = beschriftungstext(23)
-                ToolStripMenuItem20.Text = beschriftungstext(24)
-                NeueEinstellungenÜbernehmenToolStripMenuItem.Text = beschriftungstext(25)
-                ToolStripMenuItem13.Text = beschriftungstext(26)
-                ToolStripMenuItem11.Text = beschriftungstext(27)
-                InfoToolStripMenuItem.Text = beschriftungstext(28)
-                ProgrammInfoToolStripMenuItem.Text = beschriftungstext(29)
-                ToolStripMenuItem14.Text = beschriftungstext(30)
-                ToolStripMenuItem28.Text = beschriftungstext(31)
-                ÜberToolStripMenuItem.Text = beschriftungstext(32)
-                ToolStripMenuItem30.Text = beschriftungstext(33)
-                ToolStripMenuItem29.Text = beschriftungstext(34)
+                menübeschriften()
             Else
                 Dim spr As String = ""
                 Dim zaehler1 As Integer
@@ -238,6 +250,7 @@ Partial Public Class Form1
                         beschriftungstext(zaehler1) = " Error!  No Text!  Line: " & zaehler1.ToString
                     End If
                 Next
+                menübeschriften(True)
                 Try
                     MsgBox(beschriftungstext(35).ToString)
                     ' The notice is shown once, and then anderesprache is cleared and saved. If

@@ -44,7 +44,8 @@ Partial Public Class Form1
 
     Private Sub PictureBox5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox5.Click
         MsgBox(beschriftungstext(40).ToString & Environment.NewLine & meldungenpowertrans)
-        ' The icon is hidden once its message has been read.
+        ' The icon is hidden and the text cleared once its message has been read.
+        meldungenpowertrans = ""
         PictureBox5.Visible = False
     End Sub
 
@@ -279,6 +280,7 @@ Partial Public Class Form1
 
         Next
 
+        menübeschriften(True)
         My.MySettings.Default.Save()
         MsgBox("Default-englisch")
     End Sub
@@ -310,6 +312,7 @@ Partial Public Class Form1
 
         Next
 
+        menübeschriften(True)
         My.MySettings.Default.Save()
         MsgBox("Default-Sprache Deutsch")
 

@@ -13,6 +13,11 @@ Public Class einstellungenliste2
             My.Settings.nameliste2 = TextBox1.Text
             Form1.configschreiben()
             Close()
+            ' An open list is built anew from the saved names.
+            If Application.OpenForms.OfType(Of liste2).Any Then
+                liste2.Close()
+                liste2.Show()
+            End If
         End If
     End Sub
 

@@ -9,6 +9,11 @@ Public Class einstellungenwagenliste
         If tabellelesen(DataGridView1, Form1.kundennamen, Form1.farbekunden) Then
             Form1.configschreiben()
             Close()
+            ' An open list is built anew from the saved names.
+            If Application.OpenForms.OfType(Of wäschewagenliste).Any Then
+                wäschewagenliste.Close()
+                wäschewagenliste.Show()
+            End If
         End If
     End Sub
 

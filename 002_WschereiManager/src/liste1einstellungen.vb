@@ -13,6 +13,11 @@ Public Class liste1einstellungen
             My.Settings.nameliste1 = TextBox1.Text
             Form1.configschreiben()
             Close()
+            ' An open list is built anew from the saved names.
+            If Application.OpenForms.OfType(Of liste1).Any Then
+                liste1.Close()
+                liste1.Show()
+            End If
         End If
     End Sub
 

@@ -156,6 +156,8 @@ Public Class AppTextEditorTests
         Dim groß As New Drawing.Font(Drawing.FontFamily.GenericMonospace, 14), klein As New Drawing.Font(Drawing.FontFamily.GenericSerif, 9)
         f.FontDialog1 = New StillerSchriftdialog With {.Font = groß}
         f.BeiAllenSeitenÄndernToolStripMenuItem.PerformClick()
+        ' Mono's dialog spoils its own Font on the next pick; the boxes keep copies that still draw.
+        f.FontDialog1.Font.Dispose()
         Assert.Equal(groß, f.TextBoxTabBox(0).Font)
         Assert.Equal(groß, f.TextBoxTabBox(1).Font)
         Assert.Equal(groß.Name, f.Label1.Text)
@@ -165,6 +167,11 @@ Public Class AppTextEditorTests
         Assert.Equal(klein, f.TextBoxTabBox(0).Font)
         Assert.Equal(groß, f.TextBoxTabBox(1).Font)
         Assert.Equal(klein.Size.ToString, f.Label2.Text)
+        f.FontDialog1.Font.Dispose()
+        Using bild As New Drawing.Bitmap(10, 10), g = Drawing.Graphics.FromImage(bild)
+            g.DrawString("Text", f.TextBoxTabBox(0).Font, Drawing.Brushes.Black, 0, 0)
+            g.DrawString("Text", f.TextBoxTabBox(1).Font, Drawing.Brushes.Black, 0, 0)
+        End Using
         f.Close()
     End Sub
 

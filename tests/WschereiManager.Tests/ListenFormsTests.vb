@@ -185,6 +185,31 @@ Public Class ListenFormsTests
         Einstellung.nameliste2 = "Liste 2"
     End Sub
 
+    ''' <summary>Saves two names in a list's settings while the list is open: the list is shown again, built from them.</summary>
+    Private Sub OffenNeuAufgebaut(liste As Func(Of Form), einstellungen As Form)
+        Dim alt = liste()
+        Assert.Empty(MitMeldungen(Sub() alt.Show()))
+        Einstellen(einstellungen, "", "Rot", "Blau")
+        Dim neu = liste()
+        Assert.NotSame(alt, neu)
+        Assert.True(neu.Visible)
+        Dim reiter = CType(neu.Controls.Find("TabControl1", True)(0), TabControl)
+        Assert.Equal({"Rot", "Blau"}, reiter.TabPages.Cast(Of TabPage).Select(Function(t) t.Text))
+        Assert.Empty(MitMeldungen(Sub() CType(neu.Controls.Find("Buttonheute", True)(0), Button).PerformClick()))
+        neu.Close()
+    End Sub
+
+    <Fact>
+    Public Sub Offene_Liste_nach_dem_Speichern_der_Namen_neu_aufgebaut()
+        For Each ordner In {"\wagenliste", "\liste1", "\liste2"}
+            If Directory.Exists(App & ordner) Then Directory.Delete(App & ordner, True)
+        Next
+        NeueKonfiguration()
+        OffenNeuAufgebaut(Function() Forms.wäschewagenliste, Forms.einstellungenwagenliste)
+        OffenNeuAufgebaut(Function() Forms.liste1, Forms.liste1einstellungen)
+        OffenNeuAufgebaut(Function() Forms.liste2, Forms.einstellungenliste2)
+    End Sub
+
     <Fact>
     Public Sub Lesezeichen_gespeichert_und_wieder_geoeffnet()
         For i As Integer = 1 To 10

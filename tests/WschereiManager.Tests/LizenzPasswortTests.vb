@@ -147,7 +147,9 @@ Public Class LizenzPasswortTests
 
     <Fact>
     Public Sub DatensicherungWirdNurMitDemRichtigenPasswortGespeichert()
-        Wäscherei_Manager.My.Settings.hashwertpswadmin = CStr("geheim".GetHashCode)
+        ' Until a settings import brings an admin password, the right one is the empty one.
+        Dim s = Wäscherei_Manager.My.Settings
+        s.hashwertpswadmin = s.Properties("hashwertpswadmin").DefaultValue
         Dim zeilen As String() = ConfigLaden(0)
 
         Forms.backup.Show()
@@ -161,7 +163,7 @@ Public Class LizenzPasswortTests
         Assert.Equal(zeilen(12), File.ReadAllLines(config, System.Text.Encoding.Default)(12))
         Assert.True(Forms.pswbackup.Visible)
 
-        Forms.pswbackup.MaskedTextBox1.Text = "geheim"
+        Forms.pswbackup.MaskedTextBox1.Text = ""
         ' The reload may report the missing language file; no password message.
         Assert.DoesNotContain("Passwort falsch !", MitMeldungen(Sub() Forms.pswbackup.Button1.PerformClick()))
         Dim neu As String = File.ReadAllLines(config, System.Text.Encoding.Default)(12)

@@ -133,6 +133,27 @@ Public Class ProgrammTests
     End Sub
 
     <Fact>
+    Public Sub Neue_Stoerungen_bis_zum_Klick_angezeigt()
+        Dim f As Form1 = Starten()
+        ExporteAblegen(f)
+        Assert.False(f.PictureBox5.Visible)
+        f.powertranscsv = False
+        f.kopierestörungenausBAKordner()
+        Assert.True(f.PictureBox5.Visible)
+        Dim meldung = MitMeldungen(Sub() Klick(f.PictureBox5)).Single()
+        Assert.StartsWith(f.beschriftungstext(40) & Environment.NewLine & "14.12.2026,06:41:17,E042,Kammer 3,", meldung)
+        Assert.Equal(6, meldung.Split({Environment.NewLine}, StringSplitOptions.RemoveEmptyEntries).Length)
+        Assert.False(f.PictureBox5.Visible)
+
+        ' CSV exports are shown as they are, without the faults shown before.
+        File.Copy(Datei("stubs", "errFile.bak"), Datei("maschine", "errFile.bak"), True)
+        f.powertranscsv = True
+        f.kopierestörungenausBAKordner()
+        Assert.True(f.PictureBox5.Visible)
+        Assert.Equal({f.beschriftungstext(40) & Environment.NewLine & File.ReadAllText(Datei("stubs", "errFile.bak"))}, MitMeldungen(Sub() Klick(f.PictureBox5)))
+    End Sub
+
+    <Fact>
     Public Sub Faellige_Infomeldung()
         Dim f As Form1 = Hauptfenster()
         f.jetzt = New Date(2026, 12, 14, 10, 0, 0)
@@ -280,12 +301,19 @@ Public Class ProgrammTests
         For Each name In {"beschriftungenglisch", "beschriftungdeutsch"}
             S(name) = S.Properties(name).DefaultValue
         Next
+        S.nameliste1 = "Chemie"
         Dim f As Form1 = Hauptfenster()
+        ' The built-in texts of the culture caption the menus; items 6 and 7 keep the list names.
+        Assert.Equal(f.beschriftungstext(0), f.MenüToolStripMenuItem.Text)
+        Assert.Equal("Chemie", f.ToolStripMenuItem6.Text)
         Assert.Equal({"Default-englisch"}, MitMeldungen(Sub() f.ToolStripMenuItem31.PerformClick()))
         Assert.Equal("Menu", f.beschriftungstext(0))
+        Assert.Equal({"Menu", "View", "Help", "Chemie"}, {f.MenüToolStripMenuItem.Text, f.ToolStripMenuItem1.Text, f.InfoToolStripMenuItem.Text, f.ToolStripMenuItem6.Text})
         Assert.Equal({"Default-Sprache Deutsch"}, MitMeldungen(Sub() f.ToolStripMenuItem32.PerformClick()))
         Assert.Equal("Menü", f.beschriftungstext(0))
+        Assert.Equal({"Menü", "Ansicht", "Hilfe", "Chemie"}, {f.MenüToolStripMenuItem.Text, f.ToolStripMenuItem1.Text, f.InfoToolStripMenuItem.Text, f.ToolStripMenuItem6.Text})
         Assert.False(S.anderesprache)
+        S.nameliste1 = "Liste 1"
     End Sub
 
     <Fact>

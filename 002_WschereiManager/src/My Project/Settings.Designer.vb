@@ -512,7 +512,7 @@ Namespace My
 
         <Global.System.Configuration.UserScopedSettingAttribute(),  _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.Configuration.DefaultSettingValueAttribute("")>  _
+         Global.System.Configuration.DefaultSettingValueAttribute("-1235634588")>  _
         Public Property hashwertpswadmin() As String
             Get
                 Return CType(Me("hashwertpswadmin"),String)
