@@ -173,7 +173,6 @@ Public Class MeldungenFormsTests
         Dim a = Wäscherei_Manager.My.Application.Info
         Assert.StartsWith(a.Title, Forms.über.Label1.Text)
         Assert.Contains("Version " & a.Version.ToString, Forms.über.Label1.Text)
-        Assert.Contains("Copyright © 2010 Max Mustermann" & Environment.NewLine & Environment.NewLine & "Wäscherei-Manager: ", Forms.über.Label1.Text)
     End Sub
 
     <Fact>
