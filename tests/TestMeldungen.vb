@@ -34,6 +34,12 @@ Public Module TestMeldungen
                 f.Close()
                 Exit For
             End If
+            ' A file dialog is cancelled; its title is kept.
+            If f.Modal AndAlso f.GetType().Name = "DialogForm" Then
+                Meldungen.Add(f.Text)
+                f.Close()
+                Exit For
+            End If
         Next
     End Sub
 End Module

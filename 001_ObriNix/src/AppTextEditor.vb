@@ -618,7 +618,7 @@ Public Class AppTextEditor
         If splitt Then
             Dim tempDatenPfad As String
             Dim myReader As System.IO.StreamReader
-            OpenFileDialog1.ShowDialog()
+            If OpenFileDialog1.ShowDialog() <> DialogResult.OK Then Exit Sub
             ActiveControl.Focus()
             tempDatenPfad = OpenFileDialog1.FileName
             If My.Computer.FileSystem.FileExists(tempDatenPfad) Then
@@ -635,7 +635,7 @@ Public Class AppTextEditor
         Else
             Dim tempDatenPfad As String
             Dim myReader As System.IO.StreamReader
-            OpenFileDialog1.ShowDialog()
+            If OpenFileDialog1.ShowDialog() <> DialogResult.OK Then Exit Sub
             tempDatenPfad = OpenFileDialog1.FileName
             If My.Computer.FileSystem.FileExists(tempDatenPfad) Then
                 myReader = My.Computer.FileSystem.OpenTextFileReader(tempDatenPfad, System.Text.Encoding.Default)
@@ -657,7 +657,7 @@ Public Class AppTextEditor
         If splitt Then
             Dim tempDatenPfad As String
             Dim myReader As System.IO.StreamReader
-            OpenFileDialog1.ShowDialog()
+            If OpenFileDialog1.ShowDialog() <> DialogResult.OK Then Exit Sub
             ActiveControl.Focus()
             tempDatenPfad = OpenFileDialog1.FileName
             If My.Computer.FileSystem.FileExists(tempDatenPfad) Then
@@ -671,7 +671,7 @@ Public Class AppTextEditor
         Else
             Dim tempDatenPfad As String
             Dim myReader As System.IO.StreamReader
-            OpenFileDialog1.ShowDialog()
+            If OpenFileDialog1.ShowDialog() <> DialogResult.OK Then Exit Sub
             tempDatenPfad = OpenFileDialog1.FileName
             If My.Computer.FileSystem.FileExists(tempDatenPfad) Then
                 myReader = My.Computer.FileSystem.OpenTextFileReader(tempDatenPfad, System.Text.Encoding.Unicode)
@@ -691,7 +691,7 @@ Public Class AppTextEditor
         If splitt Then
             Dim tempDatenPfad As String
             Dim myReader As System.IO.StreamReader
-            OpenFileDialog1.ShowDialog()
+            If OpenFileDialog1.ShowDialog() <> DialogResult.OK Then Exit Sub
             ActiveControl.Focus()
             tempDatenPfad = OpenFileDialog1.FileName
             If My.Computer.FileSystem.FileExists(tempDatenPfad) Then
@@ -705,7 +705,7 @@ Public Class AppTextEditor
         Else
             Dim tempDatenPfad As String
             Dim myReader As System.IO.StreamReader
-            OpenFileDialog1.ShowDialog()
+            If OpenFileDialog1.ShowDialog() <> DialogResult.OK Then Exit Sub
             tempDatenPfad = OpenFileDialog1.FileName
             If My.Computer.FileSystem.FileExists(tempDatenPfad) Then
                 myReader = My.Computer.FileSystem.OpenTextFileReader(tempDatenPfad, System.Text.Encoding.ASCII)
@@ -724,7 +724,7 @@ Public Class AppTextEditor
         If splitt Then
             Dim tempDatenPfad As String
             Dim myReader As System.IO.StreamReader
-            OpenFileDialog1.ShowDialog()
+            If OpenFileDialog1.ShowDialog() <> DialogResult.OK Then Exit Sub
             ActiveControl.Focus()
             tempDatenPfad = OpenFileDialog1.FileName
             If My.Computer.FileSystem.FileExists(tempDatenPfad) Then
@@ -738,7 +738,7 @@ Public Class AppTextEditor
         Else
             Dim tempDatenPfad As String
             Dim myReader As System.IO.StreamReader
-            OpenFileDialog1.ShowDialog()
+            If OpenFileDialog1.ShowDialog() <> DialogResult.OK Then Exit Sub
             tempDatenPfad = OpenFileDialog1.FileName
             If My.Computer.FileSystem.FileExists(tempDatenPfad) Then
                 myReader = My.Computer.FileSystem.OpenTextFileReader(tempDatenPfad, System.Text.Encoding.UTF32)
@@ -757,7 +757,7 @@ Public Class AppTextEditor
         If splitt Then
             Dim tempDatenPfad As String
             Dim myReader As System.IO.StreamReader
-            OpenFileDialog1.ShowDialog()
+            If OpenFileDialog1.ShowDialog() <> DialogResult.OK Then Exit Sub
             ActiveControl.Focus()
             tempDatenPfad = OpenFileDialog1.FileName
             If My.Computer.FileSystem.FileExists(tempDatenPfad) Then
@@ -773,7 +773,7 @@ Public Class AppTextEditor
         Else
             Dim tempDatenPfad As String
             Dim myReader As System.IO.StreamReader
-            OpenFileDialog1.ShowDialog()
+            If OpenFileDialog1.ShowDialog() <> DialogResult.OK Then Exit Sub
             tempDatenPfad = OpenFileDialog1.FileName
             If My.Computer.FileSystem.FileExists(tempDatenPfad) Then
                 myReader = My.Computer.FileSystem.OpenTextFileReader(tempDatenPfad, System.Text.Encoding.BigEndianUnicode)
@@ -792,7 +792,7 @@ Public Class AppTextEditor
         If splitt Then
             Dim tempDatenPfad As String
             Dim myReader As System.IO.StreamReader
-            OpenFileDialog1.ShowDialog()
+            If OpenFileDialog1.ShowDialog() <> DialogResult.OK Then Exit Sub
             ActiveControl.Focus()
             tempDatenPfad = OpenFileDialog1.FileName
             If My.Computer.FileSystem.FileExists(tempDatenPfad) Then
@@ -808,7 +808,7 @@ Public Class AppTextEditor
         Else
             Dim tempDatenPfad As String
             Dim myReader As System.IO.StreamReader
-            OpenFileDialog1.ShowDialog()
+            If OpenFileDialog1.ShowDialog() <> DialogResult.OK Then Exit Sub
             tempDatenPfad = OpenFileDialog1.FileName
             If My.Computer.FileSystem.FileExists(tempDatenPfad) Then
                 myReader = My.Computer.FileSystem.OpenTextFileReader(tempDatenPfad, System.Text.Encoding.UTF8)
@@ -827,7 +827,7 @@ Public Class AppTextEditor
         If splitt Then
             Dim tempDatenPfad As String
             Dim myReader As System.IO.StreamReader
-            OpenFileDialog1.ShowDialog()
+            If OpenFileDialog1.ShowDialog() <> DialogResult.OK Then Exit Sub
             ActiveControl.Focus()
             tempDatenPfad = OpenFileDialog1.FileName
             If My.Computer.FileSystem.FileExists(tempDatenPfad) Then
@@ -843,7 +843,7 @@ Public Class AppTextEditor
         Else
             Dim tempDatenPfad As String
             Dim myReader As System.IO.StreamReader
-            OpenFileDialog1.ShowDialog()
+            If OpenFileDialog1.ShowDialog() <> DialogResult.OK Then Exit Sub
             tempDatenPfad = OpenFileDialog1.FileName
             If My.Computer.FileSystem.FileExists(tempDatenPfad) Then
                 myReader = My.Computer.FileSystem.OpenTextFileReader(tempDatenPfad, System.Text.Encoding.UTF7)

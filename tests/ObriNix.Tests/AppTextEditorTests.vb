@@ -211,4 +211,33 @@ Public Class AppTextEditorTests
         f.Close()
         Assert.Equal({"null", "", "zwei", "von früher"}, {s.textseite1, s.textseite2, s.textseite3, s.textseite4})
     End Sub
+    <Fact>
+    Public Sub DateidialogeAbgebrochen()
+        ' After an earlier open the dialog still holds that file; cancelling loads and writes nothing.
+        Dim f = Editor()
+        Dim a = Path.Combine(Ordner, "offen.txt")
+        File.WriteAllText(a, "aus der Datei")
+        f.OpenFileDialog1.FileName = a
+        f.TextBoxTabBox(0).Text = "ungespeichert"
+        Dim m = MitMeldungen(Sub()
+                                 f.ToolStripMenuItem8.PerformClick()
+                                 f.AlsUnicodeToolStripMenuItem.PerformClick()
+                                 f.ToolStripMenuItem9.PerformClick()
+                             End Sub)
+        Assert.Equal(3, m.Count)
+        Assert.Equal("ungespeichert", f.TextBoxTabBox(0).Text)
+        Assert.False(File.Exists(f.TabControl1.TabPages(0).Text))
+
+        f.ToolStripMenuItem4.PerformClick()
+        f.RichTextBox1.Text = "links"
+        f.ActiveControl = f.RichTextBox1
+        m = MitMeldungen(Sub()
+                             f.ToolStripMenuItem8.PerformClick()
+                             f.ToolStripMenuItem9.PerformClick()
+                         End Sub)
+        Assert.Equal(2, m.Count)
+        Assert.Equal("links", f.RichTextBox1.Text)
+        Assert.False(File.Exists("Text-links" & Today.Ticks.ToString))
+        f.Close()
+    End Sub
 End Class
