@@ -135,6 +135,7 @@ Public Class liste1
 
             'Datei lesen
             If My.Computer.FileSystem.FileExists(dateipfad + datum) Then
+                start = False
                 Dim lesedatei As System.IO.StreamReader 'Datei einlesen
                 lesedatei = My.Computer.FileSystem.OpenTextFileReader(dateipfad + datum, System.Text.Encoding.Default)
 
@@ -171,8 +172,8 @@ Public Class liste1
                 End If
 
                 endeschleife = 0
-                If montag.Length - 2 < produkte.Length - 1 Then
-                    endeschleife = montag.Length - 2 'produkte in datei
+                If montag.Length - 2 < produkte.Length Then
+                    endeschleife = montag.Length - 3 'produkte in datei
                 Else
                     endeschleife = produkte.Length - 1 'produkte in programm
                 End If
@@ -410,13 +411,13 @@ Public Class liste1
                     labelTabBox(tabinaktuell).BackColor = Color.Transparent
                     labelTabBox(tabinaktuell).Location = New Point(110, textboxstartposi)
                     labelTabBox(tabinaktuell).Font = New Font("Microsoft Sans Serif", 12, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-                    Dim labelmontag As Integer = montag(arrayausgleich)
-                    Dim labeldienstag As Integer = dienstag(arrayausgleich)
-                    Dim labelmittwoch As Integer = mittwoch(arrayausgleich)
-                    Dim labeldonnerstag As Integer = donnerstag(arrayausgleich)
-                    Dim labelfreitag As Integer = freitag(arrayausgleich)
-                    Dim labelsamtstag As Integer = samtstag(arrayausgleich)
-                    Dim labelsonntag As Integer = sonntag(arrayausgleich)
+                    Dim labelmontag As Integer = Val(montag(arrayausgleich))
+                    Dim labeldienstag As Integer = Val(dienstag(arrayausgleich))
+                    Dim labelmittwoch As Integer = Val(mittwoch(arrayausgleich))
+                    Dim labeldonnerstag As Integer = Val(donnerstag(arrayausgleich))
+                    Dim labelfreitag As Integer = Val(freitag(arrayausgleich))
+                    Dim labelsamtstag As Integer = Val(samtstag(arrayausgleich))
+                    Dim labelsonntag As Integer = Val(sonntag(arrayausgleich))
 
                     Dim summelabel As Integer
                     summelabel = labelmontag + labeldienstag + labelmittwoch + labeldonnerstag + labelfreitag + labelsamtstag + labelsonntag
@@ -513,7 +514,7 @@ Public Class liste1
             If My.Settings.bilderplus = True Then
 
                 Dim tabpagesetster As Integer = 0
-                For tabpagesetster = tabpagesetster To produkte.Length - 1
+                For tabpagesetster = tabpagesetster To endeschleife
                     TabControl1.TabPages(tabpagesetster).BackgroundImage = My.Resources.see1
                 Next
             Else
@@ -523,7 +524,7 @@ Public Class liste1
             Dim farbarray() As String = Form1.farbenprodukte.Split(",")
             Dim farbseter As Integer = 0
 
-            For farbseter = farbseter To produkte.Length - 1
+            For farbseter = farbseter To endeschleife
                 TabControl1.TabPages(farbseter).BackColor = Color.FromArgb(farbarray(farbseter))
             Next
 

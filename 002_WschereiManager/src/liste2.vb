@@ -101,6 +101,7 @@ Public Class liste2
 
 
         If My.Computer.FileSystem.FileExists(dateipfad + datumTage) = True Then
+            start = False
             Dim read As StreamReader
             read = My.Computer.FileSystem.OpenTextFileReader(dateipfad + datumTage, System.Text.Encoding.Default)
             Dim a() As String = read.ReadLine().Split(",")
@@ -118,8 +119,8 @@ Public Class liste2
             End If
 
             endeschleife = 0
-            If a.Length - 2 < jva1.Length - 1 Then
-                endeschleife = a.Length - 2
+            If a.Length - 2 < jva1.Length Then
+                endeschleife = a.Length - 3
             Else
                 endeschleife = jva1.Length - 1
             End If
@@ -372,13 +373,13 @@ Public Class liste2
                 labelTabBox(r).Location = New System.Drawing.Point(110, positionstagy)
                 labelTabBox(r).Font = New System.Drawing.Font("Microsoft Sans Serif", 12, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
 
-                Dim zahlmo As Integer = a(labelnun)
-                Dim zahldi As Integer = b(labelnun)
-                Dim zahlmi As Integer = c(labelnun)
-                Dim zahldo As Integer = d(labelnun)
-                Dim zahlfr As Integer = e(labelnun)
-                Dim zahlsa As Integer = f(labelnun)
-                Dim zahlso As Integer = g(labelnun)
+                Dim zahlmo As Integer = Val(a(labelnun))
+                Dim zahldi As Integer = Val(b(labelnun))
+                Dim zahlmi As Integer = Val(c(labelnun))
+                Dim zahldo As Integer = Val(d(labelnun))
+                Dim zahlfr As Integer = Val(e(labelnun))
+                Dim zahlsa As Integer = Val(f(labelnun))
+                Dim zahlso As Integer = Val(g(labelnun))
                 Dim textlb As Integer
                 textlb = zahlmo + zahldi + zahlmi + zahldo + zahlfr + zahlsa + zahlso
                 labelTabBox(r).Text = "Gesamt:              " & textlb.ToString
@@ -442,7 +443,7 @@ Public Class liste2
 
         If My.Settings.bilderplus = True Then
             Dim scheifenbild As Integer = 0
-            For z As Integer = 0 To jva1.Length - 1
+            For z As Integer = 0 To endeschleife
                 TabControl1.TabPages(scheifenbild).BackgroundImage = My.Resources.see1
                 scheifenbild = scheifenbild + 1
             Next
@@ -456,7 +457,7 @@ Public Class liste2
 
         Dim labelfar As Integer = 0
 
-        For z As Integer = 0 To jva1.Length - 1
+        For z As Integer = 0 To endeschleife
             TabControl1.TabPages(labelfar).BackColor = Color.FromArgb(jvf1(labelfar))
             labelfar = labelfar + 1
         Next

@@ -129,8 +129,8 @@ Public Class wäschewagenliste
                 End If
 
                 endeschleife = 0
-                If montag.Length - 2 < nameneeinspalten.Length - 1 Then
-                    endeschleife = montag.Length - 2
+                If montag.Length - 2 < nameneeinspalten.Length Then
+                    endeschleife = montag.Length - 3
                 Else
                     endeschleife = nameneeinspalten.Length - 1
                 End If
@@ -401,13 +401,13 @@ Public Class wäschewagenliste
                     labelTabBox(labelzahl).Location = New Point(110, postop) 'Positionslage des erzeugten Labels
                     labelTabBox(labelzahl).Font = New System.Drawing.Font("Microsoft Sans Serif", 12, FontStyle.Bold, GraphicsUnit.Point, CType(0, Byte)) 'Font ändern 
                     labelTabBox(labelzahl).BackColor = Color.Transparent
-                    Dim m1 As Integer = montag(f)
-                    Dim m2 As Integer = dienstag(f)
-                    Dim m3 As Integer = mittwoch(f)
-                    Dim m4 As Integer = donnerstag(f)
-                    Dim m5 As Integer = freitag(f)
-                    Dim m6 As Integer = samstag(f)
-                    Dim m7 As Integer = sonntag(f)
+                    Dim m1 As Integer = Val(montag(f))
+                    Dim m2 As Integer = Val(dienstag(f))
+                    Dim m3 As Integer = Val(mittwoch(f))
+                    Dim m4 As Integer = Val(donnerstag(f))
+                    Dim m5 As Integer = Val(freitag(f))
+                    Dim m6 As Integer = Val(samstag(f))
+                    Dim m7 As Integer = Val(sonntag(f))
                     Dim gesamt As Integer = m1 + m2 + m3 + m4 + m5 + m6 + m7
                     labelTabBox(labelzahl).Text = "Gesamt:              " & gesamt.ToString
                     gesamtanzahl(kunde) = gesamt
@@ -550,7 +550,7 @@ Public Class wäschewagenliste
 
                 'einfügen von Backgroundbildern wenn bilderplus akzeptiert
                 Dim wertbildsichtbar As Integer = 0
-                For wertbildsichtbar = 0 To nameneeinspalten.Length - 1
+                For wertbildsichtbar = 0 To endeschleife
                     TabControl1.TabPages(wertbildsichtbar).BackgroundImage = My.Resources.strand2
                 Next
 
@@ -559,7 +559,7 @@ Public Class wäschewagenliste
 
             Dim namensfarben As Array = Form1.farbekunden.Split(",") 'lädt Farben im Array
             Dim farbenfüllen As Integer = 0
-            For farbenfüllen = 0 To nameneeinspalten.Length - 1
+            For farbenfüllen = 0 To endeschleife
                 TabControl1.TabPages(farbenfüllen).BackColor = Color.FromArgb(namensfarben(farbenfüllen))
             Next
             If My.Settings.manipulationprüfen = True Then

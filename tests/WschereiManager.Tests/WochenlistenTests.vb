@@ -123,11 +123,17 @@ Public Class WochenlistenTests
             Next
             l.Boxen(1).Text = "5"
             l.Boxen(14 + 3).Text = "12"
+            l.Boxen(5).Text = "x"
             Assert.Empty(MitMeldungen(Sub() l.Speichern.PerformClick()))
             Assert.True(l.Gespeichert.Visible)
             Dim zeilen = File.ReadAllLines(Datei(name, Montag))
             Assert.Equal(CStr(Montag) & ",5,0,", zeilen(0))
             Assert.Equal(CStr(Montag.AddDays(1)) & ",0,12,", zeilen(1))
+            Assert.Equal(CStr(Montag.AddDays(2)) & ",x,0,", zeilen(2))
+            ' A count that is no number does not keep the week from opening again.
+            l.Form.Close()
+            l = Öffnen(name)
+            Assert.Equal({"5", "x"}, {l.Boxen(1).Text, l.Boxen(5).Text})
         Finally
             l.Form.Close()
         End Try
@@ -135,8 +141,8 @@ Public Class WochenlistenTests
 
     <Theory>
     <InlineData("wagenliste", "unter dem Angegebenen Datum sind keine Daten vorhanden!")>
-    <InlineData("liste1", "Die Datei ist nicht vorhanden!")>
-    <InlineData("liste2", "Datei nicht vorhanden!")>
+    <InlineData("liste1", "unter dem Angegebenen Datum sind keine Daten vorhanden!")>
+    <InlineData("liste2", "unter dem Angegebenen Datum sind keine Daten vorhanden!")>
     Public Sub AndereWochenNurMitDemListenpasswort(name As String, keineDaten As String)
         Dim vorher = Montag.AddDays(-7)
         Woche(name, vorher, "1,2,", "3,4,", "0,0,", "0,0,", "0,0,", "0,0,", "0,6,")
@@ -177,15 +183,20 @@ Public Class WochenlistenTests
     <InlineData("liste1", "Die Anzahl der Produkte passt nicht mit der Datenbank Zusammen!")>
     <InlineData("liste2", "Die Anzahl der Produkte passt nicht mit der Datenbank Zusammen!")>
     Public Sub WochendateiMitAndererAnzahlWarnt(name As String, meldung As String)
-        Woche(name, Montag, "1,2,3,", "0,0,0,", "0,0,0,", "0,0,0,", "0,0,0,", "0,0,0,", "0,0,0,")
-        Dim l = Öffnen(name)
-        Try
-            Assert.Equal(2, l.Tabs.TabCount)
-            Assert.True(l.Warnung.Visible)
-            Assert.StartsWith(meldung, MitMeldungen(Sub() Auslösen(l.Warnung, "OnClick", EventArgs.Empty)).Single())
-        Finally
-            l.Form.Close()
-        End Try
+        ' Three columns in the file, or one: a tab for each of them that is configured.
+        For Each spalten In {3, 1}
+            Dim nullen = String.Concat(Enumerable.Repeat("0,", spalten))
+            Woche(name, Montag, "1,2,3,".Substring(0, 2 * spalten), nullen, nullen, nullen, nullen, nullen, nullen)
+            Dim l = Öffnen(name)
+            Try
+                Assert.Equal(Math.Min(spalten, 2), l.Tabs.TabCount)
+                Assert.Equal("1", l.Boxen(1).Text)
+                Assert.True(l.Warnung.Visible)
+                Assert.StartsWith(meldung, MitMeldungen(Sub() Auslösen(l.Warnung, "OnClick", EventArgs.Empty)).Single())
+            Finally
+                l.Form.Close()
+            End Try
+        Next
     End Sub
 
     <Theory>
