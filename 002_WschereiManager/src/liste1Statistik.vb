@@ -57,11 +57,11 @@ Public Class liste1Statistik
         Next
 
         Dim statistikdateizeile, statistikdateizeile2, statistikdateizeile3 As String
-        statistikdateizeile = ""
-        statistikdateizeile2 = ""
-        statistikdateizeile3 = ""
+        statistikdateizeile = String.Join(",", Enumerable.Repeat("0", produkte.Length))
+        statistikdateizeile2 = statistikdateizeile
+        statistikdateizeile3 = statistikdateizeile
         ' statistik.txt holds three comma lines in product order: fill amount, stock and minimum.
-        ' If it is missing, all three stay empty.
+        ' If it is missing, all three stay 0 for each product.
         If My.Computer.FileSystem.FileExists(My.Application.Info.DirectoryPath & "/statistik.txt") Then
             Dim myFile As System.IO.StreamReader
             myFile = My.Computer.FileSystem.OpenTextFileReader(My.Application.Info.DirectoryPath & "/statistik.txt", System.Text.Encoding.Default)
@@ -125,6 +125,7 @@ Public Class liste1Statistik
 
                 Next
             Next
+            myFile.Close()
             DataGridView2.Rows.Add(4)
 
             ' iRow equals the number of data rows. Rows iRow, iRow+1, iRow+2 and iRow+3 hold the

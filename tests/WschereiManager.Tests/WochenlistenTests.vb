@@ -257,6 +257,8 @@ Public Class WochenlistenTests
 
             s.TextBox1.Text = "2025"
             Assert.Empty(MitMeldungen(Sub() s.Button1.PerformClick()))
+            ' The year file is closed after the load: it can be written again.
+            File.AppendAllText(Path.Combine(App, "liste1", "2025.txt"), "")
             Dim zeile = Function(r As Integer) Enumerable.Range(0, 3).Select(Function(c) CStr(s.DataGridView2.Rows(r).Cells(c).Value))
             Assert.Equal({"01.01.2025", "2", "----"}, zeile(0))
             Assert.Equal({"Gesamt", "730", "52"}, zeile(366))
@@ -281,6 +283,12 @@ Public Class WochenlistenTests
             Dim kopie = Clipboard.GetText()
             Assert.Contains("Datum" & vbTab & "Waschmittel" & vbTab & "Weichspüler", kopie)
             Assert.Contains("Gesamt" & vbTab & "730" & vbTab & "52", kopie)
+
+            ' Without statistik.txt (its message) fill amount, stock and minimum are 0.
+            File.Delete(Path.Combine(App, "statistik.txt"))
+            Assert.Contains("STATISTIK wurde nicht gefunden", MitMeldungen(Sub() s.Button1.PerformClick()).Single())
+            Assert.Equal({"Verbrauch Liter", "0", "0"}, zeile(367))
+            Assert.Equal({"Restmenge", "-730", "-52"}, zeile(368))
         Finally
             s.Close()
         End Try
