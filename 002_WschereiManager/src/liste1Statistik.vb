@@ -103,21 +103,21 @@ Public Class liste1Statistik
                 If strzeile = "" Then
                     Exit For
                 End If
-                strzerlegt = strzeile.Split(",")
+                strzerlegt = (strzeile & New String(","c, produkte.Length)).Split(",")
                 DataGridView2.Rows.Add()
                 iRow = iRow + 1
-                ' The loop runs 0 to produkte.Length inclusive, so each line needs a date plus one
-                ' field per product.
+                ' The loop runs 0 to produkte.Length inclusive. A line from before a product was added
+                ' gets empty fields for it; empty fields and counts that are no number count as 0.
                 For iProdukt = 0 To produkte.Length
                     DataGridView2.Columns.Item(iProdukt).Width = 70
                     DataGridView2.Rows(iCol).Cells(iProdukt).Value = strzerlegt(iProdukt).ToString()
-                    If iProdukt > 0 AndAlso strzerlegt(iProdukt) > 0 Then
+                    If iProdukt > 0 AndAlso Val(strzerlegt(iProdukt)) > 0 Then
                         DataGridView2.Rows(iCol).Cells(iProdukt).Style.BackColor = Color.LightSlateGray
                     End If
                     ' Totals add up across loads until Button1 clears the array; the date column 0 is not added.
-                    If iProdukt > 0 Then ergebnisprodukte(iProdukt) += strzerlegt(iProdukt)
+                    If iProdukt > 0 Then ergebnisprodukte(iProdukt) += Val(strzerlegt(iProdukt))
 
-                    If iProdukt > 0 AndAlso strzerlegt(iProdukt) = 0 Then
+                    If iProdukt > 0 AndAlso Val(strzerlegt(iProdukt)) = 0 Then
                         DataGridView2.Rows(iCol).Cells(iProdukt).Value = keinedaten
                     End If
 

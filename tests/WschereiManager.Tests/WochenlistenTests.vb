@@ -284,8 +284,15 @@ Public Class WochenlistenTests
             Assert.Contains("Datum" & vbTab & "Waschmittel" & vbTab & "Weichspüler", kopie)
             Assert.Contains("Gesamt" & vbTab & "730" & vbTab & "52", kopie)
 
+            ' A product added during the year (shorter lines before it) and a count that is no number count 0.
+            File.WriteAllLines(Path.Combine(App, "liste1", "2023.txt"), {"02.01.2023,x,", "09.01.2023,3,"})
+            s.TextBox1.Text = "2023"
+            Assert.Empty(MitMeldungen(Sub() s.Button1.PerformClick()))
+            Assert.Equal({"Gesamt", "3", "0"}, zeile(3))
+
             ' Without statistik.txt (its message) fill amount, stock and minimum are 0.
             File.Delete(Path.Combine(App, "statistik.txt"))
+            s.TextBox1.Text = "2025"
             Assert.Contains("STATISTIK wurde nicht gefunden", MitMeldungen(Sub() s.Button1.PerformClick()).Single())
             Assert.Equal({"Verbrauch Liter", "0", "0"}, zeile(367))
             Assert.Equal({"Restmenge", "-730", "-52"}, zeile(368))
