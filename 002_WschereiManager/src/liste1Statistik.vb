@@ -57,11 +57,11 @@ Public Class liste1Statistik
         Next
 
         Dim statistikdateizeile, statistikdateizeile2, statistikdateizeile3 As String
-        statistikdateizeile = ""
-        statistikdateizeile2 = ""
-        statistikdateizeile3 = ""
+        statistikdateizeile = String.Join(",", Enumerable.Repeat("0", produkte.Length))
+        statistikdateizeile2 = statistikdateizeile
+        statistikdateizeile3 = statistikdateizeile
         ' statistik.txt holds three comma lines in product order: fill amount, stock and minimum.
-        ' If it is missing, all three stay empty.
+        ' If it is missing, all three stay 0 for each product.
         If My.Computer.FileSystem.FileExists(My.Application.Info.DirectoryPath & "/statistik.txt") Then
             Dim myFile As System.IO.StreamReader
             myFile = My.Computer.FileSystem.OpenTextFileReader(My.Application.Info.DirectoryPath & "/statistik.txt", System.Text.Encoding.Default)
@@ -103,21 +103,21 @@ Public Class liste1Statistik
                 If strzeile = "" Then
                     Exit For
                 End If
-                strzerlegt = strzeile.Split(",")
+                strzerlegt = (strzeile & New String(","c, produkte.Length)).Split(",")
                 DataGridView2.Rows.Add()
                 iRow = iRow + 1
-                ' The loop runs 0 to produkte.Length inclusive, so each line needs a date plus one
-                ' field per product.
+                ' The loop runs 0 to produkte.Length inclusive. A line from before a product was added
+                ' gets empty fields for it; empty fields and counts that are no number count as 0.
                 For iProdukt = 0 To produkte.Length
                     DataGridView2.Columns.Item(iProdukt).Width = 70
                     DataGridView2.Rows(iCol).Cells(iProdukt).Value = strzerlegt(iProdukt).ToString()
-                    If iProdukt > 0 AndAlso strzerlegt(iProdukt) > 0 Then
+                    If iProdukt > 0 AndAlso Val(strzerlegt(iProdukt)) > 0 Then
                         DataGridView2.Rows(iCol).Cells(iProdukt).Style.BackColor = Color.LightSlateGray
                     End If
                     ' Totals add up across loads until Button1 clears the array; the date column 0 is not added.
-                    If iProdukt > 0 Then ergebnisprodukte(iProdukt) += strzerlegt(iProdukt)
+                    If iProdukt > 0 Then ergebnisprodukte(iProdukt) += Val(strzerlegt(iProdukt))
 
-                    If iProdukt > 0 AndAlso strzerlegt(iProdukt) = 0 Then
+                    If iProdukt > 0 AndAlso Val(strzerlegt(iProdukt)) = 0 Then
                         DataGridView2.Rows(iCol).Cells(iProdukt).Value = keinedaten
                     End If
 
@@ -125,6 +125,7 @@ Public Class liste1Statistik
 
                 Next
             Next
+            myFile.Close()
             DataGridView2.Rows.Add(4)
 
             ' iRow equals the number of data rows. Rows iRow, iRow+1, iRow+2 and iRow+3 hold the
