@@ -366,40 +366,40 @@ Public Class Datenbank
         If CheckBox1.Checked Then
             ' Items in a list are separated by '.', so any '.' in the text adds extra items, and
             ' an empty field adds an empty item. The raw text is appended here, not the lowercased
-            ' value that was saved.
-            inhaltcombobox1 = inhaltcombobox1 & "." & Me.TextBox1.Text
+            ' value that was saved; a ',' becomes ';' because ',' separates the lists.
+            inhaltcombobox1 = inhaltcombobox1 & "." & Me.TextBox1.Text.Replace(",", ";")
         End If
 
         If CheckBox2.Checked Then
-            inhaltcombobox2 = inhaltcombobox2 & "." & Me.TextBox2.Text
+            inhaltcombobox2 = inhaltcombobox2 & "." & Me.TextBox2.Text.Replace(",", ";")
         End If
 
         If CheckBox3.Checked Then
-            inhaltcombobox3 = inhaltcombobox3 & "." & Me.TextBox3.Text
+            inhaltcombobox3 = inhaltcombobox3 & "." & Me.TextBox3.Text.Replace(",", ";")
         End If
 
         If CheckBox9.Checked Then
-            inhaltcombobox4 = inhaltcombobox4 & "." & Me.TextBox4.Text
+            inhaltcombobox4 = inhaltcombobox4 & "." & Me.TextBox4.Text.Replace(",", ";")
         End If
 
         If CheckBox8.Checked Then
-            inhaltcombobox5 = inhaltcombobox5 & "." & Me.TextBox5.Text
+            inhaltcombobox5 = inhaltcombobox5 & "." & Me.TextBox5.Text.Replace(",", ";")
         End If
 
         If CheckBox4.Checked Then
-            inhaltcombobox6 = inhaltcombobox6 & "." & Me.TextBox6.Text
+            inhaltcombobox6 = inhaltcombobox6 & "." & Me.TextBox6.Text.Replace(",", ";")
         End If
 
         If CheckBox5.Checked Then
-            inhaltcombobox7 = inhaltcombobox7 & "." & Me.TextBox8.Text
+            inhaltcombobox7 = inhaltcombobox7 & "." & Me.TextBox8.Text.Replace(",", ";")
         End If
 
         If CheckBox6.Checked Then
-            inhaltcombobox8 = inhaltcombobox8 & "." & Me.TextBox9.Text
+            inhaltcombobox8 = inhaltcombobox8 & "." & Me.TextBox9.Text.Replace(",", ";")
         End If
 
         If CheckBox7.Checked Then
-            inhaltcombobox9 = inhaltcombobox9 & "." & Me.TextBox10.Text
+            inhaltcombobox9 = inhaltcombobox9 & "." & Me.TextBox10.Text.Replace(",", ";")
         End If
 
         ' Only the first three '~' parts of datenbankbeschriftung are kept. The fourth part is
@@ -637,12 +637,17 @@ Public Class Datenbank
     End Sub
 
     Private Sub SpeichernToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SpeichernToolStripMenuItem.Click
-        ' The text is converted to Integer implicitly, so text that is not a number throws. The
-        ' new value only affects saving after init runs again, for example through
-        ' ToolStripMenuItem1, because idnummer is not updated here.
-        Dim idzahl As Integer = ToolStripTextBox1.Text
+        ' Text that is not a whole number is refused. The stored value is the last ID used, so
+        ' the next record gets the value plus one, as after init.
+        Dim idzahl As Integer
+        If Not Integer.TryParse(ToolStripTextBox1.Text, idzahl) Then
+            MsgBox("Falsche Eingabe!" & Environment.NewLine & "Bitte geben Sie eine ganze Zahl ein.", MsgBoxStyle.Exclamation)
+            Exit Sub
+        End If
         My.Settings.idnummerdatenbank = idzahl
         My.Settings.Save()
+        idnummer = idzahl + 1
+        Me.TextBox7.Text = idnummer
     End Sub
 
     Private Sub ToolStripTextBox1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripTextBox1.Click

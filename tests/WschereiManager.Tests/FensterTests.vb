@@ -188,23 +188,32 @@ Public Class FensterTests
             Assert.True(Wäscherei_Manager.My.Settings.datenbankloggen)
             .TextBox1.Text = "Pumpe"
             .TextBox2.Text = "WM 2"
+            .TextBox5.Text = "12,50"
             MitMeldungen(Sub() .Button1.PerformClick())
             Assert.Equal({"41#filter_1", "42#pumpe"}, Zeilen(ordner & "bezeichnung.kvdb"))
             Assert.Equal({"42#wm 2"}, Zeilen(ordner & "maschine.kvdb"))
             Assert.Equal({"41#a-100", "42#a-100"}, Zeilen(ordner & "artikelnummer.kvdb"))
-            Assert.Equal("box1.bezeichnung.Filter#1.Pumpe,box2.WM 2,box3.,box4.A-100,box5.,box6.,box7.,box8.,box9.", Forms.Form1.datenbankcomboboxen)
+            Assert.Equal({"42#12,50"}, Zeilen(ordner & "preis.kvdb"))
+            Assert.Equal("box1.bezeichnung.Filter#1.Pumpe,box2.WM 2,box3.,box4.A-100,box5.12;50,box6.,box7.,box8.,box9.", Forms.Form1.datenbankcomboboxen)
             Assert.Equal("", .TextBox1.Text)
             Assert.Equal("43", .TextBox7.Text)
             Assert.Contains("id-Nummer:,42,", Forms.Form1.datensatzlogdatei)
             .CheckBox10.Checked = False
             Assert.False(.CheckBox1.Checked OrElse .CheckBox9.Checked)
 
-            ' A new ID is used after the settings are taken over.
+            ' A new ID is used from the next record on; text that is no number is refused.
+            .ToolStripTextBox1.Text = "hundert"
+            Assert.StartsWith("Falsche Eingabe!", MitMeldungen(Sub() .SpeichernToolStripMenuItem.PerformClick()).Single)
+            Assert.Equal(42, Wäscherei_Manager.My.Settings.idnummerdatenbank)
             .ToolStripTextBox1.Text = "100"
             .SpeichernToolStripMenuItem.PerformClick()
             Assert.Equal(100, Wäscherei_Manager.My.Settings.idnummerdatenbank)
-            .ToolStripMenuItem1.PerformClick()
             Assert.Equal("101", .TextBox7.Text)
+            .TextBox1.Text = "Sieb"
+            MitMeldungen(Sub() .Button1.PerformClick())
+            Assert.Equal("101#sieb", Zeilen(ordner & "bezeichnung.kvdb").Last)
+            .ToolStripMenuItem1.PerformClick()
+            Assert.Equal("102", .TextBox7.Text)
 
             ' Info icons share one box; a click on it hides it.
             Klick(.PictureBox5)
