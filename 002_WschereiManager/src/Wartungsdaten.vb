@@ -141,10 +141,10 @@ Public Class Wartungsdaten
 
             istreamreader.Close()
 
-            ' abzugzeile is the machine count minus one, so 2 shows 3. Values below 1, which
-            ' includes an empty or new index, show 0.
+            ' abzugzeile is the machine count minus one, so 2 shows 3 and 0 shows 1. Values below
+            ' 0, an empty or new index, show 0.
             Dim ww = CInt(abzugzeile)
-            If ww < 1 Then
+            If ww < 0 Then
                 ww = 0
             Else
                 ww = ww + 1
@@ -411,10 +411,9 @@ Public Class Wartungsdaten
 
         ' The field order here is the layout that datenmaschinexlesen reads back by index: 0
         ' timestamp, 1-7 radio buttons, 8-21 CheckBox1-14, 22-24 dates and worker, 25 comment,
-        ' 26-32 combo indexes, 33-39 TextBox1-7. The trailing comma adds an empty 41st field. Only
-        ' the comment is escaped, so a comma typed into any other text box adds a field on reading
-        ' and shifts every later one.
-        sw.WriteLine(kopfzeile + "," + RadioButtonWartung.Checked.ToString() + "," + RadioButtonGereinigt.Checked.ToString() + "," + RadioButtonAtGebraucht.Checked.ToString() + "," + RadioButtonAtNeu.Checked.ToString() + "," + RadioButtonReperatur.Checked.ToString() + "," + RadioButtonX.Checked.ToString() + "," + RadioButtonY.Checked.ToString() + "," + CheckBox1.Checked.ToString() + "," + CheckBox2.Checked.ToString() + "," + CheckBox3.Checked.ToString() + "," + CheckBox4.Checked.ToString() + "," + CheckBox5.Checked.ToString() + "," + CheckBox6.Checked.ToString() + "," + CheckBox7.Checked.ToString() + "," + CheckBox8.Checked.ToString() + "," + CheckBox9.Checked.ToString() + "," + CheckBox10.Checked.ToString() + "," + CheckBox11.Checked.ToString() + "," + CheckBox12.Checked.ToString() + "," + CheckBox13.Checked.ToString() + "," + CheckBox14.Checked.ToString() + "," + TextBoxDatum1.Text + "," + TextBoxNächsteWartung.Text + "," + TextBoxArbeiter.Text + "," + newstr2 + "," + ComboBox1.SelectedIndex.ToString() + "," + ComboBox2.SelectedIndex.ToString() + "," + ComboBox3.SelectedIndex.ToString() + "," + ComboBox4.SelectedIndex.ToString() + "," + ComboBox5.SelectedIndex.ToString() + "," + ComboBox6.SelectedIndex.ToString() + "," + ComboBox7.SelectedIndex.ToString() + "," + TextBox1.Text() + "," + TextBox2.Text() + "," + TextBox3.Text() + "," + TextBox4.Text() + "," + TextBox5.Text() + "," + TextBox6.Text() + "," + TextBox7.Text() + ",")
+        ' 26-32 combo indexes, 33-39 TextBox1-7. The trailing comma adds an empty 41st field. A
+        ' comma typed into any text box is stored as ";", as in the comment, so no field shifts.
+        sw.WriteLine(kopfzeile + "," + RadioButtonWartung.Checked.ToString() + "," + RadioButtonGereinigt.Checked.ToString() + "," + RadioButtonAtGebraucht.Checked.ToString() + "," + RadioButtonAtNeu.Checked.ToString() + "," + RadioButtonReperatur.Checked.ToString() + "," + RadioButtonX.Checked.ToString() + "," + RadioButtonY.Checked.ToString() + "," + CheckBox1.Checked.ToString() + "," + CheckBox2.Checked.ToString() + "," + CheckBox3.Checked.ToString() + "," + CheckBox4.Checked.ToString() + "," + CheckBox5.Checked.ToString() + "," + CheckBox6.Checked.ToString() + "," + CheckBox7.Checked.ToString() + "," + CheckBox8.Checked.ToString() + "," + CheckBox9.Checked.ToString() + "," + CheckBox10.Checked.ToString() + "," + CheckBox11.Checked.ToString() + "," + CheckBox12.Checked.ToString() + "," + CheckBox13.Checked.ToString() + "," + CheckBox14.Checked.ToString() + "," + TextBoxDatum1.Text.Replace(",", ";") + "," + TextBoxNächsteWartung.Text.Replace(",", ";") + "," + TextBoxArbeiter.Text.Replace(",", ";") + "," + newstr2 + "," + ComboBox1.SelectedIndex.ToString() + "," + ComboBox2.SelectedIndex.ToString() + "," + ComboBox3.SelectedIndex.ToString() + "," + ComboBox4.SelectedIndex.ToString() + "," + ComboBox5.SelectedIndex.ToString() + "," + ComboBox6.SelectedIndex.ToString() + "," + ComboBox7.SelectedIndex.ToString() + "," + TextBox1.Text().Replace(",", ";") + "," + TextBox2.Text().Replace(",", ";") + "," + TextBox3.Text().Replace(",", ";") + "," + TextBox4.Text().Replace(",", ";") + "," + TextBox5.Text().Replace(",", ";") + "," + TextBox6.Text().Replace(",", ";") + "," + TextBox7.Text().Replace(",", ";") + ",")
 
         sw.Close()
 
@@ -520,101 +519,104 @@ Public Class Wartungsdaten
         If namemaschine = "" Then Exit Sub
 
         Dim istreamreader As System.IO.StreamReader = My.Computer.FileSystem.OpenTextFileReader(Form1.dateipfadwartungsdaten + "\" + namemaschine + ".txt", System.Text.Encoding.Default)
-        Dim line As String
-        Dim teil As String
-        Dim datenfeld As Object
-        Dim zeilenumbruchkommentar As String
-        Dim zähler As Integer = 0
-        For zähler = 0 To 1000
+        Try
+            Dim line As String
+            Dim teil As String
+            Dim datenfeld As Object
+            Dim zeilenumbruchkommentar As String
+            Dim zähler As Integer = 0
+            For zähler = 0 To 1000
 
-            line = istreamreader.ReadLine()
+                line = istreamreader.ReadLine()
 
-            If line = "" Then Exit For
+                If line = "" Then Exit For
 
-            teil = line
-            datenfeld = teil.Split(",")
+                teil = line
+                datenfeld = teil.Split(",")
 
-            nullfeld = datenfeld(0)
+                nullfeld = datenfeld(0)
 
-            ' Every line whose field 0 matches is applied in turn, so with duplicate keys the last
-            ' matching line wins.
-            If nullfeld = suchnull Then
-                ' These fields hold "True" or "False" from Boolean.ToString and are converted back
-                ' to Boolean here.
-                RadioButtonWartung.Checked = datenfeld(1)
-                RadioButtonGereinigt.Checked = datenfeld(2)
-                RadioButtonAtGebraucht.Checked = datenfeld(3)
-                RadioButtonAtNeu.Checked = datenfeld(4)
-                RadioButtonReperatur.Checked = datenfeld(5)
-                RadioButtonX.Checked = datenfeld(6)
-                RadioButtonY.Checked = datenfeld(7)
-
-
-                CheckBox1.Checked = datenfeld(8)
-                CheckBox2.Checked = datenfeld(9)
-                CheckBox3.Checked = datenfeld(10)
-                CheckBox4.Checked = datenfeld(11)
-                CheckBox5.Checked = datenfeld(12)
-                CheckBox6.Checked = datenfeld(13)
-                CheckBox7.Checked = datenfeld(14)
-                CheckBox8.Checked = datenfeld(15)
-                CheckBox9.Checked = datenfeld(16)
-                CheckBox10.Checked = datenfeld(17)
-                CheckBox11.Checked = datenfeld(18)
-                CheckBox12.Checked = datenfeld(19)
-                CheckBox13.Checked = datenfeld(20)
-                CheckBox14.Checked = datenfeld(21)
-                TextBoxDatum1.Text = datenfeld(22)
-                TextBoxNächsteWartung.Text = datenfeld(23)
-                TextBoxArbeiter.Text = datenfeld(24)
-
-                zeilenumbruchkommentar = datenfeld(25)
-                ' This reverses the escaping in speichern and turns each "\" back into a line
-                ' break.
-                zeilenumbruchkommentar = zeilenumbruchkommentar.Replace("\", Environment.NewLine)
-
-                TextBoxKommentar.Text = zeilenumbruchkommentar
-
-                zeilennummerceb1 = datenfeld(26)
-                zeilennummerceb2 = datenfeld(27)
-                zeilennummerceb3 = datenfeld(28)
-                zeilennummerceb4 = datenfeld(29)
-                zeilennummerceb5 = datenfeld(30)
-                zeilennummerceb6 = datenfeld(31)
-                zeilennummerceb7 = datenfeld(32)
-
-                TextBox1.Text = datenfeld(33)
-                TextBox2.Text = datenfeld(34)
-                TextBox3.Text = datenfeld(35)
-                TextBox4.Text = datenfeld(36)
-                TextBox5.Text = datenfeld(37)
-                TextBox6.Text = datenfeld(38)
-                TextBox7.Text = datenfeld(39)
-
-                Dim d As DirectoryInfo = My.Computer.FileSystem.GetDirectoryInfo(My.Application.Info.DirectoryPath + "\wartungsdaten")
-                Dim s As String = ""
-                Dim qq As String = d.LastAccessTime.Ticks
-                Dim zz As String
-                zz = qq.GetHashCode
-
-                My.Settings.hashwertlistewartung = zz
-                My.Settings.Save()   '///save()
-
-            End If
-        Next
-        ' Selections are set after the loop, so the lists filled by maschinexlesen must already
-        ' hold at least index + 1 items. Without a matching line, all seven stay at -1, which
-        ' clears the selection.
-        ComboBox1.SelectedIndex = zeilennummerceb1
-        ComboBox2.SelectedIndex = zeilennummerceb2
-        ComboBox3.SelectedIndex = zeilennummerceb3
-        ComboBox4.SelectedIndex = zeilennummerceb4
-        ComboBox5.SelectedIndex = zeilennummerceb5
-        ComboBox6.SelectedIndex = zeilennummerceb6
-        ComboBox7.SelectedIndex = zeilennummerceb7
+                ' Every line whose field 0 matches is applied in turn, so with duplicate keys the last
+                ' matching line wins.
+                If nullfeld = suchnull Then
+                    ' These fields hold "True" or "False" from Boolean.ToString and are converted back
+                    ' to Boolean here.
+                    RadioButtonWartung.Checked = datenfeld(1)
+                    RadioButtonGereinigt.Checked = datenfeld(2)
+                    RadioButtonAtGebraucht.Checked = datenfeld(3)
+                    RadioButtonAtNeu.Checked = datenfeld(4)
+                    RadioButtonReperatur.Checked = datenfeld(5)
+                    RadioButtonX.Checked = datenfeld(6)
+                    RadioButtonY.Checked = datenfeld(7)
 
 
-        istreamreader.Close()
+                    CheckBox1.Checked = datenfeld(8)
+                    CheckBox2.Checked = datenfeld(9)
+                    CheckBox3.Checked = datenfeld(10)
+                    CheckBox4.Checked = datenfeld(11)
+                    CheckBox5.Checked = datenfeld(12)
+                    CheckBox6.Checked = datenfeld(13)
+                    CheckBox7.Checked = datenfeld(14)
+                    CheckBox8.Checked = datenfeld(15)
+                    CheckBox9.Checked = datenfeld(16)
+                    CheckBox10.Checked = datenfeld(17)
+                    CheckBox11.Checked = datenfeld(18)
+                    CheckBox12.Checked = datenfeld(19)
+                    CheckBox13.Checked = datenfeld(20)
+                    CheckBox14.Checked = datenfeld(21)
+                    TextBoxDatum1.Text = datenfeld(22)
+                    TextBoxNächsteWartung.Text = datenfeld(23)
+                    TextBoxArbeiter.Text = datenfeld(24)
+
+                    zeilenumbruchkommentar = datenfeld(25)
+                    ' This reverses the escaping in speichern and turns each "\" back into a line
+                    ' break.
+                    zeilenumbruchkommentar = zeilenumbruchkommentar.Replace("\", Environment.NewLine)
+
+                    TextBoxKommentar.Text = zeilenumbruchkommentar
+
+                    zeilennummerceb1 = datenfeld(26)
+                    zeilennummerceb2 = datenfeld(27)
+                    zeilennummerceb3 = datenfeld(28)
+                    zeilennummerceb4 = datenfeld(29)
+                    zeilennummerceb5 = datenfeld(30)
+                    zeilennummerceb6 = datenfeld(31)
+                    zeilennummerceb7 = datenfeld(32)
+
+                    TextBox1.Text = datenfeld(33)
+                    TextBox2.Text = datenfeld(34)
+                    TextBox3.Text = datenfeld(35)
+                    TextBox4.Text = datenfeld(36)
+                    TextBox5.Text = datenfeld(37)
+                    TextBox6.Text = datenfeld(38)
+                    TextBox7.Text = datenfeld(39)
+
+                    Dim d As DirectoryInfo = My.Computer.FileSystem.GetDirectoryInfo(My.Application.Info.DirectoryPath + "\wartungsdaten")
+                    Dim s As String = ""
+                    Dim qq As String = d.LastAccessTime.Ticks
+                    Dim zz As String
+                    zz = qq.GetHashCode
+
+                    My.Settings.hashwertlistewartung = zz
+                    My.Settings.Save()   '///save()
+
+                End If
+            Next
+            ' Selections are set after the loop, so the lists filled by maschinexlesen must already
+            ' hold at least index + 1 items. Without a matching line, all seven stay at -1, which
+            ' clears the selection.
+            ComboBox1.SelectedIndex = zeilennummerceb1
+            ComboBox2.SelectedIndex = zeilennummerceb2
+            ComboBox3.SelectedIndex = zeilennummerceb3
+            ComboBox4.SelectedIndex = zeilennummerceb4
+            ComboBox5.SelectedIndex = zeilennummerceb5
+            ComboBox6.SelectedIndex = zeilennummerceb6
+            ComboBox7.SelectedIndex = zeilennummerceb7
+
+
+        Finally
+            istreamreader.Close()
+        End Try
     End Sub
 
     Private Sub ButtonSpeichern_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonSpeichern.Click
@@ -712,9 +714,8 @@ Public Class Wartungsdaten
 
         Dim trennzeile As String = "-------------------------------------------------------------------------------------------------------------------"
 
-        ' A date must be selected in ListBoxDatum before printing, otherwise SelectedItem is
-        ' Nothing here.
-        ausgabe = ausgabe & Me.Text & Environment.NewLine & ListBoxDatum.SelectedItem.ToString() & Environment.NewLine & trennzeile & Environment.NewLine
+        ' Without a date selected in ListBoxDatum, its line stays empty.
+        ausgabe = ausgabe & Me.Text & Environment.NewLine & ListBoxDatum.Text & Environment.NewLine & trennzeile & Environment.NewLine
         ausgabe = ausgabe & GroupBox1.Text + " : " & Grupbox2textx & Environment.NewLine & trennzeile & Environment.NewLine
         ausgabe = ausgabe & "---------- " & GroupBox3.Text & " ----------" & Environment.NewLine & Environment.NewLine
         ausgabe = ausgabe & "     " & ComboBox1.Text + " --> " & TextBox1.Text & Environment.NewLine & "  -" 'feld1

@@ -55,9 +55,9 @@ Public Class FensterTests
             Assert.Equal({"Filter", "Pumpe"}, .ComboBox1.Items.Cast(Of String))
             .RadioButtonGereinigt.Checked = True
             .ComboBox1.SelectedIndex = 1
-            .TextBox1.Text = "getauscht"
+            .TextBox1.Text = "getauscht, neu"
             .TextBoxKommentar.Text = "a,b" & Environment.NewLine & "c\d"
-            .TextBoxArbeiter.Text = "Hans"
+            .TextBoxArbeiter.Text = "Hans, Max"
             Assert.Equal({"Daten von Waschstraße gespeichert!"}, MitMeldungen(Sub() .ButtonSpeichern.PerformClick()))
 
             .ListBoxMaschine.SelectedIndex = 1
@@ -76,9 +76,9 @@ Public Class FensterTests
             .ListBoxDatum.SelectedIndex = 0
             Assert.True(.RadioButtonGereinigt.Checked)
             Assert.Equal("Pumpe", .ComboBox1.Text)
-            Assert.Equal("getauscht", .TextBox1.Text)
+            Assert.Equal("getauscht; neu", .TextBox1.Text)
             Assert.Equal("a;b" & Environment.NewLine & "c/d", .TextBoxKommentar.Text)
-            Assert.Equal("Hans", .TextBoxArbeiter.Text)
+            Assert.Equal("Hans; Max", .TextBoxArbeiter.Text)
 
             ' Aktualisieren reads the index again; then no machine is chosen and nothing is saved.
             IO.File.AppendAllText(ordner & "indexmaschinen.txt", Maschine("Mangel", "K", "x") & Environment.NewLine, Text.Encoding.Default)
@@ -101,6 +101,8 @@ Public Class FensterTests
         IO.File.Delete(ordner & "Faltmaschine.txt")
         Forms.Form1.ToolStripMenuItem9.PerformClick()
         With Forms.Wartungsdaten
+            ' The preview before any date is chosen.
+            Assert.True(SeiteBedruckt(.PrintDocument1))
             .ListBoxMaschine.SelectedIndex = 0
             .TextBox1.Text = "neu bespannt"
             MitMeldungen(Sub() .ButtonSpeichern.PerformClick())
