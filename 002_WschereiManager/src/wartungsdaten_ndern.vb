@@ -55,6 +55,9 @@ Public Class wartungsdatenändern
         Dim neustring As String = ""
         Dim klickedmaschinenname As String = ListBoxMaschine.Text
 
+        If Not My.Computer.FileSystem.FileExists(Form1.dateipfadwartungsdaten & "\indexmaschinen.txt") Then
+            Exit Sub
+        End If
         alllesedatei = My.Computer.FileSystem.OpenTextFileReader(Form1.dateipfadwartungsdaten & "\indexmaschinen.txt", System.Text.Encoding.Default)
         For i = 0 To 1000 Step 1 'hier den string vom leser einlesen
             alllesedateiZeile = alllesedatei.ReadLine()
@@ -71,6 +74,7 @@ Public Class wartungsdatenändern
                 altestring = altestring & alllesedateiZeile & Environment.NewLine
             End If
         Next
+        alllesedatei.Close()
         MsgBox("ALT: " & Environment.NewLine & altestring)
         MsgBox("NEU: " & Environment.NewLine & neustring)
 

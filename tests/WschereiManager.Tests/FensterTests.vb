@@ -93,6 +93,24 @@ Public Class FensterTests
     End Sub
 
     <Fact>
+    Public Sub WartungsdatenÄndernZeigtZeilenUndGibtIndexFrei()
+        Einrichten()
+        Dim index = App & "\wartungsdaten\indexmaschinen.txt"
+        IO.File.WriteAllLines(index, {Maschine("Mangel", "K", "x"), Maschine("Presse", "K", "y")}, Text.Encoding.Default)
+        With Forms.wartungsdatenändern
+            .Show()
+            .ListBoxMaschine.SelectedIndex = 1
+            Dim nl = Environment.NewLine
+            Assert.Equal({"ALT: " & nl & Maschine("Mangel", "K", "x") & nl, "NEU: " & nl & Maschine("Presse", "K", "y") & nl}, MitMeldungen(Sub() .Button1.PerformClick()))
+            ' The index is free again: it may be written to, and be gone.
+            IO.File.AppendAllText(index, Maschine("Rolle", "K", "z"), Text.Encoding.Default)
+            IO.File.Delete(index)
+            Assert.Empty(MitMeldungen(Sub() .Button1.PerformClick()))
+            .Close()
+        End With
+    End Sub
+
+    <Fact>
     Public Sub WartungsdatenEintragDrucken()
         Wäscherei_Manager.My.Settings.manipulationprüfen = False
         Einrichten()
