@@ -2,7 +2,11 @@ Public Class GehaltRechner
 
     Sub berechnen()
         ' Text converts to Integer by the current culture and rounds; empty or non-numeric text
-        ' throws InvalidCastException.
+        ' is refused with a message before the conversion.
+        If Not (IsNumeric(TextBox1.Text) And IsNumeric(TextBox2.Text) And IsNumeric(TextBox3.Text) And IsNumeric(TextBox3b.Text)) Then
+            MsgBox("Falsche Eingabe!" & Environment.NewLine & "Bitte geben Sie in jedes Feld eine Zahl ein.", MsgBoxStyle.Exclamation)
+            Exit Sub
+        End If
         Dim AV_arbeitsZeit As Integer = TextBox1.Text
         Dim MinutenZeit As Integer = TextBox2.Text
         Dim ProzentAV As Integer = TextBox3.Text

@@ -393,6 +393,10 @@ Public Class FensterTests
             Assert.Equal(fall.Item2 / 7 * 4, CDbl(rechner.TextBox5.Text), 6)
             Assert.Equal(fall.Item2 / 7 * 3, CDbl(rechner.TextBox6.Text), 6)
         Next
+        ' An empty field is reported; the last result stays.
+        rechner.TextBox2.Text = ""
+        Assert.StartsWith("Falsche Eingabe!", MitMeldungen(Sub() rechner.Button2.PerformClick()).Single)
+        Assert.Equal(10.368, CDbl(rechner.TextBox4.Text), 6)
         rechner.Button1.PerformClick()
         Assert.False(rechner.Visible)
     End Sub
