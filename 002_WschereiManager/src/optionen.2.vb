@@ -33,7 +33,12 @@ Partial Public Class optionen
     End Sub
 
     Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5.Click
-        AppActivate("explorer")
+        ' Without a window of that title (e.g. after Button6 ended explorer) there is nothing to
+        ' activate, and explorer is started all the same.
+        Try
+            AppActivate("explorer")
+        Catch ex As ArgumentException
+        End Try
         ' Style 0 is AppWinStyle.Hide, so the new explorer process starts without a visible
         ' window.
         Dim I As Integer = Shell("explorer.EXE", 0)
@@ -54,10 +59,15 @@ Partial Public Class optionen
 
 
     Private Sub Button7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button7.Click
-        ' The status bar is applied and its setting changed before the size fields are parsed. If
-        ' CInt throws on empty or non-numeric text, that change stays but Save is never reached.
+        ' The status bar is applied and its setting changed before the size fields are parsed. On
+        ' empty or non-numeric size text that change is saved alone and the input refused.
         Form1.StatusStrip1.Visible = CheckBox6.Checked
         My.Settings.status = CheckBox6.Checked
+        If Not (IsNumeric(TextBox8.Text) And IsNumeric(TextBox9.Text)) Then
+            My.Settings.Save()
+            MsgBox("Falsche Eingabe!" & Environment.NewLine & "Bitte geben Sie für Breite und Höhe eine Zahl ein.", MsgBoxStyle.Exclamation)
+            Exit Sub
+        End If
 
         My.Settings.breite = CInt(TextBox8.Text)
         My.Settings.höhe = CInt(TextBox9.Text)

@@ -376,7 +376,7 @@ Partial Public Class optionen
         If ComboBox1.Text = "deutschdefault" Then
             Dim xx As String
             xx = ""
-            ' Any read error is swallowed. The stored text stays unchanged and no message appears.
+            ' On a read error the stored text stays unchanged and the error is shown.
             Try
                 Dim objReader As StreamReader
                 objReader = My.Computer.FileSystem.OpenTextFileReader(My.Application.Info.DirectoryPath & "\sprachen\" & "deutschdefault.txt", System.Text.Encoding.Default)
@@ -387,6 +387,7 @@ Partial Public Class optionen
                 MsgBox("Sprachpaket (Deutsch) geladen.")
                 MsgBox(My.Settings.beschriftungdeutsch)
             Catch ex As Exception
+                MsgBox(ex.Message, MsgBoxStyle.Exclamation)
             End Try
         End If
         If ComboBox1.Text = "englischdefault" Then
@@ -401,6 +402,7 @@ Partial Public Class optionen
                 My.Settings.Save()
                 MsgBox("Sprachpaket (englisch) geladen.")
             Catch ex As Exception
+                MsgBox(ex.Message, MsgBoxStyle.Exclamation)
             End Try
         End If
 

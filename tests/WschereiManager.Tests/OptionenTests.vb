@@ -84,6 +84,8 @@ Public Class OptionenTests
         MitOptionen(Sub(o)
                         Assert.Equal("456", o.TextBox8.Text)
                         o.CheckBox6.Checked = False
+                        o.TextBox8.Text = ""
+                        Assert.StartsWith("Falsche Eingabe!", MitMeldungen(Sub() o.Button7.PerformClick()).Single)
                         o.TextBox8.Text = "500"
                         o.TextBox9.Text = "300"
                         o.Button7.PerformClick()
