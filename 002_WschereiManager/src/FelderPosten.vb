@@ -118,7 +118,8 @@ Public Class FelderPosten
         Dim name, einstellung As String
         Dim speicherdatei As IO.StreamWriter
 
-        name = TextBox1.Text
+        ' A comma in the name would add a field, so it is stored as ";".
+        name = TextBox1.Text.Replace(",", ";")
 
         ' Each box adds True or False followed by a comma, in checkbox order. With only box 1
         ' checked this gives "True,False,...,False," with 77 values and a trailing comma.

@@ -25,9 +25,8 @@ Public Class notiz
 
     End Sub
     ''' <summary>
-    ''' Overwrites notiz.txt with the box text. WriteLine adds a line break after it, and the next
-    ''' load reads that break back in. Only the text is stored, so the chosen font is back to the
-    ''' designer font on the next open.
+    ''' Overwrites notiz.txt with the box text as it is, so saving again adds no line break. Only
+    ''' the text is stored, so the chosen font is back to the designer font on the next open.
     ''' </summary>
     Sub notizspeichern()
         Dim txtNotiz As String
@@ -37,7 +36,7 @@ Public Class notiz
         strFile = Form1.dateipfadconfig & "\notiz.txt"
 
         sw = My.Computer.FileSystem.OpenTextFileWriter(strFile, False)
-        sw.WriteLine(txtNotiz)
+        sw.Write(txtNotiz)
         sw.Close()
 
     End Sub

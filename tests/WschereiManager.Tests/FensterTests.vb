@@ -348,7 +348,7 @@ Public Class FensterTests
             Assert.Equal("Einkauf" & Environment.NewLine & "Waschmittel", .RichTextBox1.Text.Replace(vbCr, "").Replace(vbLf, Environment.NewLine))
             .RichTextBox1.Text = "Erste Notiz"
             .SpeichernToolStripMenuItem.PerformClick()
-            Assert.Equal("Erste Notiz" & Environment.NewLine, IO.File.ReadAllText(datei))
+            Assert.Equal("Erste Notiz", IO.File.ReadAllText(datei))
 
             .ToolStripMenuItem2.PerformClick()
             Assert.Equal("Arial", .RichTextBox1.Font.OriginalFontName)
@@ -370,7 +370,7 @@ Public Class FensterTests
             .BeendenToolStripMenuItem.PerformClick()
             Assert.False(.Visible)
         End With
-        Assert.Equal("Zweite Notiz" & Environment.NewLine, IO.File.ReadAllText(datei))
+        Assert.Equal("Zweite Notiz", IO.File.ReadAllText(datei))
 
         ' Without the file the note opens empty.
         IO.File.Delete(datei)
