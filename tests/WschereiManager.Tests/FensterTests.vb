@@ -55,9 +55,9 @@ Public Class FensterTests
             Assert.Equal({"Filter", "Pumpe"}, .ComboBox1.Items.Cast(Of String))
             .RadioButtonGereinigt.Checked = True
             .ComboBox1.SelectedIndex = 1
-            .TextBox1.Text = "getauscht"
+            .TextBox1.Text = "getauscht, neu"
             .TextBoxKommentar.Text = "a,b" & Environment.NewLine & "c\d"
-            .TextBoxArbeiter.Text = "Hans"
+            .TextBoxArbeiter.Text = "Hans, Max"
             Assert.Equal({"Daten von Waschstraße gespeichert!"}, MitMeldungen(Sub() .ButtonSpeichern.PerformClick()))
 
             .ListBoxMaschine.SelectedIndex = 1
@@ -76,9 +76,9 @@ Public Class FensterTests
             .ListBoxDatum.SelectedIndex = 0
             Assert.True(.RadioButtonGereinigt.Checked)
             Assert.Equal("Pumpe", .ComboBox1.Text)
-            Assert.Equal("getauscht", .TextBox1.Text)
+            Assert.Equal("getauscht; neu", .TextBox1.Text)
             Assert.Equal("a;b" & Environment.NewLine & "c/d", .TextBoxKommentar.Text)
-            Assert.Equal("Hans", .TextBoxArbeiter.Text)
+            Assert.Equal("Hans; Max", .TextBoxArbeiter.Text)
 
             ' Aktualisieren reads the index again; then no machine is chosen and nothing is saved.
             IO.File.AppendAllText(ordner & "indexmaschinen.txt", Maschine("Mangel", "K", "x") & Environment.NewLine, Text.Encoding.Default)
@@ -93,6 +93,24 @@ Public Class FensterTests
     End Sub
 
     <Fact>
+    Public Sub WartungsdatenÄndernZeigtZeilenUndGibtIndexFrei()
+        Einrichten()
+        Dim index = App & "\wartungsdaten\indexmaschinen.txt"
+        IO.File.WriteAllLines(index, {Maschine("Mangel", "K", "x"), Maschine("Presse", "K", "y")}, Text.Encoding.Default)
+        With Forms.wartungsdatenändern
+            .Show()
+            .ListBoxMaschine.SelectedIndex = 1
+            Dim nl = Environment.NewLine
+            Assert.Equal({"ALT: " & nl & Maschine("Mangel", "K", "x") & nl, "NEU: " & nl & Maschine("Presse", "K", "y") & nl}, MitMeldungen(Sub() .Button1.PerformClick()))
+            ' The index is free again: it may be written to, and be gone.
+            IO.File.AppendAllText(index, Maschine("Rolle", "K", "z"), Text.Encoding.Default)
+            IO.File.Delete(index)
+            Assert.Empty(MitMeldungen(Sub() .Button1.PerformClick()))
+            .Close()
+        End With
+    End Sub
+
+    <Fact>
     Public Sub WartungsdatenEintragDrucken()
         Wäscherei_Manager.My.Settings.manipulationprüfen = False
         Einrichten()
@@ -101,6 +119,8 @@ Public Class FensterTests
         IO.File.Delete(ordner & "Faltmaschine.txt")
         Forms.Form1.ToolStripMenuItem9.PerformClick()
         With Forms.Wartungsdaten
+            ' The preview before any date is chosen.
+            Assert.True(SeiteBedruckt(.PrintDocument1))
             .ListBoxMaschine.SelectedIndex = 0
             .TextBox1.Text = "neu bespannt"
             MitMeldungen(Sub() .ButtonSpeichern.PerformClick())
@@ -188,23 +208,32 @@ Public Class FensterTests
             Assert.True(Wäscherei_Manager.My.Settings.datenbankloggen)
             .TextBox1.Text = "Pumpe"
             .TextBox2.Text = "WM 2"
+            .TextBox5.Text = "12,50"
             MitMeldungen(Sub() .Button1.PerformClick())
             Assert.Equal({"41#filter_1", "42#pumpe"}, Zeilen(ordner & "bezeichnung.kvdb"))
             Assert.Equal({"42#wm 2"}, Zeilen(ordner & "maschine.kvdb"))
             Assert.Equal({"41#a-100", "42#a-100"}, Zeilen(ordner & "artikelnummer.kvdb"))
-            Assert.Equal("box1.bezeichnung.Filter#1.Pumpe,box2.WM 2,box3.,box4.A-100,box5.,box6.,box7.,box8.,box9.", Forms.Form1.datenbankcomboboxen)
+            Assert.Equal({"42#12,50"}, Zeilen(ordner & "preis.kvdb"))
+            Assert.Equal("box1.bezeichnung.Filter#1.Pumpe,box2.WM 2,box3.,box4.A-100,box5.12;50,box6.,box7.,box8.,box9.", Forms.Form1.datenbankcomboboxen)
             Assert.Equal("", .TextBox1.Text)
             Assert.Equal("43", .TextBox7.Text)
             Assert.Contains("id-Nummer:,42,", Forms.Form1.datensatzlogdatei)
             .CheckBox10.Checked = False
             Assert.False(.CheckBox1.Checked OrElse .CheckBox9.Checked)
 
-            ' A new ID is used after the settings are taken over.
+            ' A new ID is used from the next record on; text that is no number is refused.
+            .ToolStripTextBox1.Text = "hundert"
+            Assert.StartsWith("Falsche Eingabe!", MitMeldungen(Sub() .SpeichernToolStripMenuItem.PerformClick()).Single)
+            Assert.Equal(42, Wäscherei_Manager.My.Settings.idnummerdatenbank)
             .ToolStripTextBox1.Text = "100"
             .SpeichernToolStripMenuItem.PerformClick()
             Assert.Equal(100, Wäscherei_Manager.My.Settings.idnummerdatenbank)
-            .ToolStripMenuItem1.PerformClick()
             Assert.Equal("101", .TextBox7.Text)
+            .TextBox1.Text = "Sieb"
+            MitMeldungen(Sub() .Button1.PerformClick())
+            Assert.Equal("101#sieb", Zeilen(ordner & "bezeichnung.kvdb").Last)
+            .ToolStripMenuItem1.PerformClick()
+            Assert.Equal("102", .TextBox7.Text)
 
             ' Info icons share one box; a click on it hides it.
             Klick(.PictureBox5)
@@ -319,7 +348,7 @@ Public Class FensterTests
             Assert.Equal("Einkauf" & Environment.NewLine & "Waschmittel", .RichTextBox1.Text.Replace(vbCr, "").Replace(vbLf, Environment.NewLine))
             .RichTextBox1.Text = "Erste Notiz"
             .SpeichernToolStripMenuItem.PerformClick()
-            Assert.Equal("Erste Notiz" & Environment.NewLine, IO.File.ReadAllText(datei))
+            Assert.Equal("Erste Notiz", IO.File.ReadAllText(datei))
 
             .ToolStripMenuItem2.PerformClick()
             Assert.Equal("Arial", .RichTextBox1.Font.OriginalFontName)
@@ -341,7 +370,7 @@ Public Class FensterTests
             .BeendenToolStripMenuItem.PerformClick()
             Assert.False(.Visible)
         End With
-        Assert.Equal("Zweite Notiz" & Environment.NewLine, IO.File.ReadAllText(datei))
+        Assert.Equal("Zweite Notiz", IO.File.ReadAllText(datei))
 
         ' Without the file the note opens empty.
         IO.File.Delete(datei)
@@ -364,6 +393,10 @@ Public Class FensterTests
             Assert.Equal(fall.Item2 / 7 * 4, CDbl(rechner.TextBox5.Text), 6)
             Assert.Equal(fall.Item2 / 7 * 3, CDbl(rechner.TextBox6.Text), 6)
         Next
+        ' An empty field is reported; the last result stays.
+        rechner.TextBox2.Text = ""
+        Assert.StartsWith("Falsche Eingabe!", MitMeldungen(Sub() rechner.Button2.PerformClick()).Single)
+        Assert.Equal(10.368, CDbl(rechner.TextBox4.Text), 6)
         rechner.Button1.PerformClick()
         Assert.False(rechner.Visible)
     End Sub

@@ -84,6 +84,8 @@ Public Class OptionenTests
         MitOptionen(Sub(o)
                         Assert.Equal("456", o.TextBox8.Text)
                         o.CheckBox6.Checked = False
+                        o.TextBox8.Text = ""
+                        Assert.StartsWith("Falsche Eingabe!", MitMeldungen(Sub() o.Button7.PerformClick()).Single)
                         o.TextBox8.Text = "500"
                         o.TextBox9.Text = "300"
                         o.Button7.PerformClick()
@@ -257,6 +259,9 @@ Public Class OptionenTests
                                 Assert.Contains("Version:", o.Label23.Text)
                                 ' Another key cannot read the file.
                                 o.TextBox10.Text = "124"
+                                Assert.StartsWith("Fehler beim Lesen", MitMeldungen(Sub() o.Button13.PerformClick())(0))
+                                ' Nor is a missing file read.
+                                File.Delete(App & "\export1")
                                 Assert.StartsWith("Fehler beim Lesen", MitMeldungen(Sub() o.Button13.PerformClick())(0))
                             End Sub)
             End Sub)
