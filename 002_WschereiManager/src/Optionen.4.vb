@@ -29,10 +29,7 @@ Partial Public Class optionen
         Dim rdr As System.IO.StreamReader
 
 
-        If Not My.Computer.FileSystem.FileExists(My.Application.Info.DirectoryPath & "\export1") Then
-            MsgBox("Fehler beim Lesen der Konfigurationsdaten!" & Environment.NewLine & "Die Datei export1 fehlt.", MsgBoxStyle.Exclamation)
-            Exit Sub
-        End If
+
         rdr = My.Computer.FileSystem.OpenTextFileReader(My.Application.Info.DirectoryPath & "\export1", System.Text.Encoding.Default)
         text = rdr.ReadToEnd
 

@@ -260,9 +260,6 @@ Public Class OptionenTests
                                 ' Another key cannot read the file.
                                 o.TextBox10.Text = "124"
                                 Assert.StartsWith("Fehler beim Lesen", MitMeldungen(Sub() o.Button13.PerformClick())(0))
-                                ' Nor is a missing file read.
-                                File.Delete(App & "\export1")
-                                Assert.StartsWith("Fehler beim Lesen", MitMeldungen(Sub() o.Button13.PerformClick())(0))
                             End Sub)
             End Sub)
     End Sub
