@@ -519,104 +519,101 @@ Public Class Wartungsdaten
         If namemaschine = "" Then Exit Sub
 
         Dim istreamreader As System.IO.StreamReader = My.Computer.FileSystem.OpenTextFileReader(Form1.dateipfadwartungsdaten + "\" + namemaschine + ".txt", System.Text.Encoding.Default)
-        Try
-            Dim line As String
-            Dim teil As String
-            Dim datenfeld As Object
-            Dim zeilenumbruchkommentar As String
-            Dim zähler As Integer = 0
-            For zähler = 0 To 1000
+        Dim line As String
+        Dim teil As String
+        Dim datenfeld As Object
+        Dim zeilenumbruchkommentar As String
+        Dim zähler As Integer = 0
+        For zähler = 0 To 1000
 
-                line = istreamreader.ReadLine()
+            line = istreamreader.ReadLine()
 
-                If line = "" Then Exit For
+            If line = "" Then Exit For
 
-                teil = line
-                datenfeld = teil.Split(",")
+            teil = line
+            datenfeld = teil.Split(",")
 
-                nullfeld = datenfeld(0)
+            nullfeld = datenfeld(0)
 
-                ' Every line whose field 0 matches is applied in turn, so with duplicate keys the last
-                ' matching line wins.
-                If nullfeld = suchnull Then
-                    ' These fields hold "True" or "False" from Boolean.ToString and are converted back
-                    ' to Boolean here.
-                    RadioButtonWartung.Checked = datenfeld(1)
-                    RadioButtonGereinigt.Checked = datenfeld(2)
-                    RadioButtonAtGebraucht.Checked = datenfeld(3)
-                    RadioButtonAtNeu.Checked = datenfeld(4)
-                    RadioButtonReperatur.Checked = datenfeld(5)
-                    RadioButtonX.Checked = datenfeld(6)
-                    RadioButtonY.Checked = datenfeld(7)
-
-
-                    CheckBox1.Checked = datenfeld(8)
-                    CheckBox2.Checked = datenfeld(9)
-                    CheckBox3.Checked = datenfeld(10)
-                    CheckBox4.Checked = datenfeld(11)
-                    CheckBox5.Checked = datenfeld(12)
-                    CheckBox6.Checked = datenfeld(13)
-                    CheckBox7.Checked = datenfeld(14)
-                    CheckBox8.Checked = datenfeld(15)
-                    CheckBox9.Checked = datenfeld(16)
-                    CheckBox10.Checked = datenfeld(17)
-                    CheckBox11.Checked = datenfeld(18)
-                    CheckBox12.Checked = datenfeld(19)
-                    CheckBox13.Checked = datenfeld(20)
-                    CheckBox14.Checked = datenfeld(21)
-                    TextBoxDatum1.Text = datenfeld(22)
-                    TextBoxNächsteWartung.Text = datenfeld(23)
-                    TextBoxArbeiter.Text = datenfeld(24)
-
-                    zeilenumbruchkommentar = datenfeld(25)
-                    ' This reverses the escaping in speichern and turns each "\" back into a line
-                    ' break.
-                    zeilenumbruchkommentar = zeilenumbruchkommentar.Replace("\", Environment.NewLine)
-
-                    TextBoxKommentar.Text = zeilenumbruchkommentar
-
-                    zeilennummerceb1 = datenfeld(26)
-                    zeilennummerceb2 = datenfeld(27)
-                    zeilennummerceb3 = datenfeld(28)
-                    zeilennummerceb4 = datenfeld(29)
-                    zeilennummerceb5 = datenfeld(30)
-                    zeilennummerceb6 = datenfeld(31)
-                    zeilennummerceb7 = datenfeld(32)
-
-                    TextBox1.Text = datenfeld(33)
-                    TextBox2.Text = datenfeld(34)
-                    TextBox3.Text = datenfeld(35)
-                    TextBox4.Text = datenfeld(36)
-                    TextBox5.Text = datenfeld(37)
-                    TextBox6.Text = datenfeld(38)
-                    TextBox7.Text = datenfeld(39)
-
-                    Dim d As DirectoryInfo = My.Computer.FileSystem.GetDirectoryInfo(My.Application.Info.DirectoryPath + "\wartungsdaten")
-                    Dim s As String = ""
-                    Dim qq As String = d.LastAccessTime.Ticks
-                    Dim zz As String
-                    zz = qq.GetHashCode
-
-                    My.Settings.hashwertlistewartung = zz
-                    My.Settings.Save()   '///save()
-
-                End If
-            Next
-            ' Selections are set after the loop, so the lists filled by maschinexlesen must already
-            ' hold at least index + 1 items. Without a matching line, all seven stay at -1, which
-            ' clears the selection.
-            ComboBox1.SelectedIndex = zeilennummerceb1
-            ComboBox2.SelectedIndex = zeilennummerceb2
-            ComboBox3.SelectedIndex = zeilennummerceb3
-            ComboBox4.SelectedIndex = zeilennummerceb4
-            ComboBox5.SelectedIndex = zeilennummerceb5
-            ComboBox6.SelectedIndex = zeilennummerceb6
-            ComboBox7.SelectedIndex = zeilennummerceb7
+            ' Every line whose field 0 matches is applied in turn, so with duplicate keys the last
+            ' matching line wins.
+            If nullfeld = suchnull Then
+                ' These fields hold "True" or "False" from Boolean.ToString and are converted back
+                ' to Boolean here.
+                RadioButtonWartung.Checked = datenfeld(1)
+                RadioButtonGereinigt.Checked = datenfeld(2)
+                RadioButtonAtGebraucht.Checked = datenfeld(3)
+                RadioButtonAtNeu.Checked = datenfeld(4)
+                RadioButtonReperatur.Checked = datenfeld(5)
+                RadioButtonX.Checked = datenfeld(6)
+                RadioButtonY.Checked = datenfeld(7)
 
 
-        Finally
-            istreamreader.Close()
-        End Try
+                CheckBox1.Checked = datenfeld(8)
+                CheckBox2.Checked = datenfeld(9)
+                CheckBox3.Checked = datenfeld(10)
+                CheckBox4.Checked = datenfeld(11)
+                CheckBox5.Checked = datenfeld(12)
+                CheckBox6.Checked = datenfeld(13)
+                CheckBox7.Checked = datenfeld(14)
+                CheckBox8.Checked = datenfeld(15)
+                CheckBox9.Checked = datenfeld(16)
+                CheckBox10.Checked = datenfeld(17)
+                CheckBox11.Checked = datenfeld(18)
+                CheckBox12.Checked = datenfeld(19)
+                CheckBox13.Checked = datenfeld(20)
+                CheckBox14.Checked = datenfeld(21)
+                TextBoxDatum1.Text = datenfeld(22)
+                TextBoxNächsteWartung.Text = datenfeld(23)
+                TextBoxArbeiter.Text = datenfeld(24)
+
+                zeilenumbruchkommentar = datenfeld(25)
+                ' This reverses the escaping in speichern and turns each "\" back into a line
+                ' break.
+                zeilenumbruchkommentar = zeilenumbruchkommentar.Replace("\", Environment.NewLine)
+
+                TextBoxKommentar.Text = zeilenumbruchkommentar
+
+                zeilennummerceb1 = datenfeld(26)
+                zeilennummerceb2 = datenfeld(27)
+                zeilennummerceb3 = datenfeld(28)
+                zeilennummerceb4 = datenfeld(29)
+                zeilennummerceb5 = datenfeld(30)
+                zeilennummerceb6 = datenfeld(31)
+                zeilennummerceb7 = datenfeld(32)
+
+                TextBox1.Text = datenfeld(33)
+                TextBox2.Text = datenfeld(34)
+                TextBox3.Text = datenfeld(35)
+                TextBox4.Text = datenfeld(36)
+                TextBox5.Text = datenfeld(37)
+                TextBox6.Text = datenfeld(38)
+                TextBox7.Text = datenfeld(39)
+
+                Dim d As DirectoryInfo = My.Computer.FileSystem.GetDirectoryInfo(My.Application.Info.DirectoryPath + "\wartungsdaten")
+                Dim s As String = ""
+                Dim qq As String = d.LastAccessTime.Ticks
+                Dim zz As String
+                zz = qq.GetHashCode
+
+                My.Settings.hashwertlistewartung = zz
+                My.Settings.Save()   '///save()
+
+            End If
+        Next
+        ' Selections are set after the loop, so the lists filled by maschinexlesen must already
+        ' hold at least index + 1 items. Without a matching line, all seven stay at -1, which
+        ' clears the selection.
+        ComboBox1.SelectedIndex = zeilennummerceb1
+        ComboBox2.SelectedIndex = zeilennummerceb2
+        ComboBox3.SelectedIndex = zeilennummerceb3
+        ComboBox4.SelectedIndex = zeilennummerceb4
+        ComboBox5.SelectedIndex = zeilennummerceb5
+        ComboBox6.SelectedIndex = zeilennummerceb6
+        ComboBox7.SelectedIndex = zeilennummerceb7
+
+
+        istreamreader.Close()
     End Sub
 
     Private Sub ButtonSpeichern_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonSpeichern.Click
