@@ -228,10 +228,6 @@ Partial Public Class Form1
                 sr1 = My.Computer.FileSystem.OpenTextFileWriter(My.Application.Info.DirectoryPath & "\temp.txt", False, System.Text.Encoding.Default)
                 sr1.Write(text5)
                 sr1.Close()
-                ' The export is deleted as soon as it is safely in temp.txt, so a failure in the
-                ' conversion below cannot lead to the same records being appended twice on the
-                ' next run.
-                My.Computer.FileSystem.DeleteFile(dateipfadpostenpowertrans)
                 Dim ergebnisposten0 As String
                 ergebnisposten0 = ""
                 If My.Computer.FileSystem.FileExists(My.Application.Info.DirectoryPath & "\temp.txt") Then
@@ -239,6 +235,10 @@ Partial Public Class Form1
                 Else
                     Exit Sub
                 End If
+                ' The export is deleted only once all its lines are converted: a line that cannot
+                ' be converted leaves it in place for the next run, and as nothing is appended
+                ' before this point, no record is appended twice.
+                My.Computer.FileSystem.DeleteFile(dateipfadpostenpowertrans)
 
                 neuerdatensatzPT = ergebnisposten0
                 postenpowertrans = ergebnisposten0
@@ -322,7 +322,6 @@ Partial Public Class Form1
                 sr4 = My.Computer.FileSystem.OpenTextFileWriter(My.Application.Info.DirectoryPath & "\tempF.txt", False, System.Text.Encoding.Default)
                 sr4.Write(text5)
                 sr4.Close()
-                My.Computer.FileSystem.DeleteFile(dateipfadfehlerpowertrans)
                 Dim ergebnisfehler0 As String
                 ergebnisfehler0 = ""
                 If My.Computer.FileSystem.FileExists(My.Application.Info.DirectoryPath & "\tempF.txt") Then
@@ -332,6 +331,8 @@ Partial Public Class Form1
                 Else
                     Exit Sub
                 End If
+                ' As with batches, the export is deleted only once all its lines are converted.
+                My.Computer.FileSystem.DeleteFile(dateipfadfehlerpowertrans)
 
                 ' The month is not zero-padded, so March gives "3.<year>" and the file name
                 ' differs from a padded one.
@@ -378,35 +379,36 @@ Partial Public Class Form1
         Dim textdatenbank As String
         Dim dec1 As String
         Dim i As Integer = 0
-        For i = 0 To 10000
+        Try
+            For i = 0 To 10000
 
-            textdatenbank = srorginal.ReadLine
-            ' ReadLine returns Nothing at end of file, which VB treats as equal to "",
-            ' so the loop ends at the first blank line or at end of file, and after at
-            ' most 10001 lines.
-            If textdatenbank = "" Then Exit For
-            ' Each line loses its first 10 characters. A line shorter than 10 + kopfbreite
-            ' characters (42 for batches, 30 for faults) throws here or below; the caller's catch
-            ' records the error, and because the export is already deleted, its data then remains
-            ' only in temp.txt or tempF.txt until the next run overwrites it.
-            textdatenbank = textdatenbank.Remove(0, 10)
-            ' These four pairs are UTF-8 umlauts and ß read with the ANSI code page;
-            ' mapping them back keeps names readable in the ANSI log files.
-            textdatenbank = textdatenbank.Replace("Ã¤", "ä")
-            textdatenbank = textdatenbank.Replace("Ã¼", "ü")
-            textdatenbank = textdatenbank.Replace("Ã¶", "ö")
-            textdatenbank = textdatenbank.Replace("ÃŸ", "ß")
-            ' Only the first kopfbreite characters, the fixed-width leading fields, have
-            ' spaces turned into commas; the rest of the line keeps its spaces. A
-            ' 60-character batch line after the trim keeps its last 28 characters untouched.
-            dec1 = textdatenbank.Substring(0, kopfbreite)
-            dec1 = dec1.Replace(" ", ",")
-            textdatenbank = textdatenbank.Remove(0, kopfbreite)
-            textdatenbank = dec1 & textdatenbank
-            ergebnis = ergebnis & textdatenbank & System.Environment.NewLine
-        Next
-
-        srorginal.Close()
+                textdatenbank = srorginal.ReadLine
+                ' ReadLine returns Nothing at end of file, which VB treats as equal to "",
+                ' so the loop ends at the first blank line or at end of file, and after at
+                ' most 10001 lines.
+                If textdatenbank = "" Then Exit For
+                ' Each line loses its first 10 characters. A line shorter than 10 + kopfbreite
+                ' characters (42 for batches, 30 for faults) throws here or below; the file is closed
+                ' and the caller gets the error (the batch and fault copies keep their export).
+                textdatenbank = textdatenbank.Remove(0, 10)
+                ' These four pairs are UTF-8 umlauts and ß read with the ANSI code page;
+                ' mapping them back keeps names readable in the ANSI log files.
+                textdatenbank = textdatenbank.Replace("Ã¤", "ä")
+                textdatenbank = textdatenbank.Replace("Ã¼", "ü")
+                textdatenbank = textdatenbank.Replace("Ã¶", "ö")
+                textdatenbank = textdatenbank.Replace("ÃŸ", "ß")
+                ' Only the first kopfbreite characters, the fixed-width leading fields, have
+                ' spaces turned into commas; the rest of the line keeps its spaces. A
+                ' 60-character batch line after the trim keeps its last 28 characters untouched.
+                dec1 = textdatenbank.Substring(0, kopfbreite)
+                dec1 = dec1.Replace(" ", ",")
+                textdatenbank = textdatenbank.Remove(0, kopfbreite)
+                textdatenbank = dec1 & textdatenbank
+                ergebnis = ergebnis & textdatenbank & System.Environment.NewLine
+            Next
+        Finally
+            srorginal.Close()
+        End Try
         Return ergebnis
     End Function
 End Class

@@ -24,11 +24,12 @@ Partial Public Class Form1
             Dim datum As Object = Today
             Dim backuptag As Object = Weekday(datum, vbSunday)
             Dim backuptagstring As String = backuptag
-            ' Sunday gives 1, so datum1 becomes the following Monday and tag6 the Sunday after it.
-            ' Monday to Saturday step back to this week's Monday; for example Thursday (5) gives
-            ' -3. Only the Sunday value is used, because every other day exits below.
+            ' Sunday gives 1 and steps back six days, so datum1 is the Monday of the week ending
+            ' today and tag6 is today. Monday to Saturday step back to this week's Monday; for
+            ' example Thursday (5) gives -3. Only the Sunday value is used, because every other
+            ' day exits below.
             If backuptag = 1 Then
-                abstand = 1
+                abstand = -6
             End If
             If backuptag = 2 Then
                 abstand = 0

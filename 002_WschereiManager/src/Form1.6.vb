@@ -83,13 +83,16 @@ Partial Public Class Form1
                 Dim lastmonat As Integer = Today.Month - 1
                 If Today.Month = 1 Then lastmonat = 12
 
-                zielliste = ordnerbackup & "postenliste" & kalenderjahr.ToString & "\" & lastmonat.ToString & "." & kalenderjahr.ToString & ".txt"
-                My.Computer.FileSystem.CopyFile(dateipfadposten & lastmonat.ToString & "." & kalenderjahr.ToString & ".txt", zielliste, True)
-                ' This copy does not raise statusbackupfälligkeit, so on its own it produces no
-                ' record in datensatzlogdatei.
-                backupzeiten = backupzeiten + Environment.NewLine + beschriftungstext(49).ToString + jetzt.ToString
+                zielliste = ordnerbackup & "\postenliste" & kalenderjahr.ToString & "\" & lastmonat.ToString & "." & kalenderjahr.ToString & ".txt"
+                ' A month without batches has no list; the copy is skipped then, as for the other targets.
+                If My.Computer.FileSystem.FileExists(dateipfadposten & lastmonat.ToString & "." & kalenderjahr.ToString & ".txt") Then
+                    My.Computer.FileSystem.CopyFile(dateipfadposten & lastmonat.ToString & "." & kalenderjahr.ToString & ".txt", zielliste, True)
+                    ' This copy does not raise statusbackupfälligkeit, so on its own it produces no
+                    ' record in datensatzlogdatei.
+                    backupzeiten = backupzeiten + Environment.NewLine + beschriftungstext(49).ToString + jetzt.ToString
 
-                PictureBox4.Visible = True
+                    PictureBox4.Visible = True
+                End If
             End If
         End If
 
@@ -256,8 +259,9 @@ Partial Public Class Form1
         ' logdaten4.2025.log.
         Dim monatstagbackuplog As String = jetzt.Month.ToString & "." & jetzt.Year.ToString
 
-        ' Runs only on the first day of a quarter.
-        If statusbackuplog = True And heutquartalsanfang = True Then
+        ' Runs only on the first day of a quarter, and only once: a later run that day (after a
+        ' restart) would overwrite the quarter's backup with the new log.
+        If statusbackuplog = True And heutquartalsanfang = True And Not My.Computer.FileSystem.FileExists(ordnerbackup & "\logdaten" & monatstagbackuplog & ".log") Then
             ' The copy must come before the delete, or the log would be lost.
             My.Computer.FileSystem.CopyFile(My.Application.Info.DirectoryPath & "\logdaten.log", ordnerbackup & "\logdaten" & monatstagbackuplog & ".log", True)
             My.Computer.FileSystem.DeleteFile(My.Application.Info.DirectoryPath & "\logdaten.log")

@@ -243,7 +243,8 @@ Partial Public Class Form1
                 Else
                     spr = My.Settings.beschriftungdeutsch
                 End If
-                Dim pieces As Array = spr.Split(Environment.NewLine)
+                ' The stored texts may break their lines with CR LF or with LF alone.
+                Dim pieces As Array = spr.Split(New String() {vbCrLf, vbLf}, StringSplitOptions.None)
                 For zaehler1 = 0 To pieces.Length - 1
                     beschriftungstext(zaehler1) = pieces(zaehler1)
                     If beschriftungstext(zaehler1) = "" Then
@@ -386,6 +387,7 @@ Partial Public Class Form1
     Private Sub Timerjsdatei_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timerjsdatei.Tick
         If zeittimerjs < 1 Then
             Timerjsdatei.Enabled = False
+            Exit Sub
         End If
         Timerjsdatei.Interval = zeittimerjs
         jserstellen()

@@ -262,7 +262,8 @@ Partial Public Class Form1
         Dim sprache As String
         sprache = My.MySettings.Default.beschriftungenglisch
 
-        Dim parts As Array = sprache.Split(New Char() {Environment.NewLine})
+        ' The stored texts may break their lines with CR LF or with LF alone.
+        Dim parts As Array = sprache.Split(New String() {vbCrLf, vbLf}, StringSplitOptions.None)
         Dim i As Integer
 
         i = 0
@@ -295,7 +296,7 @@ Partial Public Class Form1
         sprache = My.MySettings.Default.beschriftungdeutsch
         Dim beschrifutngdeutsch As String = sprache.ToString
 
-        Dim parts As Array = beschrifutngdeutsch.Split(New Char() {Environment.NewLine})
+        Dim parts As Array = beschrifutngdeutsch.Split(New String() {vbCrLf, vbLf}, StringSplitOptions.None)
         Dim i As Integer
 
         i = 0

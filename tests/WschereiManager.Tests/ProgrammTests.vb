@@ -122,13 +122,16 @@ Public Class ProgrammTests
         Assert.Equal(10, File.ReadAllLines(stMonat).Length)
         Assert.Equal(5, File.ReadAllLines(tag).Length)
 
-        ' A line shorter than 42 characters ends the run: nothing is appended, the export stays in temp.txt.
+        ' A line shorter than 42 (faults: 30) characters ends the run: nothing is appended, the export stays for the next run.
         File.WriteAllLines(f.dateipfadpostenpowertrans, {File.ReadAllLines(Datei("stubs", "ProcFile.bak"))(0), "000004720 14.12.2026 07:20:11"})
+        File.WriteAllLines(f.dateipfadfehlerpowertrans, {"000000818 14.12.2026 07:21:00"})
         S.fehlermeldungen = ""
         f.powertranscsv = False
-        f.kopierepostenausBAKordner()
+        f.postenundfehlerkopieren()
         Assert.Equal(5, File.ReadAllLines(tag).Length)
-        Assert.Contains("07:20:11", File.ReadAllText(Datei("temp.txt")))
+        Assert.Contains("07:20:11", File.ReadAllText(f.dateipfadpostenpowertrans))
+        Assert.Contains("07:21:00", File.ReadAllText(f.dateipfadfehlerpowertrans))
+        Assert.Equal(10, File.ReadAllLines(stMonat).Length)
         Assert.Contains("kopiere Posten", S.fehlermeldungen)
     End Sub
 
@@ -226,8 +229,8 @@ Public Class ProgrammTests
         Dim f As Form1 = Hauptfenster()
         Dim ziel = Datei("sicherung")
         If Directory.Exists(ziel) Then Directory.Delete(ziel, True)
-        ' cart list and maintenance weekly, list 1 and database monthly, log quarterly, month's batch list on
-        f.backupeinstellungen = "True,True,False,False,True,False,True,False,True,True,False,False,True,False,True,False,False,True," & App & "\sicherung\,True"
+        ' cart list and maintenance weekly, list 1 and database monthly, log quarterly, month's batch list on; a folder without closing separator
+        f.backupeinstellungen = "True,True,False,False,True,False,True,False,True,True,False,False,True,False,True,False,False,True," & App & "\sicherung,True"
         f.dateipfadwagenliste = App & "\wagenliste\"
         f.dateipfadposten = App & "\postenliste\"
         File.WriteAllText(Datei("wagenliste", "2026.txt"), "Wagen 2026")
@@ -256,6 +259,16 @@ Public Class ProgrammTests
         Assert.True(Directory.Exists(Path.Combine(ziel, "datenbank2026")))
         Assert.Equal("log", File.ReadAllText(Path.Combine(ziel, "logdaten10.2026.log")))
         Assert.False(File.Exists(Datei("logdaten.log")))
+
+        ' Started again that day: the quarter's log backup stays. A first of the month without batches backs up the rest.
+        File.WriteAllText(Datei("logdaten.log"), "neu")
+        File.Delete(Datei("postenliste", monatsliste))
+        Directory.Delete(Path.Combine(ziel, "waschmittelliste2026"), True)
+        f.backupja = True
+        f.datensicherung()
+        Assert.Equal("log", File.ReadAllText(Path.Combine(ziel, "logdaten10.2026.log")))
+        Assert.Equal("neu", File.ReadAllText(Datei("logdaten.log")))
+        Assert.True(File.Exists(Path.Combine(ziel, "waschmittelliste2026", "2026.txt")))
     End Sub
 
     <Fact>
@@ -294,12 +307,19 @@ Public Class ProgrammTests
         f.postenpowertrans = ""
         f.jserstellen()
         Assert.False(File.Exists(Datei("js", "daten.js")))
+
+        ' An interval below 1 stops the timer at its tick.
+        f.zeittimerjs = "0"
+        f.Timerjsdatei.Enabled = True
+        f.Timerjsdatei.GetType().GetMethod("OnTick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f.Timerjsdatei, {EventArgs.Empty})
+        Assert.False(f.Timerjsdatei.Enabled)
     End Sub
 
     <Fact>
     Public Sub Sprache_Englisch_und_zurueck()
+        ' Texts loaded from a language pack break their lines with CR LF.
         For Each name In {"beschriftungenglisch", "beschriftungdeutsch"}
-            S(name) = S.Properties(name).DefaultValue
+            S(name) = CStr(S.Properties(name).DefaultValue).Replace(vbLf, vbCrLf)
         Next
         S.nameliste1 = "Chemie"
         Dim f As Form1 = Hauptfenster()
@@ -314,6 +334,9 @@ Public Class ProgrammTests
         Assert.Equal({"Menü", "Ansicht", "Hilfe", "Chemie"}, {f.MenüToolStripMenuItem.Text, f.ToolStripMenuItem1.Text, f.InfoToolStripMenuItem.Text, f.ToolStripMenuItem6.Text})
         Assert.False(S.anderesprache)
         S.nameliste1 = "Liste 1"
+        For Each name In {"beschriftungenglisch", "beschriftungdeutsch"}
+            S(name) = S.Properties(name).DefaultValue
+        Next
     End Sub
 
     <Fact>
