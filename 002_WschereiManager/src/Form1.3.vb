@@ -47,8 +47,8 @@ Partial Public Class Form1
         Do
             Dim zeile As Object
             ' ReadLine returns Nothing at end of file, and Nothing = "" is True, so blank lines
-            ' and reads past the end both skip to the counter. The loop always runs 1001 times, so
-            ' lines after the 1001st are never read.
+            ' skip to the counter. The loop runs to the end of the file, so the rewrite in
+            ' meldungensortieren keeps every line.
             zeile = logdatei7.ReadLine
 
             If zeile = "" Then
@@ -58,14 +58,13 @@ Partial Public Class Form1
             Dim aufteilen As Object = zeile.Split(",")
             datumzeitfeld1 = aufteilen(0)
             datumzeitmeldung = datumzeitfeld1
-            ' An entry dated exactly at jetzt is neither future nor current, and it is not counted
-            ' in either total.
+            ' An entry dated exactly at jetzt is current (due), so the rewrite keeps it.
             If datumzeitfeld1 > jetzt Then
                 meldungenzukunft = meldungenzukunft + zeile + Environment.NewLine
 
             End If
 
-            If datumzeitfeld1 < jetzt Then
+            If datumzeitfeld1 <= jetzt Then
                 meldungenaktuell = meldungenaktuell + zeile + Environment.NewLine
 
             End If
@@ -87,14 +86,14 @@ Partial Public Class Form1
                 anzahlmeldungenz = anzahlmeldungenz + 1
 
             End If
-            If datumzeitfeld1 < jetzt Then
+            If datumzeitfeld1 <= jetzt Then
                 anzahlmeldungena = anzahlmeldungena + 1
 
             End If
 
 nullzeile4:
             zeilengesamt = zeilengesamt + 1
-        Loop While zeilengesamt <= 1000
+        Loop Until logdatei7.EndOfStream
         logdatei7.Close()
 
         ' Due entries are rescheduled and shown only once schleife1 has passed 1. The counter is

@@ -149,7 +149,6 @@ Partial Public Class Form1
             Dim jahrX As String = backupbeginn2.Year
 
             Dim backupmonatjahr As String = monatX & "." & jahrX
-            MsgBox(My.Application.Info.DirectoryPath & "\postenliste\" & backupmonatjahr & ".txt")
             If My.Computer.FileSystem.FileExists(My.Application.Info.DirectoryPath & "\postenliste\" & backupmonatjahr & ".txt") = True Then
 
 
@@ -157,10 +156,10 @@ Partial Public Class Form1
                 inhalt1 = readfile.ReadToEnd()
                 readfile.Close()
 
-                ' The target uses today's year, so a run on the first of January files December
-                ' into the new year. No separator is added, so dateipfadposten has to end with
-                ' one.
-                writefile = My.Computer.FileSystem.OpenTextFileWriter(dateipfadposten & jahr & ".txt", True, System.Text.Encoding.Default)
+                ' The target uses the archived month's year, so a run on the first of January
+                ' files December into the year it belongs to. No separator is added, so
+                ' dateipfadposten has to end with one.
+                writefile = My.Computer.FileSystem.OpenTextFileWriter(dateipfadposten & jahrX & ".txt", True, System.Text.Encoding.Default)
                 writefile.Write(inhalt1)
                 writefile.Close()
                 PictureBox4.Size = New Size(22, 19)
@@ -173,7 +172,7 @@ Partial Public Class Form1
                 inhalt2 = readfile2.ReadToEnd()
                 readfile2.Close()
 
-                writefile2 = My.Computer.FileSystem.OpenTextFileWriter(My.Application.Info.DirectoryPath & "\stoerungen\" & datum.year.ToString & ".txt", True, System.Text.Encoding.Default)
+                writefile2 = My.Computer.FileSystem.OpenTextFileWriter(My.Application.Info.DirectoryPath & "\stoerungen\" & jahrX & ".txt", True, System.Text.Encoding.Default)
                 writefile2.Write(inhalt2)
                 writefile2.Close()
                 PictureBox4.Size = New Size(22, 19)

@@ -485,9 +485,9 @@ Partial Public Class Form1
     End Sub
 
     Private Sub TransparenzAnToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TransparenzAnToolStripMenuItem.Click
-        ' Each click lowers the opacity by 0.1, for example 1 → 0.9 → 0.8. TransparenzAus resets
-        ' both tri and the opacity to 1.
-        tri -= 0.1
+        ' Each click lowers the opacity by 0.1, for example 1 → 0.9 → 0.8, down to 0.2, so the
+        ' window and its menu stay visible. TransparenzAus resets both tri and the opacity to 1.
+        If tri > 0.25 Then tri -= 0.1
         Dim wert As String = tri
         Me.Opacity = wert
     End Sub
