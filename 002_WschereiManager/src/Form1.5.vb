@@ -149,6 +149,7 @@ Partial Public Class Form1
             Dim jahrX As String = backupbeginn2.Year
 
             Dim backupmonatjahr As String = monatX & "." & jahrX
+            MsgBox(My.Application.Info.DirectoryPath & "\postenliste\" & backupmonatjahr & ".txt")
             If My.Computer.FileSystem.FileExists(My.Application.Info.DirectoryPath & "\postenliste\" & backupmonatjahr & ".txt") = True Then
 
 

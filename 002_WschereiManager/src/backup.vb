@@ -166,6 +166,10 @@ Public Class backup
 
         sw.Close()
 
+        ' Raised a second time, unwrapped; for example 3 becomes 4 in the file, and the copy is
+        ' named config5.txt.
+        If Form1.statusbackupconfig = True Then Form1.configidnummer += 1
+
         ' The copy runs only after sw.Close, so the whole file is copied; an older copy of the same
         ' number is overwritten.
         If Form1.statusbackupconfig = True Then My.Computer.FileSystem.CopyFile(My.Application.Info.DirectoryPath + "\config.txt", Form1.ordnerbackup + "\configurationsdateien\config" + Form1.configidnummer.ToString + ".txt", True)
