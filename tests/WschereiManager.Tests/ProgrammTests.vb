@@ -143,7 +143,8 @@ Public Class ProgrammTests
         f.powertranscsv = False
         f.kopierestörungenausBAKordner()
         Assert.True(f.PictureBox5.Visible)
-        Dim meldung = MitMeldungen(Sub() Klick(f.PictureBox5)).Single()
+        ' Only the notice's box is looked at (the main window's timers may show their own).
+        Dim meldung = MitMeldungen(Sub() Klick(f.PictureBox5)).Single(Function(m) m.StartsWith(f.beschriftungstext(40)))
         Assert.StartsWith(f.beschriftungstext(40) & Environment.NewLine & "14.12.2026,06:41:17,E042,Kammer 3,", meldung)
         Assert.Equal(6, meldung.Split({Environment.NewLine}, StringSplitOptions.RemoveEmptyEntries).Length)
         Assert.False(f.PictureBox5.Visible)
@@ -153,7 +154,7 @@ Public Class ProgrammTests
         f.powertranscsv = True
         f.kopierestörungenausBAKordner()
         Assert.True(f.PictureBox5.Visible)
-        Assert.Equal({f.beschriftungstext(40) & Environment.NewLine & File.ReadAllText(Datei("stubs", "errFile.bak"))}, MitMeldungen(Sub() Klick(f.PictureBox5)))
+        Assert.Equal({f.beschriftungstext(40) & Environment.NewLine & File.ReadAllText(Datei("stubs", "errFile.bak"))}, MitMeldungen(Sub() Klick(f.PictureBox5)).Where(Function(m) m.StartsWith(f.beschriftungstext(40))))
     End Sub
 
     <Fact>
