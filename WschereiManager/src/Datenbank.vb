@@ -328,10 +328,10 @@ Public Class Datenbank
             ' This always uses the fixed folder "datenbank" under the application directory, not
             ' dateipfaddatenbank. It runs only while datenbankmanipuliert is False.
             Dim dir As System.IO.DirectoryInfo = My.Computer.FileSystem.GetDirectoryInfo(My.Application.Info.DirectoryPath & "\datenbank")
-            Dim hinweis As String = dir.LastAccessTime.Ticks
+            Dim zugriffsticks As String = dir.LastAccessTime.Ticks
             ' The string of ticks is hashed, and the hash is converted back to text to store in
             ' the setting.
-            Dim hashwertaktuell As String = hinweis.GetHashCode
+            Dim hashwertaktuell As String = zugriffsticks.GetHashCode
             My.Settings.hashwertdatenbank = hashwertaktuell
             My.Settings.Save()
         End If

@@ -29,10 +29,10 @@ Public Class NeueMaschine
     ''' </summary>
     Public Shared Sub hashwertspeichern()
         Dim d As IO.DirectoryInfo = My.Computer.FileSystem.GetDirectoryInfo(My.Application.Info.DirectoryPath + "\wartungsdaten")
-        Dim qq As String = d.LastAccessTime.Ticks
-        Dim zz As String
-        zz = qq.GetHashCode
-        My.Settings.hashwertlistewartung = zz
+        Dim zugriffsticks As String = d.LastAccessTime.Ticks
+        Dim hashwert As String
+        hashwert = zugriffsticks.GetHashCode
+        My.Settings.hashwertlistewartung = hashwert
         My.Settings.Save()
     End Sub
 

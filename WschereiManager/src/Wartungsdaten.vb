@@ -35,14 +35,13 @@ Public Class Wartungsdaten
         ' so the next check compares against the state this form left.
         If My.Settings.manipulationprüfen = True Then
             Dim d As DirectoryInfo = My.Computer.FileSystem.GetDirectoryInfo(My.Application.Info.DirectoryPath + "\wartungsdaten")
-            Dim s As String = ""
             ' The ticks are turned into a string first, so the hash is taken from that string, not
             ' from the number.
-            Dim qq As String = d.LastAccessTime.Ticks
-            Dim zz As String
-            zz = qq.GetHashCode
+            Dim zugriffsticks As String = d.LastAccessTime.Ticks
+            Dim hashwert As String
+            hashwert = zugriffsticks.GetHashCode
 
-            If My.Settings.hashwertlistewartung = zz Then
+            If My.Settings.hashwertlistewartung = hashwert Then
 
             Else
 
@@ -50,14 +49,14 @@ Public Class Wartungsdaten
 
             End If
 
-            If My.Settings.hashwertlistewartung = zz Then
+            If My.Settings.hashwertlistewartung = hashwert Then
 
             Else
 
                 BackColor = Color.Red
 
             End If
-            If My.Settings.hashwertlistewartung = zz Then
+            If My.Settings.hashwertlistewartung = hashwert Then
 
             Else
 
@@ -66,7 +65,7 @@ Public Class Wartungsdaten
             End If
             ' Return comes last so that the label, red background and disabled menu are all
             ' applied before the index is skipped. Moving it up would drop those signals.
-            If My.Settings.hashwertlistewartung = zz Then
+            If My.Settings.hashwertlistewartung = hashwert Then
 
             Else
 
@@ -74,7 +73,7 @@ Public Class Wartungsdaten
 
             End If
             ' This is only reached on a match, because a mismatch has already returned.
-            If My.Settings.hashwertlistewartung = zz Then
+            If My.Settings.hashwertlistewartung = hashwert Then
 
                 PictureBox1.Visible = True   '//OK
 
@@ -157,14 +156,13 @@ Public Class Wartungsdaten
             'hashwert
 
             Dim dd As DirectoryInfo = My.Computer.FileSystem.GetDirectoryInfo(My.Application.Info.DirectoryPath + "\wartungsdaten")
-            Dim s As String = ""
-            Dim qq As String = dd.LastAccessTime.Ticks
-            Dim zz As String
-            zz = qq.GetHashCode
+            Dim zugriffsticks As String = dd.LastAccessTime.Ticks
+            Dim hashwert As String
+            hashwert = zugriffsticks.GetHashCode
 
             ' The stored hash is refreshed after reading so that this access does not count as a
             ' change on the next check.
-            My.Settings.hashwertlistewartung = zz
+            My.Settings.hashwertlistewartung = hashwert
             My.Settings.Save()   '///save()
         End If
 
@@ -368,12 +366,11 @@ Public Class Wartungsdaten
         reader.Close()
 
         Dim d As DirectoryInfo = My.Computer.FileSystem.GetDirectoryInfo(My.Application.Info.DirectoryPath + "\wartungsdaten")
-        Dim s1 As String = ""
-        Dim qq As String = d.LastAccessTime.Ticks
-        Dim zz As String
-        zz = qq.GetHashCode
+        Dim zugriffsticks As String = d.LastAccessTime.Ticks
+        Dim hashwert As String
+        hashwert = zugriffsticks.GetHashCode
 
-        My.Settings.hashwertlistewartung = zz
+        My.Settings.hashwertlistewartung = hashwert
         My.Settings.Save()   '///save()
 
 
@@ -420,12 +417,11 @@ Public Class Wartungsdaten
         ' The hash is refreshed after writing so that this save does not count as a change on the
         ' next check.
         Dim d As DirectoryInfo = My.Computer.FileSystem.GetDirectoryInfo(My.Application.Info.DirectoryPath + "\wartungsdaten")
-        Dim s As String = ""
-        Dim qq As String = d.LastAccessTime.Ticks
-        Dim zz As String
-        zz = qq.GetHashCode
+        Dim zugriffsticks As String = d.LastAccessTime.Ticks
+        Dim hashwert As String
+        hashwert = zugriffsticks.GetHashCode
 
-        My.Settings.hashwertlistewartung = zz
+        My.Settings.hashwertlistewartung = hashwert
         My.Settings.Save()   '///save()
 
         MsgBox("Daten von " + namemaschine + " gespeichert!")
@@ -591,12 +587,11 @@ Public Class Wartungsdaten
                 TextBox7.Text = datenfeld(39)
 
                 Dim d As DirectoryInfo = My.Computer.FileSystem.GetDirectoryInfo(My.Application.Info.DirectoryPath + "\wartungsdaten")
-                Dim s As String = ""
-                Dim qq As String = d.LastAccessTime.Ticks
-                Dim zz As String
-                zz = qq.GetHashCode
+                Dim zugriffsticks As String = d.LastAccessTime.Ticks
+                Dim hashwert As String
+                hashwert = zugriffsticks.GetHashCode
 
-                My.Settings.hashwertlistewartung = zz
+                My.Settings.hashwertlistewartung = hashwert
                 My.Settings.Save()   '///save()
 
             End If
