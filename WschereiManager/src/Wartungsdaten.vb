@@ -142,16 +142,16 @@ Public Class Wartungsdaten
 
             ' abzugzeile is the machine count minus one, so 2 shows 3 and 0 shows 1. Values below
             ' 0, an empty or new index, show 0.
-            Dim ww = CInt(abzugzeile)
-            If ww < 0 Then
-                ww = 0
+            Dim anzahlmaschinen = CInt(abzugzeile)
+            If anzahlmaschinen < 0 Then
+                anzahlmaschinen = 0
             Else
-                ww = ww + 1
+                anzahlmaschinen = anzahlmaschinen + 1
             End If
 
             'frame
 
-            Label3.Text = ww
+            Label3.Text = anzahlmaschinen
 
             'hashwert
 
@@ -211,13 +211,13 @@ Public Class Wartungsdaten
 
         '///'feld1, wenn eine leere Zeile erreicht ende
 
-        Dim auxwerte As Object
+        Dim indexzeile As Object
         Dim reader As System.IO.StreamReader = My.Computer.FileSystem.OpenTextFileReader(Form1.dateipfadwartungsdaten + "\indexmaschinen.txt", System.Text.Encoding.Default)
 
         Dim ind As Integer = 0
         For ind = 0 To 1000
-            auxwerte = reader.ReadLine()
-            If auxwerte = "" Then
+            indexzeile = reader.ReadLine()
+            If indexzeile = "" Then
                 Exit For
             End If
 
@@ -225,7 +225,7 @@ Public Class Wartungsdaten
             ' title, 10-16 CheckBox8-14 captions, 17 GroupBox3 title, 18-24 dot-separated option
             ' lists for ComboBox1-7. A row needs at least 25 fields. If no row matches, the
             ' captions come from the last row read.
-            beschriftungfeldx = auxwerte.Split(",")
+            beschriftungfeldx = indexzeile.Split(",")
 
             If beschriftungfeldx(0) = namemaschine Then
                 Exit For
@@ -692,23 +692,23 @@ Public Class Wartungsdaten
 
     Private Sub PrintDocument1_PrintPage(ByVal sender As System.Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocument1.PrintPage
         Dim ausgabe As String = ""
-        Dim Grupbox2textx As String = "keine Auswahl"
+        Dim auswahl As String = "keine Auswahl"
 
         ' The radio buttons share GroupBox1, so at most one of them is checked. With none checked,
         ' "keine Auswahl" is printed.
-        If RadioButtonWartung.Checked = True Then Grupbox2textx = RadioButtonWartung.Text
-        If RadioButtonGereinigt.Checked = True Then Grupbox2textx = RadioButtonGereinigt.Text
-        If RadioButtonAtGebraucht.Checked = True Then Grupbox2textx = RadioButtonAtGebraucht.Text
-        If RadioButtonAtNeu.Checked = True Then Grupbox2textx = RadioButtonAtNeu.Text
-        If RadioButtonReperatur.Checked = True Then Grupbox2textx = RadioButtonReperatur.Text
-        If RadioButtonX.Checked = True Then Grupbox2textx = RadioButtonX.Text
-        If RadioButtonY.Checked = True Then Grupbox2textx = RadioButtonY.Text
+        If RadioButtonWartung.Checked = True Then auswahl = RadioButtonWartung.Text
+        If RadioButtonGereinigt.Checked = True Then auswahl = RadioButtonGereinigt.Text
+        If RadioButtonAtGebraucht.Checked = True Then auswahl = RadioButtonAtGebraucht.Text
+        If RadioButtonAtNeu.Checked = True Then auswahl = RadioButtonAtNeu.Text
+        If RadioButtonReperatur.Checked = True Then auswahl = RadioButtonReperatur.Text
+        If RadioButtonX.Checked = True Then auswahl = RadioButtonX.Text
+        If RadioButtonY.Checked = True Then auswahl = RadioButtonY.Text
 
         Dim trennzeile As String = "-------------------------------------------------------------------------------------------------------------------"
 
         ' Without a date selected in ListBoxDatum, its line stays empty.
         ausgabe = ausgabe & Me.Text & Environment.NewLine & ListBoxDatum.Text & Environment.NewLine & trennzeile & Environment.NewLine
-        ausgabe = ausgabe & GroupBox1.Text + " : " & Grupbox2textx & Environment.NewLine & trennzeile & Environment.NewLine
+        ausgabe = ausgabe & GroupBox1.Text + " : " & auswahl & Environment.NewLine & trennzeile & Environment.NewLine
         ausgabe = ausgabe & "---------- " & GroupBox3.Text & " ----------" & Environment.NewLine & Environment.NewLine
         ausgabe = ausgabe & "     " & ComboBox1.Text + " --> " & TextBox1.Text & Environment.NewLine & "  -" 'feld1
 
