@@ -137,7 +137,6 @@ Public Class Datenbank
         ' Form1.datenbankdateinamen.
         Dim ordnerdatenbank As String = My.Application.Info.DirectoryPath & "\" & dateipfaddatenbank & "\"
 
-        Dim hashwert As String = ""
         ' The '#' character is replaced because it separates the ID from the value in every data
         ' line. All fields except the comment are also lowercased.
         Dim link As String = TextBox1.Text.Replace("#", "_").ToLowerInvariant

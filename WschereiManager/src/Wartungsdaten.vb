@@ -118,7 +118,6 @@ Public Class Wartungsdaten
         '-1 weil datenfeld mit (" ")bereits aufgesplittet wurde
 
         Dim zaehler As Integer = 0   '
-        Dim listennummer As String    'NullFeld für Zellenname
 
         If My.Computer.FileSystem.FileExists(Form1.dateipfadwartungsdaten + "\indexmaschinen.txt") Then
             Dim istreamreader As System.IO.StreamReader = My.Computer.FileSystem.OpenTextFileReader(Form1.dateipfadwartungsdaten + "\indexmaschinen.txt", System.Text.Encoding.Default)
@@ -175,9 +174,7 @@ Public Class Wartungsdaten
     ''' </summary>
     Public Sub maschinexlesen()   'liest die daten nach gewählter zellenfelebzeichnung unter gewählter zeile aus
         namemaschine = ListBoxMaschine.Text
-        Dim zähler1, wort1, wort2, wort3, wort4, wort5, wort6, wort7 As Integer
         Dim datenfeld1, datenfeld2, datenfeld3, datenfeld4, datenfeld5, datenfeld6, datenfeld7 As Array
-        Dim s As String
         Dim index As Integer = 0
         Dim zähler As Integer = 0   '
 
@@ -497,7 +494,6 @@ Public Class Wartungsdaten
     ''' </summary>
     Public Sub datenmaschinexlesen()
         Dim zeilennummerceb1, zeilennummerceb2, zeilennummerceb3, zeilennummerceb4, zeilennummerceb5, zeilennummerceb6, zeilennummerceb7 As Integer
-        Dim zeilennummercebtext1, zeilennummercebtext2, zeilennummercebtext3, zeilennummercebtext4, zeilennummercebtext5, zeilennummercebtext6, zeilennummercebtext7 As String
 
         Dim suchnull As String = ""
         Dim nullfeld As String
