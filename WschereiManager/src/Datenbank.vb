@@ -139,16 +139,16 @@ Public Class Datenbank
 
         ' The '#' character is replaced because it separates the ID from the value in every data
         ' line. All fields except the comment are also lowercased.
-        Dim link As String = TextBox1.Text.Replace("#", "_").ToLowerInvariant
-        Dim npos As String = TextBox2.Text.Replace("#", "_").ToLowerInvariant
-        Dim maschine As String = TextBox3.Text.Replace("#", "_").ToLowerInvariant
-        Dim hersteller As String = TextBox4.Text.Replace("#", "_").ToLowerInvariant
+        Dim bezeichnung As String = TextBox1.Text.Replace("#", "_").ToLowerInvariant
+        Dim maschine As String = TextBox2.Text.Replace("#", "_").ToLowerInvariant
+        Dim hersteller As String = TextBox3.Text.Replace("#", "_").ToLowerInvariant
+        Dim artikelnummer As String = TextBox4.Text.Replace("#", "_").ToLowerInvariant
         Dim preis As String = TextBox5.Text.Replace("#", "_").ToLowerInvariant
-        Dim anummer As String = TextBox6.Text.Replace("#", "_").ToLowerInvariant
-        Dim kontakt As String = TextBox8.Text.Replace("#", "_").ToLowerInvariant
-        Dim larmstuffe As String = TextBox9.Text.Replace("#", "_").ToLowerInvariant
-        Dim zeit As String = TextBox10.Text.Replace("#", "_").ToLowerInvariant
-        Dim html As String = TextBox11.Text.Replace("#", "_").ToLowerInvariant
+        Dim kategorie1 As String = TextBox6.Text.Replace("#", "_").ToLowerInvariant
+        Dim kategorie2 As String = TextBox8.Text.Replace("#", "_").ToLowerInvariant
+        Dim kategorie3 As String = TextBox9.Text.Replace("#", "_").ToLowerInvariant
+        Dim kategorie4 As String = TextBox10.Text.Replace("#", "_").ToLowerInvariant
+        Dim link As String = TextBox11.Text.Replace("#", "_").ToLowerInvariant
         Dim komentar As String = TextBoxKommentar.Text.Replace("#", "_")
         ' Backslashes become slashes before line breaks are encoded as a backslash, so every
         ' backslash in the stored comment marks a line break. For example, "a\b" then a new line
@@ -161,26 +161,18 @@ Public Class Datenbank
 
         ' An empty field writes nothing. An ID can therefore appear in only some data files, and a
         ' record with all fields empty still uses up an ID.
-        If link = "" Then
+        If bezeichnung = "" Then
         Else
             Dim datei As System.IO.StreamWriter
             datei = My.Computer.FileSystem.OpenTextFileWriter(ordnerdatenbank & namedatei1, True, System.Text.Encoding.Default)
             ' schreibt Daten in die Datei
-            datei.WriteLine(idnummer.ToString & "#" & link)
-            datei.Close()
-        End If
-        If npos = "" Then
-        Else
-            Dim datei As System.IO.StreamWriter
-            datei = My.Computer.FileSystem.OpenTextFileWriter(ordnerdatenbank & namedatei2, True, System.Text.Encoding.Default)
-            ' schreibt Daten in die Datei
-            datei.WriteLine(idnummer.ToString & "#" & npos)
+            datei.WriteLine(idnummer.ToString & "#" & bezeichnung)
             datei.Close()
         End If
         If maschine = "" Then
         Else
             Dim datei As System.IO.StreamWriter
-            datei = My.Computer.FileSystem.OpenTextFileWriter(ordnerdatenbank & namedatei3, True, System.Text.Encoding.Default)
+            datei = My.Computer.FileSystem.OpenTextFileWriter(ordnerdatenbank & namedatei2, True, System.Text.Encoding.Default)
             ' schreibt Daten in die Datei
             datei.WriteLine(idnummer.ToString & "#" & maschine)
             datei.Close()
@@ -188,9 +180,17 @@ Public Class Datenbank
         If hersteller = "" Then
         Else
             Dim datei As System.IO.StreamWriter
-            datei = My.Computer.FileSystem.OpenTextFileWriter(ordnerdatenbank & namedatei4, True, System.Text.Encoding.Default)
+            datei = My.Computer.FileSystem.OpenTextFileWriter(ordnerdatenbank & namedatei3, True, System.Text.Encoding.Default)
             ' schreibt Daten in die Datei
             datei.WriteLine(idnummer.ToString & "#" & hersteller)
+            datei.Close()
+        End If
+        If artikelnummer = "" Then
+        Else
+            Dim datei As System.IO.StreamWriter
+            datei = My.Computer.FileSystem.OpenTextFileWriter(ordnerdatenbank & namedatei4, True, System.Text.Encoding.Default)
+            ' schreibt Daten in die Datei
+            datei.WriteLine(idnummer.ToString & "#" & artikelnummer)
             datei.Close()
         End If
         If preis = "" Then
@@ -201,36 +201,36 @@ Public Class Datenbank
             datei.WriteLine(idnummer.ToString & "#" & preis)
             datei.Close()
         End If
-        If anummer = "" Then
+        If kategorie1 = "" Then
         Else
             Dim datei As System.IO.StreamWriter
             datei = My.Computer.FileSystem.OpenTextFileWriter(ordnerdatenbank & namedatei6, True, System.Text.Encoding.Default)
             ' schreibt Daten in die Datei
-            datei.WriteLine(idnummer.ToString & "#" & anummer)
+            datei.WriteLine(idnummer.ToString & "#" & kategorie1)
             datei.Close()
         End If
-        If kontakt = "" Then
+        If kategorie2 = "" Then
         Else
             Dim datei As System.IO.StreamWriter
             datei = My.Computer.FileSystem.OpenTextFileWriter(ordnerdatenbank & namedatei7, True, System.Text.Encoding.Default)
             ' schreibt Daten in die Datei
-            datei.WriteLine(idnummer.ToString & "#" & kontakt)
+            datei.WriteLine(idnummer.ToString & "#" & kategorie2)
             datei.Close()
         End If
-        If larmstuffe = "" Then
+        If kategorie3 = "" Then
         Else
             Dim datei As System.IO.StreamWriter
             datei = My.Computer.FileSystem.OpenTextFileWriter(ordnerdatenbank & namedatei8, True, System.Text.Encoding.Default)
             ' schreibt Daten in die Datei
-            datei.WriteLine(idnummer.ToString & "#" & larmstuffe)
+            datei.WriteLine(idnummer.ToString & "#" & kategorie3)
             datei.Close()
         End If
-        If zeit = "" Then
+        If kategorie4 = "" Then
         Else
             Dim datei As System.IO.StreamWriter
             datei = My.Computer.FileSystem.OpenTextFileWriter(ordnerdatenbank & namedatei9, True, System.Text.Encoding.Default)
             ' schreibt Daten in die Datei
-            datei.WriteLine(idnummer.ToString & "#" & zeit)
+            datei.WriteLine(idnummer.ToString & "#" & kategorie4)
             datei.Close()
         End If
         If komentar = "" Then
@@ -241,13 +241,13 @@ Public Class Datenbank
             datei.WriteLine(idnummer.ToString & "#" & komentar)
             datei.Close()
         End If
-        If html = "" Then
+        If link = "" Then
         Else
             Dim datein As System.IO.StreamWriter
             ' The link file name is fixed, independent of namedatei11 and namedaten11.
             datein = My.Computer.FileSystem.OpenTextFileWriter(ordnerdatenbank & "link.kvdb", True, System.Text.Encoding.Default)
 
-            datein.WriteLine(idnummer.ToString & "#" & html)
+            datein.WriteLine(idnummer.ToString & "#" & link)
             datein.Close()
         End If
 
@@ -316,11 +316,11 @@ Public Class Datenbank
 
         Me.Labelgespeichert.Visible = True
         ' idnummer has already moved on, so subtracting one gives the ID that was just saved.
-        Dim idliste As Integer = idnummer - 1
+        Dim gespeicherteid As Integer = idnummer - 1
         If My.Settings.datenbankloggen Then
             ' The entry is appended in memory to Form1.datensatzlogdatei as comma-separated
             ' fields, starting on a new line with an empty first field.
-            Form1.datensatzlogdatei = Form1.datensatzlogdatei & Environment.NewLine & "," & Form1.jetzt.ToString & ",Neuer Datensatz in Datenbank-Teile eingegeben, id-Nummer:," & idliste.ToString & ","
+            Form1.datensatzlogdatei = Form1.datensatzlogdatei & Environment.NewLine & "," & Form1.jetzt.ToString & ",Neuer Datensatz in Datenbank-Teile eingegeben, id-Nummer:," & gespeicherteid.ToString & ","
         End If
         If My.Settings.datenbankmanipuliert Then
         Else
@@ -436,10 +436,10 @@ Public Class Datenbank
         config.Close()
 
         If Form1.statusbackupconfig Then
-            Dim befehlt As String = My.Application.Info.DirectoryPath & "\config.txt"
+            Dim quelldatei As String = My.Application.Info.DirectoryPath & "\config.txt"
             ' The backup is copied only after the config writer has been closed above.
-            Dim befehlg As String = Form1.ordnerbackup & "\" & "configurationsdateien" & "\" & "config" & Form1.configidnummer.ToString & ".txt"
-            My.Computer.FileSystem.CopyFile(befehlt, befehlg, True)
+            Dim zieldatei As String = Form1.ordnerbackup & "\" & "configurationsdateien" & "\" & "config" & Form1.configidnummer.ToString & ".txt"
+            My.Computer.FileSystem.CopyFile(quelldatei, zieldatei, True)
         End If
 
         ' Form1 rereads the file that was just written.
