@@ -68,7 +68,7 @@ Public Class AppTextEditor
         ' not affect boxes that already exist.
         TextBoxTabBox(0).BackColor = My.Settings.hintergrund
         TabControl1.TabPages(0).Controls.Add(TextBoxTabBox(0))
-        Label1.Text = TextBoxTabBox(TabControl1.SelectedIndex).Font.Name.ToString()
+        Label1.Text = TextBoxTabBox(TabControl1.SelectedIndex).Font.Name
         Label2.Text = TextBoxTabBox(TabControl1.SelectedIndex).Font.Size.ToString()
         ' The first tick uses the Timer's default 100 ms interval and hides Label4 almost at once.
         ' Each tick sets 5000 ms, so later starts show the label for about five seconds.
@@ -106,7 +106,7 @@ Public Class AppTextEditor
         ' page's current size.
         TextBoxTabBox(TabControl1.SelectedIndex).Size = New Size(TabControl1.TabPages(TabControl1.SelectedIndex).Width, TabControl1.TabPages(TabControl1.SelectedIndex).Height)
         TextBoxTabBox(TabControl1.SelectedIndex).Select()
-        Label1.Text = TextBoxTabBox(TabControl1.SelectedIndex).Font.Name.ToString()
+        Label1.Text = TextBoxTabBox(TabControl1.SelectedIndex).Font.Name
         Label2.Text = TextBoxTabBox(TabControl1.SelectedIndex).Font.Size.ToString()
         Label3.Text = TabControl1.TabPages(TabControl1.SelectedIndex).Text
     End Sub
@@ -132,7 +132,7 @@ Public Class AppTextEditor
             ' TabPages.Count equals PageCount before the add.
             TabControl1.TabPages(PageCount).Controls.Add(TextBoxTabBox(PageCount))
             ' The new tab is not selected, so the labels still show the selected page's font.
-            Label1.Text = TextBoxTabBox(TabControl1.SelectedIndex).Font.Name.ToString()
+            Label1.Text = TextBoxTabBox(TabControl1.SelectedIndex).Font.Name
             Label2.Text = TextBoxTabBox(TabControl1.SelectedIndex).Font.Size.ToString()
             PageCount = PageCount + 1
         End If
@@ -175,7 +175,7 @@ Public Class AppTextEditor
         For i = 0 To TabControl1.TabPages.Count - 1 Step 1
             TextBoxTabBox(i).Font = schrift
         Next
-        Label1.Text = TextBoxTabBox(TabControl1.SelectedIndex).Font.Name.ToString()
+        Label1.Text = TextBoxTabBox(TabControl1.SelectedIndex).Font.Name
         Label2.Text = TextBoxTabBox(TabControl1.SelectedIndex).Font.Size.ToString()
     End Sub
 
@@ -183,7 +183,7 @@ Public Class AppTextEditor
         FontDialog1.ShowDialog()
         schrift = New Font(FontDialog1.Font, FontDialog1.Font.Style)
         TextBoxTabBox(TabControl1.SelectedIndex).Font = schrift
-        Label1.Text = TextBoxTabBox(TabControl1.SelectedIndex).Font.Name.ToString()
+        Label1.Text = TextBoxTabBox(TabControl1.SelectedIndex).Font.Name
         Label2.Text = TextBoxTabBox(TabControl1.SelectedIndex).Font.Size.ToString()
     End Sub
 

@@ -31,7 +31,7 @@ Public Class PasswortMaschineLöschen
         If psw = "" Then Return
         pswhash = MaskedTextBox1.Text
         pswhash = pswhash.GetHashCode
-        If pswhash.ToString = psw.ToString Then
+        If pswhash = psw Then
             maschinelöschen.Show()
             Close()
 
