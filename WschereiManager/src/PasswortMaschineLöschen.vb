@@ -1,14 +1,14 @@
 Public Class PasswortMaschineLöschen
-    Public hash As Boolean
+    Public hashzeigen As Boolean
     Sub New()
-        hash = False
+        hashzeigen = False
 
         InitializeComponent()
     End Sub
 
     Private Sub MaskedTextBox1_KeyDown(sender As Object, e As System.Windows.Forms.KeyEventArgs) Handles MaskedTextBox1.KeyDown
         If e.KeyCode = Keys.Pause Then
-            hash = True
+            hashzeigen = True
         End If
         If e.KeyCode = Keys.Enter Then ' enter ausgelöst
             pswprüfen()
@@ -18,10 +18,10 @@ Public Class PasswortMaschineLöschen
         Dim pswhash As String
 
         Dim psw As String = ""
-        If hash = True Then
+        If hashzeigen = True Then
             MsgBox(MaskedTextBox1.Text.GetHashCode)
         End If
-        hash = False
+        hashzeigen = False
 
         psw = My.Settings.hashwertpswlöschen ' ist einfach mit gesetztem Hash Wert der Dafault, also : Tasten Pfund Druck ist initialwert der Hashwert
 
