@@ -8,10 +8,10 @@ Imports System.Drawing.Printing
 
 Public Class liste1
 
-    Public jva As String = Form1.produktnamen 'Produkt Namen Variable
-    Public TextBoxTabBox(jva.Split(",").Length * 14) As TextBox 'Array für Textboxen erstellen 2 labeles und 12 Textboxen) anzahl produkte * 14
-    Public labelTabBox(jva.Split(",").Length * 2) As Label 'array für Label für die TB erstellen
-    Public labelTabBoxTag(jva.Split(",").Length * 14) As Label 'Array erstellen für die Label Wochentage anzahl produkte * 14
+    Public namenliste As String = Form1.produktnamen 'Produkt Namen Variable
+    Public TextBoxTabBox(namenliste.Split(",").Length * 14) As TextBox 'Array für Textboxen erstellen 2 labeles und 12 Textboxen) anzahl produkte * 14
+    Public labelTabBox(namenliste.Split(",").Length * 2) As Label 'array für Label für die TB erstellen
+    Public labelTabBoxTag(namenliste.Split(",").Length * 14) As Label 'Array erstellen für die Label Wochentage anzahl produkte * 14
     Public beschriftung As String = "Produkt"
     Public heute = Today
     Public wochentag = Weekday(heute, vbSunday)
@@ -21,7 +21,7 @@ Public Class liste1
     Public autoclose As Boolean = False
     Public dateipfad = My.Application.Info.DirectoryPath & "\liste1\"
     Public start As Boolean = True
-    Public gesamtanzahl(jva.Split(",").Length) As Integer
+    Public gesamtanzahl(namenliste.Split(",").Length) As Integer
     Public inhalt As String = ""
     Public pageakiv As Integer = 0
 
@@ -121,11 +121,11 @@ Public Class liste1
             Dim datum As String = (tag1) & "bis" & (tag7) & ".txt"
 
 
-            Dim produkte() As String = jva.Split(",")
+            Dim produkte() As String = namenliste.Split(",")
             Dim produktanzahl As Integer = produkte.Length
             Dim produktinital As Integer = 0 'startwert für Array produkte
             Dim produkttextbox As Integer = 0
-            Dim produktnamen() As String = jva.Split(",") 'namen für die Tabs
+            Dim produktnamen() As String = namenliste.Split(",") 'namen für die Tabs
             Dim arrayausgleich As Integer = 1 'index des produktes in den zeilen der datei
             Dim tabinaktuell As Integer = 0
             Dim textboxstartposi As Integer = 38 'zeilenposition

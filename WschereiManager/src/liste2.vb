@@ -5,10 +5,10 @@ Imports ObriNix.helpfunctions
 
 Public Class liste2
 
-    Public jva As String = Form1.beschriftungliste2
-    Public TextBoxTabBox(jva.Split(",").Length * 14) As TextBox
-    Public labelTabBox(jva.Split(",").Length * 2) As Label
-    Public labelTabBoxTag(jva.Split(",").Length * 14) As Label
+    Public namenliste As String = Form1.beschriftungliste2
+    Public TextBoxTabBox(namenliste.Split(",").Length * 14) As TextBox
+    Public labelTabBox(namenliste.Split(",").Length * 2) As Label
+    Public labelTabBoxTag(namenliste.Split(",").Length * 14) As Label
     Public beschriftung As String = "Beschriftung"
     Public heute = Today
     Public wochentag = Weekday(heute, FirstDayOfWeek.Sunday)
@@ -18,7 +18,7 @@ Public Class liste2
     Public autoclose As Boolean = False
     Public dateipfad = My.Application.Info.DirectoryPath & "\liste2\"
     Public start As Boolean = True
-    Public gesamtanzahl(jva.Split(",").Length) As Integer
+    Public gesamtanzahl(namenliste.Split(",").Length) As Integer
     Public inhalt As String = ""
 
 
@@ -84,7 +84,7 @@ Public Class liste2
 
         Dim datumTage = datum & "bis" & sonntag & ".txt"
 
-        Dim jva1() As String = jva.Split(","c)
+        Dim jva1() As String = namenliste.Split(","c)
         Dim labelpunkt = jva1.Length
         Dim r As Integer = 0
         Dim s As Integer = 0
@@ -92,7 +92,7 @@ Public Class liste2
         Dim y As Integer = 240
 
 
-        Dim jvn() As String = jva.Split(","c)
+        Dim jvn() As String = namenliste.Split(","c)
         Dim labelnun As Integer = 1
         Dim jvtag As Integer = 0
         Dim positionstagy As Integer = 38

@@ -1,9 +1,9 @@
 Public Class wäschewagenliste
     Public inhalt As String = ""
-    Public jva As String = Form1.kundennamen 'Kundennamen als Variable
-    Public TextBoxTabBox(jva.Split(",").Length * 14) As TextBox 'Position und Anzahl der zu erstellenden Textboxen
-    Public labelTabBox(jva.Split(",").Length * 2) As Label 'Position und Anzahl der zu erstellenden Labels
-    Public labelTabBoxTag(jva.Split(",").Length * 14) As Label 'Position und Anzahl der zu erstellenden Labels
+    Public namenliste As String = Form1.kundennamen 'Kundennamen als Variable
+    Public TextBoxTabBox(namenliste.Split(",").Length * 14) As TextBox 'Position und Anzahl der zu erstellenden Textboxen
+    Public labelTabBox(namenliste.Split(",").Length * 2) As Label 'Position und Anzahl der zu erstellenden Labels
+    Public labelTabBoxTag(namenliste.Split(",").Length * 14) As Label 'Position und Anzahl der zu erstellenden Labels
     Public beschriftung As String = "Wäschewagen"
     Public heute = Today
     Public wochentag = Weekday(heute, FirstDayOfWeek.Sunday)
@@ -24,7 +24,7 @@ Public Class wäschewagenliste
     Public neuedatenfreitag As String = ""
     Public neuedatensamstag As String = ""
     Public neuedatensonntag As String = ""
-    Public gesamtanzahl(jva.Split(",").Length) As Integer
+    Public gesamtanzahl(namenliste.Split(",").Length) As Integer
 
     Private Sub wäschewagenliste_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         My.Settings.Save()
@@ -97,11 +97,11 @@ Public Class wäschewagenliste
 
             Dim datum As Object = dpaoktuell & "bis" & dpasonntag & ".txt" 'Neuer Dateiname
 
-            Dim nameneeinspalten As Array = jva.Split(",") 'legt das Array fest und Trennt die Dateien durch das ",".
+            Dim nameneeinspalten As Array = namenliste.Split(",") 'legt das Array fest und Trennt die Dateien durch das ",".
             Dim anzahlkunden As Object = nameneeinspalten.Length 'Prüft die Anzahl aller Kunden.
             Dim i As Integer = 0
             Dim rows As Integer = 0
-            Dim nameneeingelesen As Array = jva.Split(",")
+            Dim nameneeingelesen As Array = namenliste.Split(",")
             Dim f As Integer = 1
             Dim labelzahl As Integer = 0
             Dim postop As Integer = 38
