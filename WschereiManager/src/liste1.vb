@@ -661,12 +661,12 @@ Public Class liste1
             tag7 = DateAdd("d", 6, tag1)
             Dim datum = tag1 & "bis" & tag7 & ".txt"
 
-            Dim babylon As String = "" 'Variable zum auffüllen und null schreiben
+            Dim quelleleerliste As String = "" 'Variable zum auffüllen und null schreiben
             Dim produktinital As Integer = 0
 
             'prdukte schreiben
             For produktinital = produktinital To Form1.produktnamen.Split(",").Length - 1
-                babylon += "0,"
+                quelleleerliste += "0,"
 
             Next
 
@@ -682,13 +682,13 @@ Public Class liste1
 
                 Dim sw As System.IO.StreamWriter
                 sw = My.Computer.FileSystem.OpenTextFileWriter(dateipfad + tag1 + "bis" + tag7 + ".txt", False)
-                sw.WriteLine(tag1 + "," + babylon) ' Montag
-                sw.WriteLine(tag2 + "," + babylon) ' diens
-                sw.WriteLine(tag3 + "," + babylon) ' miit
-                sw.WriteLine(tag4 + "," + babylon) ' doon
-                sw.WriteLine(tag5 + "," + babylon) ' freiii
-                sw.WriteLine(tag6 + "," + babylon) 'am
-                sw.WriteLine(tag7 + "," + babylon) ' soon
+                sw.WriteLine(tag1 + "," + quelleleerliste) ' Montag
+                sw.WriteLine(tag2 + "," + quelleleerliste) ' diens
+                sw.WriteLine(tag3 + "," + quelleleerliste) ' miit
+                sw.WriteLine(tag4 + "," + quelleleerliste) ' doon
+                sw.WriteLine(tag5 + "," + quelleleerliste) ' freiii
+                sw.WriteLine(tag6 + "," + quelleleerliste) 'am
+                sw.WriteLine(tag7 + "," + quelleleerliste) ' soon
                 sw.Close()
                 init() 'aktualisieren
             End If
