@@ -839,8 +839,8 @@ Public Class liste1
 
         Dim FullString() As String = Form1.produktnamen.Split(",")
         Dim FullString1() As String = Form1.produktnamen.Split(",")
-        Dim schleife As String = "-----------------"
-        Dim schablonenummer As String = ""
+        Dim linie As String = "-----------------"
+        Dim kopfzeile As String = ""
         For fullstringer = 0 To FullString1.Length - 1
 
             If FullString(fullstringer).ToString.Length > 7 Then
@@ -861,9 +861,9 @@ Public Class liste1
                 FullString(fullstringer) = FullString(fullstringer).ToString + "----"
             End If
 
-            schablonenummer += FullString(fullstringer).ToString + "-----"
+            kopfzeile += FullString(fullstringer).ToString + "-----"
 
-            schleife += "-----------------"
+            linie += "-----------------"
         Next
         Dim leerzeichen As String = "                "
         Dim produktinital As Integer = 0
@@ -920,12 +920,12 @@ Public Class liste1
 
 
         inhalt = Me.Text.ToString + Environment.NewLine + Environment.NewLine
-        inhalt += "                    " + schablonenummer + Environment.NewLine
+        inhalt += "                    " + kopfzeile + Environment.NewLine
 
         inhalt += TextBoxTabBox(0).Text + " : " + montag + System.Environment.NewLine + TextBoxTabBox(2).Text + " : " + dienstag + System.Environment.NewLine + TextBoxTabBox(4).Text + " : " + mittwoch + System.Environment.NewLine + TextBoxTabBox(6).Text + " : " + donnerstag + System.Environment.NewLine + TextBoxTabBox(8).Text + " : " + freitag + System.Environment.NewLine + TextBoxTabBox(10).Text + " : " + samstag + System.Environment.NewLine + TextBoxTabBox(12).Text + " : " + sonntag + System.Environment.NewLine
-        inhalt += schleife + Environment.NewLine + "Gesamt:          " + gesamtanzahlliste.Replace(",", leerzeichen)
+        inhalt += linie + Environment.NewLine + "Gesamt:          " + gesamtanzahlliste.Replace(",", leerzeichen)
 
-        inhalt = inhalt & Environment.NewLine & schleife
+        inhalt = inhalt & Environment.NewLine & linie
         e.Graphics.DrawString(inhalt, New Font("Arial", 10, FontStyle.Regular), Brushes.Black, 50, 100)
 
     End Sub

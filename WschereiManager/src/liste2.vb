@@ -719,19 +719,19 @@ Public Class liste2
 
         Dim gesamt As Integer = 0
 
-        Dim zahl As String = ""
+        Dim gesamtanzahlliste As String = ""
         For x As Integer = 0 To Form1.beschriftungliste2.Split(",").Length - 1
             If gesamtanzahl(x).ToString.Length > 1 Then
-                zahl = zahl & gesamtanzahl(x).ToString & ","
+                gesamtanzahlliste = gesamtanzahlliste & gesamtanzahl(x).ToString & ","
             Else
-                zahl = zahl & gesamtanzahl(x).ToString & "  ,"
+                gesamtanzahlliste = gesamtanzahlliste & gesamtanzahl(x).ToString & "  ,"
             End If
 
         Next
 
         Dim beschriftungkopf() = Form1.beschriftungliste2.Split(",")
         beschriftungkopf = Form1.beschriftungliste2.Split(",")
-        Dim beschriftung As String = "-----------------"
+        Dim linie As String = "-----------------"
         Dim kopfzeile As String = ""
         For x As Integer = 0 To beschriftungkopf.Length - 1
             If beschriftungkopf(x).ToString.Length > 7 Then
@@ -750,7 +750,7 @@ Public Class liste2
                 beschriftungkopf(x) = beschriftungkopf(x).ToString & "----"
             End If
             kopfzeile = kopfzeile & beschriftungkopf(x).ToString & "-----"
-            beschriftung = beschriftung & "-----------------"
+            linie = linie & "-----------------"
         Next
         Dim getrennt As String = "                "
 
@@ -820,8 +820,8 @@ Public Class liste2
          TextBoxTabBox(8).Text & " : " & z5 & Environment.NewLine &
          TextBoxTabBox(10).Text & " : " & z6 & Environment.NewLine &
          TextBoxTabBox(12).Text & " : " & z7 & Environment.NewLine
-        Me.inhalt = inhalt & beschriftung & Environment.NewLine & "Gesamt:          " & zahl.Replace(",", getrennt)
-        inhalt = inhalt & Environment.NewLine & beschriftung
+        Me.inhalt = inhalt & linie & Environment.NewLine & "Gesamt:          " & gesamtanzahlliste.Replace(",", getrennt)
+        inhalt = inhalt & Environment.NewLine & linie
         e.Graphics.DrawString(inhalt, New Font("Arial", 10, FontStyle.Regular), Brushes.Black, 50, 100)
 
 

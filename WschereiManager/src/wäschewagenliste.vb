@@ -829,24 +829,24 @@ Public Class wäschewagenliste
         Dim freitag As String = "  "
         Dim samstag As String = "  "
         Dim sonntag As String = "  "
-        Dim gesamta As String
+        Dim gesamtanzahlliste As String
 
 
         Dim j As Integer = 0
         Dim schleifevon As Integer = 0
-        gesamta = ""
+        gesamtanzahlliste = ""
 
         For schleifevon = 0 To gesamtanzahl.Length - 1
 
             If gesamtanzahl(schleifevon).ToString.Length > 1 Then
-                gesamta = gesamta & gesamtanzahl(schleifevon).ToString & ","
+                gesamtanzahlliste = gesamtanzahlliste & gesamtanzahl(schleifevon).ToString & ","
             Else
-                gesamta = gesamta & gesamtanzahl(schleifevon).ToString & "  ,"
+                gesamtanzahlliste = gesamtanzahlliste & gesamtanzahl(schleifevon).ToString & "  ,"
             End If
 
         Next
 
-        Dim komma As String = Form1.kundennamen.Replace(",", "------")
+        Dim kopfzeile As String = Form1.kundennamen.Replace(",", "------")
         Dim trenner As String = "                " 'Zu Einteilung der Spaltenbreite
         Dim i As Integer = 0
         Dim zeile As Integer = 1
@@ -900,9 +900,9 @@ Public Class wäschewagenliste
         Next
         Dim linie As String = "---------------------------------------------------------------------------------------------------------------"
         inhalt = Text.ToString & Environment.NewLine & Environment.NewLine
-        inhalt &= "                    " & komma & Environment.NewLine
+        inhalt &= "                    " & kopfzeile & Environment.NewLine
         inhalt = inhalt & TextBoxTabBox(0).Text & " : " & montag & Environment.NewLine & TextBoxTabBox(2).Text & " : " & dienstag & Environment.NewLine & TextBoxTabBox(4).Text & " : " & mittwoch & Environment.NewLine & TextBoxTabBox(6).Text & " : " & donnerstag & Environment.NewLine & TextBoxTabBox(8).Text & " : " & freitag & Environment.NewLine & TextBoxTabBox(10).Text & " : " & samstag & Environment.NewLine & TextBoxTabBox(12).Text & " : " & sonntag & Environment.NewLine
-        inhalt = inhalt & linie & Environment.NewLine & "Gesamt:          " & gesamta.Replace(",", trenner)
+        inhalt = inhalt & linie & Environment.NewLine & "Gesamt:          " & gesamtanzahlliste.Replace(",", trenner)
         inhalt = inhalt & Environment.NewLine & linie
 
 
