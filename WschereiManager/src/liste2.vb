@@ -397,31 +397,31 @@ Public Class liste2
             If speichernerlaubt = True Then
 
 
-                Dim positionspeichern0 As Integer = 0
-                Dim positionspeichern1 As Integer = 0
+                Dim aktuelltagposi As Integer = 0
+                Dim aktuelltagbis As Integer = 0
                 Dim schleifespeichern As Integer = 0
 
-                If wochentag = 1 Then positionspeichern0 = 12
-                If wochentag = 2 Then positionspeichern0 = 0
-                If wochentag = 3 Then positionspeichern0 = 2
-                If wochentag = 4 Then positionspeichern0 = 4
-                If wochentag = 5 Then positionspeichern0 = 6
-                If wochentag = 6 Then positionspeichern0 = 8
-                If wochentag = 7 Then positionspeichern0 = 10
+                If wochentag = 1 Then aktuelltagposi = 12
+                If wochentag = 2 Then aktuelltagposi = 0
+                If wochentag = 3 Then aktuelltagposi = 2
+                If wochentag = 4 Then aktuelltagposi = 4
+                If wochentag = 5 Then aktuelltagposi = 6
+                If wochentag = 6 Then aktuelltagposi = 8
+                If wochentag = 7 Then aktuelltagposi = 10
 
-                If wochentag = 1 Then positionspeichern1 = 13
-                If wochentag = 2 Then positionspeichern1 = 1
-                If wochentag = 3 Then positionspeichern1 = 3
-                If wochentag = 4 Then positionspeichern1 = 5
-                If wochentag = 5 Then positionspeichern1 = 7
-                If wochentag = 6 Then positionspeichern1 = 9
-                If wochentag = 7 Then positionspeichern1 = 11
+                If wochentag = 1 Then aktuelltagbis = 13
+                If wochentag = 2 Then aktuelltagbis = 1
+                If wochentag = 3 Then aktuelltagbis = 3
+                If wochentag = 4 Then aktuelltagbis = 5
+                If wochentag = 5 Then aktuelltagbis = 7
+                If wochentag = 6 Then aktuelltagbis = 9
+                If wochentag = 7 Then aktuelltagbis = 11
 
                 For schleifespeichern = 0 To endeschleife
-                    TextBoxTabBox(positionspeichern0).BackColor = Color.Yellow
-                    TextBoxTabBox(positionspeichern1).BackColor = Color.Yellow
-                    positionspeichern0 = positionspeichern0 + 14
-                    positionspeichern1 = positionspeichern1 + 14
+                    TextBoxTabBox(aktuelltagposi).BackColor = Color.Yellow
+                    TextBoxTabBox(aktuelltagbis).BackColor = Color.Yellow
+                    aktuelltagposi = aktuelltagposi + 14
+                    aktuelltagbis = aktuelltagbis + 14
                 Next
             Else
 

@@ -422,59 +422,59 @@ Public Class wäschewagenliste
 
                 If speichernerlaubt = True Then
 
-                    Dim wertfarbeposdienstag As Integer = 0
-                    Dim wertfarbeposmittwoch As Integer = 0
+                    Dim aktuelltagposi As Integer = 0
+                    Dim aktuelltagbis As Integer = 0
                     Dim wertfarbeposeingabe As Integer = 0
                     If (wochentag = 1) Then
-                        wertfarbeposdienstag = 12
+                        aktuelltagposi = 12
                     End If
                     If wochentag = 2 Then
-                        wertfarbeposdienstag = 0
+                        aktuelltagposi = 0
                     End If
                     If wochentag = 3 Then
-                        wertfarbeposdienstag = 2
+                        aktuelltagposi = 2
 
                     End If
                     If wochentag = 4 Then
-                        wertfarbeposdienstag = 4
+                        aktuelltagposi = 4
                     End If
                     If wochentag = 5 Then
-                        wertfarbeposdienstag = 6
+                        aktuelltagposi = 6
                     End If
                     If wochentag = 6 Then
-                        wertfarbeposdienstag = 8
+                        aktuelltagposi = 8
                     End If
                     If wochentag = 7 Then
-                        wertfarbeposdienstag = 10
+                        aktuelltagposi = 10
                     End If
                     If (wochentag = 1) Then
-                        wertfarbeposmittwoch = 13
+                        aktuelltagbis = 13
                     End If
                     If wochentag = 2 Then
-                        wertfarbeposmittwoch = 1
+                        aktuelltagbis = 1
 
                     End If
                     If wochentag = 3 Then
-                        wertfarbeposmittwoch = 3
+                        aktuelltagbis = 3
                     End If
                     If wochentag = 4 Then
-                        wertfarbeposmittwoch = 5
+                        aktuelltagbis = 5
                     End If
                     If wochentag = 5 Then
-                        wertfarbeposmittwoch = 7
+                        aktuelltagbis = 7
                     End If
                     If wochentag = 6 Then
-                        wertfarbeposmittwoch = 9
+                        aktuelltagbis = 9
                     End If
                     If wochentag = 7 Then
-                        wertfarbeposmittwoch = 11
+                        aktuelltagbis = 11
                     End If
 
                     For wertfarbeposeingabe = 0 To endeschleife
-                        TextBoxTabBox(wertfarbeposdienstag).BackColor = System.Drawing.Color.Yellow
-                        TextBoxTabBox(wertfarbeposmittwoch).BackColor = System.Drawing.Color.Yellow
-                        wertfarbeposdienstag = wertfarbeposdienstag + 14
-                        wertfarbeposmittwoch = wertfarbeposmittwoch + 14
+                        TextBoxTabBox(aktuelltagposi).BackColor = System.Drawing.Color.Yellow
+                        TextBoxTabBox(aktuelltagbis).BackColor = System.Drawing.Color.Yellow
+                        aktuelltagposi = aktuelltagposi + 14
+                        aktuelltagbis = aktuelltagbis + 14
                     Next
 
                     If My.Settings.autotagesauswahl = True Then
