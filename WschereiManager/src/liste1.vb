@@ -703,7 +703,7 @@ Public Class liste1
     Public Sub prüfemanipulation()
 
         'Datei checken
-        Dim dateigroesse As System.IO.FileInfo
+        Dim dateiinfo As System.IO.FileInfo
         Dim dateisize As String
 
         Dim datum As Date
@@ -712,10 +712,10 @@ Public Class liste1
 
         If My.Computer.FileSystem.FileExists(My.Application.Info.DirectoryPath & "\liste1\" + Today.Year.ToString + ".txt") Then
 
-            dateigroesse = My.Computer.FileSystem.GetFileInfo((My.Application.Info.DirectoryPath & "\liste1\" + Today.Year.ToString + ".txt"))
-            datum = dateigroesse.LastAccessTime
+            dateiinfo = My.Computer.FileSystem.GetFileInfo((My.Application.Info.DirectoryPath & "\liste1\" + Today.Year.ToString + ".txt"))
+            datum = dateiinfo.LastAccessTime
             datumsstring = datum.Ticks
-            dateisize = dateigroesse.Length
+            dateisize = dateiinfo.Length
             Dim hashstring As String = "" 'Hashwert errechen
             hashstring = datumsstring + dateisize
             hashstring = hashstring.GetHashCode

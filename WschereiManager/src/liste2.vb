@@ -620,27 +620,27 @@ Public Class liste2
 
 
         If My.Computer.FileSystem.FileExists(Form1.dateipfadliste2 & Today.Year.ToString & ".txt") Then
-            Dim strflie, dts, cin As String
+            Dim datumsstring, dateisize, hashstring As String
 
-            Dim f1 As FileInfo = My.Computer.FileSystem.GetFileInfo(My.Application.Info.DirectoryPath & "\liste2\" & Today.Year.ToString & ".txt")
+            Dim dateiinfo As FileInfo = My.Computer.FileSystem.GetFileInfo(My.Application.Info.DirectoryPath & "\liste2\" & Today.Year.ToString & ".txt")
 
-            Dim dt As Date = f1.LastAccessTime
-            strflie = dt.Ticks
-            dts = f1.Length
-            cin = strflie & dts
+            Dim dt As Date = dateiinfo.LastAccessTime
+            datumsstring = dt.Ticks
+            dateisize = dateiinfo.Length
+            hashstring = datumsstring & dateisize
 
-            cin = cin.GetHashCode()
+            hashstring = hashstring.GetHashCode()
 
-            If My.Settings.hashwertliste2 = cin.ToString Then
+            If My.Settings.hashwertliste2 = hashstring.ToString Then
             Else
                 Label1.Visible = True
             End If
 
-            If My.Settings.hashwertliste2 = cin.ToString Then
+            If My.Settings.hashwertliste2 = hashstring.ToString Then
             Else
                 BackColor = Color.Red
             End If
-            If My.Settings.hashwertliste2 = cin.ToString Then
+            If My.Settings.hashwertliste2 = hashstring.ToString Then
                 PictureBox3.Visible = True
             End If
         Else
