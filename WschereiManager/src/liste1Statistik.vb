@@ -243,10 +243,10 @@ Public Class liste1Statistik
         Dim winkel As Integer
         ' Degrees per product. Example: 120, 60 and 180 litres out of 360 give 120, 60 and 180
         ' degrees. CInt rounds, so the sum can miss 360.
-        Dim widder(liter.Length - 1) As Integer
+        Dim produktwinkel(liter.Length - 1) As Integer
         Dim gesamt As Integer = 0
         Dim startwinkel As Integer
-        Dim startposition As Integer
+        Dim prozent As Integer
         Dim labeltop As Integer
 
         For y = 0 To liter.Length - 1
@@ -256,7 +256,7 @@ Public Class liste1Statistik
         If gesamt = 0 Then Exit Sub
 
         For x = 0 To liter.Length - 1
-            widder(x) = CInt(liter(x) * 360 / gesamt)
+            produktwinkel(x) = CInt(liter(x) * 360 / gesamt)
         Next x
 
         ' Drawing through CreateGraphics is lost on the next repaint, so the repaint of the hidden
@@ -268,24 +268,24 @@ Public Class liste1Statistik
 
         labeltop = 20
         startwinkel = 0
-        winkel = widder(0)
-        startposition = 0
-        ' startwinkel takes widder(0) before the first slice. Each slice still starts where the
+        winkel = produktwinkel(0)
+        prozent = 0
+        ' startwinkel takes produktwinkel(0) before the first slice. Each slice still starts where the
         ' one before ended, but the whole pie is turned by the first angle.
         For j = 0 To liter.Length - 1
             startwinkel += winkel
-            winkel = widder(j)
+            winkel = produktwinkel(j)
             ' Brushes and label colours are picked by product position, so both lists of 22 must
             ' cover every product.
             formGraphics.FillPie(brush(j), w, h, x1, x1, startwinkel, winkel)
 
             ' The percentage comes from the rounded angle, so 120 degrees shows as 33 %.
-            startposition = CInt(widder(j) * 100 / 360)
+            prozent = CInt(produktwinkel(j) * 100 / 360)
 
             labelGroupBox(j) = New Label
             labelGroupBox(j).Location = New Point(10, labeltop)
             labelGroupBox(j).Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-            labelGroupBox(j).Text = produkte(j) + "     " + startposition.ToString + "  %"
+            labelGroupBox(j).Text = produkte(j) + "     " + prozent.ToString + "  %"
             labelGroupBox(j).AutoSize = True
             labelGroupBox(j).ForeColor = pencolor(j)
             GroupBox1.Controls.Add(labelGroupBox(j))
