@@ -84,15 +84,15 @@ Public Class liste2
 
         Dim datumTage = datum & "bis" & sonntag & ".txt"
 
-        Dim jva1() As String = namenliste.Split(","c)
-        Dim labelpunkt = jva1.Length
+        Dim beschriftungen() As String = namenliste.Split(","c)
+        Dim labelpunkt = beschriftungen.Length
         Dim r As Integer = 0
         Dim s As Integer = 0
 
         Dim y As Integer = 240
 
 
-        Dim jvn() As String = namenliste.Split(","c)
+        Dim tabnamen() As String = namenliste.Split(","c)
         Dim labelnun As Integer = 1
         Dim jvtag As Integer = 0
         Dim positionstagy As Integer = 38
@@ -113,27 +113,27 @@ Public Class liste2
             Dim g() As String = read.ReadLine().Split(",")
             read.Close()
 
-            If jva1.Length = a.Length - 2 Then
+            If beschriftungen.Length = a.Length - 2 Then
             Else
                 PictureBox1.Visible = True
             End If
 
             endeschleife = 0
-            If a.Length - 2 < jva1.Length Then
+            If a.Length - 2 < beschriftungen.Length Then
                 endeschleife = a.Length - 3
             Else
-                endeschleife = jva1.Length - 1
+                endeschleife = beschriftungen.Length - 1
             End If
 
             For labelj As Integer = 0 To endeschleife
                 positionstagy = 38
-                TabControl1.TabPages.Add(jvn(labelj).ToString())
+                TabControl1.TabPages.Add(tabnamen(labelj).ToString())
                 labelTabBox(r) = New Label
                 labelTabBox(r).BackColor = Color.Transparent
                 labelTabBox(r).AutoSize = True
                 labelTabBox(r).Location = New System.Drawing.Point(110, 10)
                 labelTabBox(r).Font = New System.Drawing.Font("Microsoft Sans Serif", 12, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-                labelTabBox(r).Text = "Datum:           " & jvn(labelj).ToString()
+                labelTabBox(r).Text = "Datum:           " & tabnamen(labelj).ToString()
 
                 labelTabBoxTag(s) = New Label
                 labelTabBoxTag(s).BackColor = Color.Transparent
