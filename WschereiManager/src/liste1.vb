@@ -8,10 +8,10 @@ Imports System.Drawing.Printing
 
 Public Class liste1
 
-    Public jva As String = Form1.produktnamen 'Produkt Namen Variable
-    Public TextBoxTabBox(jva.Split(",").Length * 14) As TextBox 'Array für Textboxen erstellen 2 labeles und 12 Textboxen) anzahl produkte * 14
-    Public labelTabBox(jva.Split(",").Length * 2) As Label 'array für Label für die TB erstellen
-    Public labelTabBoxTag(jva.Split(",").Length * 14) As Label 'Array erstellen für die Label Wochentage anzahl produkte * 14
+    Public namenliste As String = Form1.produktnamen 'Produkt Namen Variable
+    Public TextBoxTabBox(namenliste.Split(",").Length * 14) As TextBox 'Array für Textboxen erstellen 2 labeles und 12 Textboxen) anzahl produkte * 14
+    Public labelTabBox(namenliste.Split(",").Length * 2) As Label 'array für Label für die TB erstellen
+    Public labelTabBoxTag(namenliste.Split(",").Length * 14) As Label 'Array erstellen für die Label Wochentage anzahl produkte * 14
     Public beschriftung As String = "Produkt"
     Public heute = Today
     Public wochentag = Weekday(heute, vbSunday)
@@ -21,7 +21,7 @@ Public Class liste1
     Public autoclose As Boolean = False
     Public dateipfad = My.Application.Info.DirectoryPath & "\liste1\"
     Public start As Boolean = True
-    Public gesamtanzahl(jva.Split(",").Length) As Integer
+    Public gesamtanzahl(namenliste.Split(",").Length) As Integer
     Public inhalt As String = ""
     Public pageakiv As Integer = 0
 
@@ -121,11 +121,11 @@ Public Class liste1
             Dim datum As String = (tag1) & "bis" & (tag7) & ".txt"
 
 
-            Dim produkte() As String = jva.Split(",")
+            Dim produkte() As String = namenliste.Split(",")
             Dim produktanzahl As Integer = produkte.Length
             Dim produktinital As Integer = 0 'startwert für Array produkte
             Dim produkttextbox As Integer = 0
-            Dim produktnamen() As String = jva.Split(",") 'namen für die Tabs
+            Dim produktnamen() As String = namenliste.Split(",") 'namen für die Tabs
             Dim arrayausgleich As Integer = 1 'index des produktes in den zeilen der datei
             Dim tabinaktuell As Integer = 0
             Dim textboxstartposi As Integer = 38 'zeilenposition
@@ -661,12 +661,12 @@ Public Class liste1
             tag7 = DateAdd("d", 6, tag1)
             Dim datum = tag1 & "bis" & tag7 & ".txt"
 
-            Dim babylon As String = "" 'Variable zum auffüllen und null schreiben
+            Dim quelleleerliste As String = "" 'Variable zum auffüllen und null schreiben
             Dim produktinital As Integer = 0
 
             'prdukte schreiben
             For produktinital = produktinital To Form1.produktnamen.Split(",").Length - 1
-                babylon += "0,"
+                quelleleerliste += "0,"
 
             Next
 
@@ -682,13 +682,13 @@ Public Class liste1
 
                 Dim sw As System.IO.StreamWriter
                 sw = My.Computer.FileSystem.OpenTextFileWriter(dateipfad + tag1 + "bis" + tag7 + ".txt", False)
-                sw.WriteLine(tag1 + "," + babylon) ' Montag
-                sw.WriteLine(tag2 + "," + babylon) ' diens
-                sw.WriteLine(tag3 + "," + babylon) ' miit
-                sw.WriteLine(tag4 + "," + babylon) ' doon
-                sw.WriteLine(tag5 + "," + babylon) ' freiii
-                sw.WriteLine(tag6 + "," + babylon) 'am
-                sw.WriteLine(tag7 + "," + babylon) ' soon
+                sw.WriteLine(tag1 + "," + quelleleerliste) ' Montag
+                sw.WriteLine(tag2 + "," + quelleleerliste) ' diens
+                sw.WriteLine(tag3 + "," + quelleleerliste) ' miit
+                sw.WriteLine(tag4 + "," + quelleleerliste) ' doon
+                sw.WriteLine(tag5 + "," + quelleleerliste) ' freiii
+                sw.WriteLine(tag6 + "," + quelleleerliste) 'am
+                sw.WriteLine(tag7 + "," + quelleleerliste) ' soon
                 sw.Close()
                 init() 'aktualisieren
             End If
@@ -703,7 +703,7 @@ Public Class liste1
     Public Sub prüfemanipulation()
 
         'Datei checken
-        Dim dateigroesse As System.IO.FileInfo
+        Dim dateiinfo As System.IO.FileInfo
         Dim dateisize As String
 
         Dim datum As Date
@@ -712,10 +712,10 @@ Public Class liste1
 
         If My.Computer.FileSystem.FileExists(My.Application.Info.DirectoryPath & "\liste1\" + Today.Year.ToString + ".txt") Then
 
-            dateigroesse = My.Computer.FileSystem.GetFileInfo((My.Application.Info.DirectoryPath & "\liste1\" + Today.Year.ToString + ".txt"))
-            datum = dateigroesse.LastAccessTime
+            dateiinfo = My.Computer.FileSystem.GetFileInfo((My.Application.Info.DirectoryPath & "\liste1\" + Today.Year.ToString + ".txt"))
+            datum = dateiinfo.LastAccessTime
             datumsstring = datum.Ticks
-            dateisize = dateigroesse.Length
+            dateisize = dateiinfo.Length
             Dim hashstring As String = "" 'Hashwert errechen
             hashstring = datumsstring + dateisize
             hashstring = hashstring.GetHashCode
@@ -839,8 +839,8 @@ Public Class liste1
 
         Dim FullString() As String = Form1.produktnamen.Split(",")
         Dim FullString1() As String = Form1.produktnamen.Split(",")
-        Dim schleife As String = "-----------------"
-        Dim schablonenummer As String = ""
+        Dim linie As String = "-----------------"
+        Dim kopfzeile As String = ""
         For fullstringer = 0 To FullString1.Length - 1
 
             If FullString(fullstringer).ToString.Length > 7 Then
@@ -861,9 +861,9 @@ Public Class liste1
                 FullString(fullstringer) = FullString(fullstringer).ToString + "----"
             End If
 
-            schablonenummer += FullString(fullstringer).ToString + "-----"
+            kopfzeile += FullString(fullstringer).ToString + "-----"
 
-            schleife += "-----------------"
+            linie += "-----------------"
         Next
         Dim leerzeichen As String = "                "
         Dim produktinital As Integer = 0
@@ -920,12 +920,12 @@ Public Class liste1
 
 
         inhalt = Me.Text.ToString + Environment.NewLine + Environment.NewLine
-        inhalt += "                    " + schablonenummer + Environment.NewLine
+        inhalt += "                    " + kopfzeile + Environment.NewLine
 
         inhalt += TextBoxTabBox(0).Text + " : " + montag + System.Environment.NewLine + TextBoxTabBox(2).Text + " : " + dienstag + System.Environment.NewLine + TextBoxTabBox(4).Text + " : " + mittwoch + System.Environment.NewLine + TextBoxTabBox(6).Text + " : " + donnerstag + System.Environment.NewLine + TextBoxTabBox(8).Text + " : " + freitag + System.Environment.NewLine + TextBoxTabBox(10).Text + " : " + samstag + System.Environment.NewLine + TextBoxTabBox(12).Text + " : " + sonntag + System.Environment.NewLine
-        inhalt += schleife + Environment.NewLine + "Gesamt:          " + gesamtanzahlliste.Replace(",", leerzeichen)
+        inhalt += linie + Environment.NewLine + "Gesamt:          " + gesamtanzahlliste.Replace(",", leerzeichen)
 
-        inhalt = inhalt & Environment.NewLine & schleife
+        inhalt = inhalt & Environment.NewLine & linie
         e.Graphics.DrawString(inhalt, New Font("Arial", 10, FontStyle.Regular), Brushes.Black, 50, 100)
 
     End Sub

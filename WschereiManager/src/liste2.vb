@@ -5,10 +5,10 @@ Imports ObriNix.helpfunctions
 
 Public Class liste2
 
-    Public jva As String = Form1.beschriftungliste2
-    Public TextBoxTabBox(jva.Split(",").Length * 14) As TextBox
-    Public labelTabBox(jva.Split(",").Length * 2) As Label
-    Public labelTabBoxTag(jva.Split(",").Length * 14) As Label
+    Public namenliste As String = Form1.beschriftungliste2
+    Public TextBoxTabBox(namenliste.Split(",").Length * 14) As TextBox
+    Public labelTabBox(namenliste.Split(",").Length * 2) As Label
+    Public labelTabBoxTag(namenliste.Split(",").Length * 14) As Label
     Public beschriftung As String = "Beschriftung"
     Public heute = Today
     Public wochentag = Weekday(heute, FirstDayOfWeek.Sunday)
@@ -18,7 +18,7 @@ Public Class liste2
     Public autoclose As Boolean = False
     Public dateipfad = My.Application.Info.DirectoryPath & "\liste2\"
     Public start As Boolean = True
-    Public gesamtanzahl(jva.Split(",").Length) As Integer
+    Public gesamtanzahl(namenliste.Split(",").Length) As Integer
     Public inhalt As String = ""
 
 
@@ -84,15 +84,15 @@ Public Class liste2
 
         Dim datumTage = datum & "bis" & sonntag & ".txt"
 
-        Dim jva1() As String = jva.Split(","c)
-        Dim labelpunkt = jva1.Length
+        Dim beschriftungen() As String = namenliste.Split(","c)
+        Dim labelpunkt = beschriftungen.Length
         Dim r As Integer = 0
         Dim s As Integer = 0
 
         Dim y As Integer = 240
 
 
-        Dim jvn() As String = jva.Split(","c)
+        Dim tabnamen() As String = namenliste.Split(","c)
         Dim labelnun As Integer = 1
         Dim jvtag As Integer = 0
         Dim positionstagy As Integer = 38
@@ -113,27 +113,27 @@ Public Class liste2
             Dim g() As String = read.ReadLine().Split(",")
             read.Close()
 
-            If jva1.Length = a.Length - 2 Then
+            If beschriftungen.Length = a.Length - 2 Then
             Else
                 PictureBox1.Visible = True
             End If
 
             endeschleife = 0
-            If a.Length - 2 < jva1.Length Then
+            If a.Length - 2 < beschriftungen.Length Then
                 endeschleife = a.Length - 3
             Else
-                endeschleife = jva1.Length - 1
+                endeschleife = beschriftungen.Length - 1
             End If
 
             For labelj As Integer = 0 To endeschleife
                 positionstagy = 38
-                TabControl1.TabPages.Add(jvn(labelj).ToString())
+                TabControl1.TabPages.Add(tabnamen(labelj).ToString())
                 labelTabBox(r) = New Label
                 labelTabBox(r).BackColor = Color.Transparent
                 labelTabBox(r).AutoSize = True
                 labelTabBox(r).Location = New System.Drawing.Point(110, 10)
                 labelTabBox(r).Font = New System.Drawing.Font("Microsoft Sans Serif", 12, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-                labelTabBox(r).Text = "Datum:           " & jvn(labelj).ToString()
+                labelTabBox(r).Text = "Datum:           " & tabnamen(labelj).ToString()
 
                 labelTabBoxTag(s) = New Label
                 labelTabBoxTag(s).BackColor = Color.Transparent
@@ -397,31 +397,31 @@ Public Class liste2
             If speichernerlaubt = True Then
 
 
-                Dim positionspeichern0 As Integer = 0
-                Dim positionspeichern1 As Integer = 0
+                Dim aktuelltagposi As Integer = 0
+                Dim aktuelltagbis As Integer = 0
                 Dim schleifespeichern As Integer = 0
 
-                If wochentag = 1 Then positionspeichern0 = 12
-                If wochentag = 2 Then positionspeichern0 = 0
-                If wochentag = 3 Then positionspeichern0 = 2
-                If wochentag = 4 Then positionspeichern0 = 4
-                If wochentag = 5 Then positionspeichern0 = 6
-                If wochentag = 6 Then positionspeichern0 = 8
-                If wochentag = 7 Then positionspeichern0 = 10
+                If wochentag = 1 Then aktuelltagposi = 12
+                If wochentag = 2 Then aktuelltagposi = 0
+                If wochentag = 3 Then aktuelltagposi = 2
+                If wochentag = 4 Then aktuelltagposi = 4
+                If wochentag = 5 Then aktuelltagposi = 6
+                If wochentag = 6 Then aktuelltagposi = 8
+                If wochentag = 7 Then aktuelltagposi = 10
 
-                If wochentag = 1 Then positionspeichern1 = 13
-                If wochentag = 2 Then positionspeichern1 = 1
-                If wochentag = 3 Then positionspeichern1 = 3
-                If wochentag = 4 Then positionspeichern1 = 5
-                If wochentag = 5 Then positionspeichern1 = 7
-                If wochentag = 6 Then positionspeichern1 = 9
-                If wochentag = 7 Then positionspeichern1 = 11
+                If wochentag = 1 Then aktuelltagbis = 13
+                If wochentag = 2 Then aktuelltagbis = 1
+                If wochentag = 3 Then aktuelltagbis = 3
+                If wochentag = 4 Then aktuelltagbis = 5
+                If wochentag = 5 Then aktuelltagbis = 7
+                If wochentag = 6 Then aktuelltagbis = 9
+                If wochentag = 7 Then aktuelltagbis = 11
 
                 For schleifespeichern = 0 To endeschleife
-                    TextBoxTabBox(positionspeichern0).BackColor = Color.Yellow
-                    TextBoxTabBox(positionspeichern1).BackColor = Color.Yellow
-                    positionspeichern0 = positionspeichern0 + 14
-                    positionspeichern1 = positionspeichern1 + 14
+                    TextBoxTabBox(aktuelltagposi).BackColor = Color.Yellow
+                    TextBoxTabBox(aktuelltagbis).BackColor = Color.Yellow
+                    aktuelltagposi = aktuelltagposi + 14
+                    aktuelltagbis = aktuelltagbis + 14
                 Next
             Else
 
@@ -620,27 +620,27 @@ Public Class liste2
 
 
         If My.Computer.FileSystem.FileExists(Form1.dateipfadliste2 & Today.Year.ToString & ".txt") Then
-            Dim strflie, dts, cin As String
+            Dim datumsstring, dateisize, hashstring As String
 
-            Dim f1 As FileInfo = My.Computer.FileSystem.GetFileInfo(My.Application.Info.DirectoryPath & "\liste2\" & Today.Year.ToString & ".txt")
+            Dim dateiinfo As FileInfo = My.Computer.FileSystem.GetFileInfo(My.Application.Info.DirectoryPath & "\liste2\" & Today.Year.ToString & ".txt")
 
-            Dim dt As Date = f1.LastAccessTime
-            strflie = dt.Ticks
-            dts = f1.Length
-            cin = strflie & dts
+            Dim dt As Date = dateiinfo.LastAccessTime
+            datumsstring = dt.Ticks
+            dateisize = dateiinfo.Length
+            hashstring = datumsstring & dateisize
 
-            cin = cin.GetHashCode()
+            hashstring = hashstring.GetHashCode()
 
-            If My.Settings.hashwertliste2 = cin.ToString Then
+            If My.Settings.hashwertliste2 = hashstring.ToString Then
             Else
                 Label1.Visible = True
             End If
 
-            If My.Settings.hashwertliste2 = cin.ToString Then
+            If My.Settings.hashwertliste2 = hashstring.ToString Then
             Else
                 BackColor = Color.Red
             End If
-            If My.Settings.hashwertliste2 = cin.ToString Then
+            If My.Settings.hashwertliste2 = hashstring.ToString Then
                 PictureBox3.Visible = True
             End If
         Else
@@ -719,19 +719,19 @@ Public Class liste2
 
         Dim gesamt As Integer = 0
 
-        Dim zahl As String = ""
+        Dim gesamtanzahlliste As String = ""
         For x As Integer = 0 To Form1.beschriftungliste2.Split(",").Length - 1
             If gesamtanzahl(x).ToString.Length > 1 Then
-                zahl = zahl & gesamtanzahl(x).ToString & ","
+                gesamtanzahlliste = gesamtanzahlliste & gesamtanzahl(x).ToString & ","
             Else
-                zahl = zahl & gesamtanzahl(x).ToString & "  ,"
+                gesamtanzahlliste = gesamtanzahlliste & gesamtanzahl(x).ToString & "  ,"
             End If
 
         Next
 
         Dim beschriftungkopf() = Form1.beschriftungliste2.Split(",")
         beschriftungkopf = Form1.beschriftungliste2.Split(",")
-        Dim beschriftung As String = "-----------------"
+        Dim linie As String = "-----------------"
         Dim kopfzeile As String = ""
         For x As Integer = 0 To beschriftungkopf.Length - 1
             If beschriftungkopf(x).ToString.Length > 7 Then
@@ -750,7 +750,7 @@ Public Class liste2
                 beschriftungkopf(x) = beschriftungkopf(x).ToString & "----"
             End If
             kopfzeile = kopfzeile & beschriftungkopf(x).ToString & "-----"
-            beschriftung = beschriftung & "-----------------"
+            linie = linie & "-----------------"
         Next
         Dim getrennt As String = "                "
 
@@ -820,8 +820,8 @@ Public Class liste2
          TextBoxTabBox(8).Text & " : " & z5 & Environment.NewLine &
          TextBoxTabBox(10).Text & " : " & z6 & Environment.NewLine &
          TextBoxTabBox(12).Text & " : " & z7 & Environment.NewLine
-        Me.inhalt = inhalt & beschriftung & Environment.NewLine & "Gesamt:          " & zahl.Replace(",", getrennt)
-        inhalt = inhalt & Environment.NewLine & beschriftung
+        Me.inhalt = inhalt & linie & Environment.NewLine & "Gesamt:          " & gesamtanzahlliste.Replace(",", getrennt)
+        inhalt = inhalt & Environment.NewLine & linie
         e.Graphics.DrawString(inhalt, New Font("Arial", 10, FontStyle.Regular), Brushes.Black, 50, 100)
 
 

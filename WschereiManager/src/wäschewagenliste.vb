@@ -1,9 +1,9 @@
 Public Class wäschewagenliste
     Public inhalt As String = ""
-    Public jva As String = Form1.kundennamen 'Kundennamen als Variable
-    Public TextBoxTabBox(jva.Split(",").Length * 14) As TextBox 'Position und Anzahl der zu erstellenden Textboxen
-    Public labelTabBox(jva.Split(",").Length * 2) As Label 'Position und Anzahl der zu erstellenden Labels
-    Public labelTabBoxTag(jva.Split(",").Length * 14) As Label 'Position und Anzahl der zu erstellenden Labels
+    Public namenliste As String = Form1.kundennamen 'Kundennamen als Variable
+    Public TextBoxTabBox(namenliste.Split(",").Length * 14) As TextBox 'Position und Anzahl der zu erstellenden Textboxen
+    Public labelTabBox(namenliste.Split(",").Length * 2) As Label 'Position und Anzahl der zu erstellenden Labels
+    Public labelTabBoxTag(namenliste.Split(",").Length * 14) As Label 'Position und Anzahl der zu erstellenden Labels
     Public beschriftung As String = "Wäschewagen"
     Public heute = Today
     Public wochentag = Weekday(heute, FirstDayOfWeek.Sunday)
@@ -24,7 +24,7 @@ Public Class wäschewagenliste
     Public neuedatenfreitag As String = ""
     Public neuedatensamstag As String = ""
     Public neuedatensonntag As String = ""
-    Public gesamtanzahl(jva.Split(",").Length) As Integer
+    Public gesamtanzahl(namenliste.Split(",").Length) As Integer
 
     Private Sub wäschewagenliste_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         My.Settings.Save()
@@ -97,11 +97,11 @@ Public Class wäschewagenliste
 
             Dim datum As Object = dpaoktuell & "bis" & dpasonntag & ".txt" 'Neuer Dateiname
 
-            Dim nameneeinspalten As Array = jva.Split(",") 'legt das Array fest und Trennt die Dateien durch das ",".
+            Dim nameneeinspalten As Array = namenliste.Split(",") 'legt das Array fest und Trennt die Dateien durch das ",".
             Dim anzahlkunden As Object = nameneeinspalten.Length 'Prüft die Anzahl aller Kunden.
             Dim i As Integer = 0
             Dim rows As Integer = 0
-            Dim nameneeingelesen As Array = jva.Split(",")
+            Dim nameneeingelesen As Array = namenliste.Split(",")
             Dim f As Integer = 1
             Dim labelzahl As Integer = 0
             Dim postop As Integer = 38
@@ -422,59 +422,59 @@ Public Class wäschewagenliste
 
                 If speichernerlaubt = True Then
 
-                    Dim wertfarbeposdienstag As Integer = 0
-                    Dim wertfarbeposmittwoch As Integer = 0
+                    Dim aktuelltagposi As Integer = 0
+                    Dim aktuelltagbis As Integer = 0
                     Dim wertfarbeposeingabe As Integer = 0
                     If (wochentag = 1) Then
-                        wertfarbeposdienstag = 12
+                        aktuelltagposi = 12
                     End If
                     If wochentag = 2 Then
-                        wertfarbeposdienstag = 0
+                        aktuelltagposi = 0
                     End If
                     If wochentag = 3 Then
-                        wertfarbeposdienstag = 2
+                        aktuelltagposi = 2
 
                     End If
                     If wochentag = 4 Then
-                        wertfarbeposdienstag = 4
+                        aktuelltagposi = 4
                     End If
                     If wochentag = 5 Then
-                        wertfarbeposdienstag = 6
+                        aktuelltagposi = 6
                     End If
                     If wochentag = 6 Then
-                        wertfarbeposdienstag = 8
+                        aktuelltagposi = 8
                     End If
                     If wochentag = 7 Then
-                        wertfarbeposdienstag = 10
+                        aktuelltagposi = 10
                     End If
                     If (wochentag = 1) Then
-                        wertfarbeposmittwoch = 13
+                        aktuelltagbis = 13
                     End If
                     If wochentag = 2 Then
-                        wertfarbeposmittwoch = 1
+                        aktuelltagbis = 1
 
                     End If
                     If wochentag = 3 Then
-                        wertfarbeposmittwoch = 3
+                        aktuelltagbis = 3
                     End If
                     If wochentag = 4 Then
-                        wertfarbeposmittwoch = 5
+                        aktuelltagbis = 5
                     End If
                     If wochentag = 5 Then
-                        wertfarbeposmittwoch = 7
+                        aktuelltagbis = 7
                     End If
                     If wochentag = 6 Then
-                        wertfarbeposmittwoch = 9
+                        aktuelltagbis = 9
                     End If
                     If wochentag = 7 Then
-                        wertfarbeposmittwoch = 11
+                        aktuelltagbis = 11
                     End If
 
                     For wertfarbeposeingabe = 0 To endeschleife
-                        TextBoxTabBox(wertfarbeposdienstag).BackColor = System.Drawing.Color.Yellow
-                        TextBoxTabBox(wertfarbeposmittwoch).BackColor = System.Drawing.Color.Yellow
-                        wertfarbeposdienstag = wertfarbeposdienstag + 14
-                        wertfarbeposmittwoch = wertfarbeposmittwoch + 14
+                        TextBoxTabBox(aktuelltagposi).BackColor = System.Drawing.Color.Yellow
+                        TextBoxTabBox(aktuelltagbis).BackColor = System.Drawing.Color.Yellow
+                        aktuelltagposi = aktuelltagposi + 14
+                        aktuelltagbis = aktuelltagbis + 14
                     Next
 
                     If My.Settings.autotagesauswahl = True Then
@@ -829,24 +829,24 @@ Public Class wäschewagenliste
         Dim freitag As String = "  "
         Dim samstag As String = "  "
         Dim sonntag As String = "  "
-        Dim gesamta As String
+        Dim gesamtanzahlliste As String
 
 
         Dim j As Integer = 0
         Dim schleifevon As Integer = 0
-        gesamta = ""
+        gesamtanzahlliste = ""
 
         For schleifevon = 0 To gesamtanzahl.Length - 1
 
             If gesamtanzahl(schleifevon).ToString.Length > 1 Then
-                gesamta = gesamta & gesamtanzahl(schleifevon).ToString & ","
+                gesamtanzahlliste = gesamtanzahlliste & gesamtanzahl(schleifevon).ToString & ","
             Else
-                gesamta = gesamta & gesamtanzahl(schleifevon).ToString & "  ,"
+                gesamtanzahlliste = gesamtanzahlliste & gesamtanzahl(schleifevon).ToString & "  ,"
             End If
 
         Next
 
-        Dim komma As String = Form1.kundennamen.Replace(",", "------")
+        Dim kopfzeile As String = Form1.kundennamen.Replace(",", "------")
         Dim trenner As String = "                " 'Zu Einteilung der Spaltenbreite
         Dim i As Integer = 0
         Dim zeile As Integer = 1
@@ -900,9 +900,9 @@ Public Class wäschewagenliste
         Next
         Dim linie As String = "---------------------------------------------------------------------------------------------------------------"
         inhalt = Text.ToString & Environment.NewLine & Environment.NewLine
-        inhalt &= "                    " & komma & Environment.NewLine
+        inhalt &= "                    " & kopfzeile & Environment.NewLine
         inhalt = inhalt & TextBoxTabBox(0).Text & " : " & montag & Environment.NewLine & TextBoxTabBox(2).Text & " : " & dienstag & Environment.NewLine & TextBoxTabBox(4).Text & " : " & mittwoch & Environment.NewLine & TextBoxTabBox(6).Text & " : " & donnerstag & Environment.NewLine & TextBoxTabBox(8).Text & " : " & freitag & Environment.NewLine & TextBoxTabBox(10).Text & " : " & samstag & Environment.NewLine & TextBoxTabBox(12).Text & " : " & sonntag & Environment.NewLine
-        inhalt = inhalt & linie & Environment.NewLine & "Gesamt:          " & gesamta.Replace(",", trenner)
+        inhalt = inhalt & linie & Environment.NewLine & "Gesamt:          " & gesamtanzahlliste.Replace(",", trenner)
         inhalt = inhalt & Environment.NewLine & linie
 
 
