@@ -31,17 +31,16 @@ Partial Public Class Form1
         Dim adresse7 As Object
         ' An empty file is created first so that the reader below always has a file to open.
         If My.Computer.FileSystem.FileExists(ordner + "\" + "infomeldungen\infomeldungen.txt") = False Then
-            Dim wurmfeedpowertrans As StreamWriter = My.Computer.FileSystem.OpenTextFileWriter(ordner + "\" + "infomeldungen\infomeldungen.txt", False, System.Text.Encoding.Default)
-            wurmfeedpowertrans.Close()
+            Dim leeredatei As StreamWriter = My.Computer.FileSystem.OpenTextFileWriter(ordner + "\" + "infomeldungen\infomeldungen.txt", False, System.Text.Encoding.Default)
+            leeredatei.Close()
         End If
-        jetzt = jetzt
         Dim jetzt11 As Date
         jetzt11 = DateAdd("d", 1, jetzt)
         meldungenzukunft = ""
         meldungenaktuell = ""
 
         adresse7 = ordner + "\" + "infomeldungen\infomeldungen.txt"
-        Dim logdatei7 As StreamReader = My.Computer.FileSystem.OpenTextFileReader(adresse7, System.Text.Encoding.Default)
+        Dim meldungsdatei As StreamReader = My.Computer.FileSystem.OpenTextFileReader(adresse7, System.Text.Encoding.Default)
         Dim zeilengesamt As Integer = 0
 
         Do
@@ -49,7 +48,7 @@ Partial Public Class Form1
             ' ReadLine returns Nothing at end of file, and Nothing = "" is True, so blank lines
             ' skip to the counter. The loop runs to the end of the file, so the rewrite in
             ' meldungensortieren keeps every line.
-            zeile = logdatei7.ReadLine
+            zeile = meldungsdatei.ReadLine
 
             If zeile = "" Then
                 GoTo nullzeile4
@@ -93,8 +92,8 @@ Partial Public Class Form1
 
 nullzeile4:
             zeilengesamt = zeilengesamt + 1
-        Loop Until logdatei7.EndOfStream
-        logdatei7.Close()
+        Loop Until meldungsdatei.EndOfStream
+        meldungsdatei.Close()
 
         ' Due entries are rescheduled and shown only once schleife1 has passed 1. The counter is
         ' raised after this check.
@@ -107,16 +106,16 @@ nullzeile4:
     End Sub
     Public Sub meldungensortieren()
         Dim anz As Integer
-        Dim zeile21 As String = ""
+        Dim intervall As String = ""
         anzahlmeldungena = anzahlmeldungena - 2
         pswbestätigung = False
         If meldungenaktuell = "" Then
             GoTo meldungenaktuell5
         End If
-        Dim letztezeile5 As Object = meldungenaktuell.Split(Environment.NewLine)
-        anz = letztezeile5.length
+        Dim meldungszeilen As Object = meldungenaktuell.Split(Environment.NewLine)
+        anz = meldungszeilen.length
 
-        anzuzeigendemeldung = letztezeile5(0)
+        anzuzeigendemeldung = meldungszeilen(0)
         ' Each entry was appended with a trailing NewLine, so the last split piece is empty. The
         ' loop stops at anz - 2 to leave it out.
         anzahls = anz - 2
@@ -124,10 +123,10 @@ nullzeile4:
 
         For schleifeanzeigen = 0 To anzahls
 
-            Dim zeilenteil5 As Object = letztezeile5(schleifeanzeigen).split(",")
+            Dim zeilenteil5 As Object = meldungszeilen(schleifeanzeigen).split(",")
             Dim datumzeit5 As String = zeilenteil5(0)
 
-            zeile21 = zeilenteil5(1)
+            intervall = zeilenteil5(1)
 
             zeile1 = zeilenteil5(2)
             zeile2 = zeilenteil5(3)
@@ -152,17 +151,17 @@ nullzeile4:
 
             ' Field 1 is a DateAdd interval code, and each due entry moves forward by one unit of
             ' it. With "d" it moves one day later, and with "m" one month.
-            Dim neueDatumUhrzeit As Date = DateAdd(zeile21, 1, datumzeit5)
-            Dim letztezeile6 As String = neueDatumUhrzeit & "," & zeile21 & "," & zeile1 & "," & zeile2 & "," & zeile3 & "," & zeile4 & "," & zeile5 & "," & adressehilfe & "," & pswbestätigung.ToString
+            Dim neueDatumUhrzeit As Date = DateAdd(intervall, 1, datumzeit5)
+            Dim neuezeile As String = neueDatumUhrzeit & "," & intervall & "," & zeile1 & "," & zeile2 & "," & zeile3 & "," & zeile4 & "," & zeile5 & "," & adressehilfe & "," & pswbestätigung.ToString
 
             ' An entry with interval "s" is not rescheduled. It becomes an empty line, so it drops
             ' out of the rewritten file.
-            If zeile21 = "s" Then
-                letztezeile6 = ""
+            If intervall = "s" Then
+                neuezeile = ""
             Else
             End If
 
-            meldungenzukunft = meldungenzukunft + letztezeile6 + Environment.NewLine
+            meldungenzukunft = meldungenzukunft + neuezeile + Environment.NewLine
         Next
 
         Dim adresse As Object = My.Application.Info.DirectoryPath
@@ -170,11 +169,11 @@ nullzeile4:
 
         ' The file is overwritten with the future entries plus the rescheduled due ones. The blank
         ' lines this produces are skipped on the next read.
-        Dim logdatei1 As StreamWriter = My.Computer.FileSystem.OpenTextFileWriter(adresse2, False, System.Text.Encoding.Default)
+        Dim meldungsdatei As StreamWriter = My.Computer.FileSystem.OpenTextFileWriter(adresse2, False, System.Text.Encoding.Default)
 
-        logdatei1.WriteLine(meldungenzukunft)
+        meldungsdatei.WriteLine(meldungenzukunft)
 
-        logdatei1.Close()
+        meldungsdatei.Close()
         ' This is reached only when at least one due entry existed. Otherwise the GoTo above skips
         ' the rewrite and the window.
         Meldung.Show()
@@ -316,19 +315,16 @@ meldungenaktuell5:
 
             ' Only fields 0, 4, 8, 12, 16, 17 and 18 are read here, so the list needs at least 19
             ' entries.
-            Dim deinbackup As Array = backupeinstellungen.Split(",")
+            Dim backupfelder As Array = backupeinstellungen.Split(",")
             Dim jahr51 As Integer
             jahr51 = jetzt.Year
-            Dim wurmbackupproduktneu2 As Boolean = False
-            Dim wurmbackupwartungneu2 As Boolean = False
-            Dim wurmbackupwagenneu2 As Boolean = False
-            statusbackupwagen = deinbackup(0)
-            statusbackupprodukt = deinbackup(4)
-            statusbackupwartung = deinbackup(8)
-            statusbackupdatenbank = deinbackup(12)
-            statusbackupconfig = deinbackup(16)
-            statusbackuplog = deinbackup(17)
-            ordnerbackup = deinbackup(18)
+            statusbackupwagen = backupfelder(0)
+            statusbackupprodukt = backupfelder(4)
+            statusbackupwartung = backupfelder(8)
+            statusbackupdatenbank = backupfelder(12)
+            statusbackupconfig = backupfelder(16)
+            statusbackuplog = backupfelder(17)
+            ordnerbackup = backupfelder(18)
 
 
             TimerTestversion.Enabled = My.Settings.testversion
