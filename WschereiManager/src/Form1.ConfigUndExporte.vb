@@ -12,7 +12,7 @@ Partial Public Class Form1
     Public Sub funktionerstelleconfig()
         dateiname = Today & ".txt"
         Dim pfad As String
-        pfad = My.Application.Info.DirectoryPath.ToString
+        pfad = My.Application.Info.DirectoryPath
         dateipfadposten = pfad & "\postenliste\"
         dateipfadstoerungen = pfad & "\stoerungen\"
         dateipfadwagenliste = pfad & "\wagenliste\"
@@ -73,7 +73,6 @@ Partial Public Class Form1
         sr.WriteLine(reservevariable9)
         sr.WriteLine(datenbankbeschriftung0)
         sr.Close()
-        Dim appzubackupbak As Object = My.Application.Info.DirectoryPath
         ' Directories are created only after config.txt is written; CreateDirectory also creates
         ' missing parent folders.
         If My.Computer.FileSystem.DirectoryExists(dateipfadposten) Then
@@ -273,7 +272,7 @@ Partial Public Class Form1
 
     End Sub
     Public Sub kopierestörungenausBAKordner()
-        Dim allg As Object = Today
+        Dim heute As Object = Today
         dateiname = Today & ".txt"
         Dim text5 As String = ""
         Dim monatstörung As String
@@ -299,14 +298,14 @@ Partial Public Class Form1
                 Dim sr2 As IO.StreamWriter
                 ' The yearly fault file is always under the application folder, regardless of
                 ' dateipfadstoerungen.
-                sr2 = My.Computer.FileSystem.OpenTextFileWriter(My.Application.Info.DirectoryPath & "\stoerungen\" & allg.year.ToString & ".txt", True, System.Text.Encoding.Default)
+                sr2 = My.Computer.FileSystem.OpenTextFileWriter(My.Application.Info.DirectoryPath & "\stoerungen\" & heute.year.ToString & ".txt", True, System.Text.Encoding.Default)
                 sr2.Write(text5)
                 sr2.Close()
                 meldungenpowertrans = meldungenpowertrans & text5
                 PictureBox5.Visible = True
 
                 Dim fi25 As System.IO.FileInfo
-                fi25 = My.Computer.FileSystem.GetFileInfo(My.Application.Info.DirectoryPath & "\stoerungen\" & allg.year.ToString & ".txt")
+                fi25 = My.Computer.FileSystem.GetFileInfo(My.Application.Info.DirectoryPath & "\stoerungen\" & heute.year.ToString & ".txt")
                 Dim zeit1stoerung As String
                 Dim zeit2stoerung As String
                 Dim hashwertstoerung As String
@@ -342,14 +341,14 @@ Partial Public Class Form1
                 sr2.Write(ergebnisfehler0)
                 sr2.Close()
 
-                sr3 = My.Computer.FileSystem.OpenTextFileWriter(My.Application.Info.DirectoryPath & "\stoerungen\" & allg.year.ToString & ".txt", True, System.Text.Encoding.Default)
+                sr3 = My.Computer.FileSystem.OpenTextFileWriter(My.Application.Info.DirectoryPath & "\stoerungen\" & heute.year.ToString & ".txt", True, System.Text.Encoding.Default)
                 sr3.Write(ergebnisfehler0)
                 sr3.Close()
                 meldungenpowertrans = meldungenpowertrans & ergebnisfehler0
                 PictureBox5.Visible = True
 
                 Dim fi25 As System.IO.FileInfo
-                fi25 = My.Computer.FileSystem.GetFileInfo(My.Application.Info.DirectoryPath & "\stoerungen\" & allg.year.ToString & ".txt")
+                fi25 = My.Computer.FileSystem.GetFileInfo(My.Application.Info.DirectoryPath & "\stoerungen\" & heute.year.ToString & ".txt")
                 Dim zeit1stoerung As String
                 Dim zeit2stoerung As String
                 Dim hashwertstoerung As String
@@ -377,7 +376,7 @@ Partial Public Class Form1
         Dim srorginal As IO.StreamReader
         srorginal = My.Computer.FileSystem.OpenTextFileReader(datei, System.Text.Encoding.Default)
         Dim textdatenbank As String
-        Dim dec1 As String
+        Dim kopf As String
         Dim i As Integer = 0
         Try
             For i = 0 To 10000
@@ -400,10 +399,10 @@ Partial Public Class Form1
                 ' Only the first kopfbreite characters, the fixed-width leading fields, have
                 ' spaces turned into commas; the rest of the line keeps its spaces. A
                 ' 60-character batch line after the trim keeps its last 28 characters untouched.
-                dec1 = textdatenbank.Substring(0, kopfbreite)
-                dec1 = dec1.Replace(" ", ",")
+                kopf = textdatenbank.Substring(0, kopfbreite)
+                kopf = kopf.Replace(" ", ",")
                 textdatenbank = textdatenbank.Remove(0, kopfbreite)
-                textdatenbank = dec1 & textdatenbank
+                textdatenbank = kopf & textdatenbank
                 ergebnis = ergebnis & textdatenbank & System.Environment.NewLine
             Next
         Finally
