@@ -18,45 +18,46 @@ Partial Public Class Form1
             End If
 
             textwochenlisten = ""
-            Dim g As Integer
-            ' Weekday with FirstDayOfWeek 1 counts Sunday as 1 and Saturday as 7. The offset g
-            ' moves Today back to the Monday of the current week, so Wednesday (4) gives g = -2.
-            ' On Sunday g is -6, so the base date is the Monday of the week ending today.
+            Dim abstand As Integer
+            ' Weekday with FirstDayOfWeek 1 counts Sunday as 1 and Saturday as 7. The offset
+            ' abstand moves Today back to the Monday of the current week, so Wednesday (4) gives
+            ' abstand = -2. On Sunday abstand is -6, so the base date is the Monday of the week
+            ' ending today.
             Dim Wochentag As Object = Weekday(Today, 1)
             Dim WochentagNr As String = Wochentag
             If (Wochentag = 1) Then
-                g = -6
+                abstand = -6
             End If
             If (Wochentag = 2) Then
-                g = 0
+                abstand = 0
             End If
             If (Wochentag = 3) Then
-                g = -1
+                abstand = -1
             End If
             If (Wochentag = 4) Then
-                g = -2
+                abstand = -2
             End If
             If (Wochentag = 5) Then
-                g = -3
+                abstand = -3
             End If
             If (Wochentag = 6) Then
-                g = -4
+                abstand = -4
             End If
             If (Wochentag = 7) Then
-                g = -5
+                abstand = -5
             End If
-            Dim datumsonntag As Date = DateAdd("d", g, Today)
-            Dim datummontag As Object = DateAdd("d", 1, datumsonntag)
-            Dim datumdienstag As Object = DateAdd("d", 2, datumsonntag)
-            Dim datummittwoch As Object = DateAdd("d", 3, datumsonntag)
-            Dim datumdonnerstag As Object = DateAdd("d", 4, datumsonntag)
-            Dim datumfreitag As Object = DateAdd("d", 5, datumsonntag)
-            Dim datumsamstag As Date = DateAdd("d", 6, datumsonntag)
+            Dim datummontag As Date = DateAdd("d", abstand, Today)
+            Dim datumdienstag As Object = DateAdd("d", 1, datummontag)
+            Dim datummittwoch As Object = DateAdd("d", 2, datummontag)
+            Dim datumdonnerstag As Object = DateAdd("d", 3, datummontag)
+            Dim datumfreitag As Object = DateAdd("d", 4, datummontag)
+            Dim datumsamstag As Object = DateAdd("d", 5, datummontag)
+            Dim datumsonntag As Date = DateAdd("d", 6, datummontag)
 
             ' The file name comes from the dates' default string form, so it follows the current
             ' culture's short date format. The weekly files must be named the same way for
             ' FileExists to find them.
-            Dim dateiname As Object = datumsonntag & "bis" & datumsamstag & ".txt"
+            Dim dateiname As Object = datummontag & "bis" & datumsonntag & ".txt"
 
             Dim text As String = ""
             If My.Computer.FileSystem.FileExists(dateipfadwagenliste + dateiname) = True Then
@@ -405,8 +406,8 @@ Partial Public Class Form1
         TimerLogdatei.Interval = 320000
         ' Log data is cleared once today is more than 60 days after loglöschdatum. If it was last
         ' cleared 61 days ago, it is cleared now and today becomes the new reference date.
-        Dim temp_str11 As Date = My.Settings.loglöschdatum.AddDays(60)
-        If DateAndTime.Today.Date > temp_str11 Then
+        Dim löschgrenze As Date = My.Settings.loglöschdatum.AddDays(60)
+        If DateAndTime.Today.Date > löschgrenze Then
             My.Settings.logdaten = ""
             My.Settings.loglöschdatum = DateAndTime.Today.Date.ToString
             My.Settings.Save()
