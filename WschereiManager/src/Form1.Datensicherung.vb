@@ -205,14 +205,12 @@ Partial Public Class Form1
 
                     Dim fiWartung As IO.DirectoryInfo
                     Dim lastaccess3 As String
-                    Dim hashmachen3 As String
 
                     fiWartung = My.Computer.FileSystem.GetDirectoryInfo(My.Application.Info.DirectoryPath & "\wartungsdaten")
                     lastaccess3 = fiWartung.LastAccessTime.Ticks
-                    hashmachen3 = lastaccess3
 
 
-                    My.Settings.hashwertlistewartung = hashmachen3.GetHashCode.ToString
+                    My.Settings.hashwertlistewartung = lastaccess3.GetHashCode.ToString
 
 
                 End If
@@ -242,13 +240,11 @@ Partial Public Class Form1
 
                     Dim fiDatenbank As IO.DirectoryInfo
                     Dim lastaccess4 As String
-                    Dim hashmachen4 As String
 
                     fiDatenbank = My.Computer.FileSystem.GetDirectoryInfo(My.Application.Info.DirectoryPath & "\datenbank")
                     lastaccess4 = fiDatenbank.LastAccessTime.Ticks
-                    hashmachen4 = lastaccess4
 
-                    My.Settings.hashwertdatenbank = hashmachen4.GetHashCode.ToString
+                    My.Settings.hashwertdatenbank = lastaccess4.GetHashCode.ToString
 
 
                 End If
