@@ -144,9 +144,9 @@ Partial Public Class Form1
             ' Yesterday picks the month to archive, so a run on the first day of a month copies
             ' the month just ended. For example, day 1 of month 3 gives "2.<year>.txt", with the
             ' month not zero-padded.
-            Dim backupbeginn2 As Date = DateAdd("d", -1, datum)
-            Dim monatX As String = backupbeginn2.Month
-            Dim jahrX As String = backupbeginn2.Year
+            Dim gestern As Date = DateAdd("d", -1, datum)
+            Dim monatX As String = gestern.Month
+            Dim jahrX As String = gestern.Year
 
             Dim backupmonatjahr As String = monatX & "." & jahrX
             MsgBox(My.Application.Info.DirectoryPath & "\postenliste\" & backupmonatjahr & ".txt")
@@ -209,31 +209,30 @@ Partial Public Class Form1
             Dim wasserspuel As String
             Dim anzahlzeilen As Integer
             Dim ausgabe As StreamWriter
-            Dim inhalt1 As Array = postenpowertrans.Split(New String() {Environment.NewLine}, StringSplitOptions.None)
-            anzahlzeilen = inhalt1.Length
+            Dim zeilen As Array = postenpowertrans.Split(New String() {Environment.NewLine}, StringSplitOptions.None)
+            anzahlzeilen = zeilen.Length
             ' The text is taken to end with a line break, which leaves the last split element
             ' empty and the last record second to last. Fewer than two elements throws here and
             ' ends in the Catch.
-            Dim inhalt2 As String = inhalt1(anzahlzeilen - 2)
+            Dim letzterposten As String = zeilen(anzahlzeilen - 2)
             ' The record needs at least 25 comma-separated fields. Indices 9, 11, 12, 14 to 19 and
             ' 23 are skipped.
-            Dim inhalt3 As Object = inhalt2.Split(",")
-            datumB = inhalt3(0)
-            zeitB = inhalt3(1)
-            datumE = inhalt3(2)
-            zeitE = inhalt3(3)
-            postennummer = inhalt3(4)
-            programmnummer = inhalt3(5)
-            waescheart = inhalt3(6)
-            gewicht = inhalt3(7)
-            kundennummer = inhalt3(8)
-            programmname = inhalt3(10)
-            aktivzeit = inhalt3(13)
-            ptempsoll = inhalt3(20)
-            wassertotal = inhalt3(21)
-            wassertank = inhalt3(22)
-            wasserspuel = inhalt3(24)
-            Dim daten2 As String = "daten = '" & postenpowertrans & "'"
+            Dim felder As Object = letzterposten.Split(",")
+            datumB = felder(0)
+            zeitB = felder(1)
+            datumE = felder(2)
+            zeitE = felder(3)
+            postennummer = felder(4)
+            programmnummer = felder(5)
+            waescheart = felder(6)
+            gewicht = felder(7)
+            kundennummer = felder(8)
+            programmname = felder(10)
+            aktivzeit = felder(13)
+            ptempsoll = felder(20)
+            wassertotal = felder(21)
+            wassertank = felder(22)
+            wasserspuel = felder(24)
             ' The file is overwritten each time, so it only ever holds the latest batch.
             ausgabe = My.Computer.FileSystem.OpenTextFileWriter(jsadresseposten & "daten.js", False, System.Text.Encoding.Default)
 
