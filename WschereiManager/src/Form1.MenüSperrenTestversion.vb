@@ -16,8 +16,8 @@ Partial Public Class Form1
         ' If the class-library form cannot be created or shown, the built-in GehaltRechner form
         ' opens instead.
         Try
-            Dim test As New GehaltRechner
-            test.Show()
+            Dim rechner As New GehaltRechner
+            rechner.Show()
         Catch ex As Exception
             GehaltRechner.Show()
         End Try
@@ -271,7 +271,7 @@ Partial Public Class Form1
         ' Fills indices 0 to 200, so beschriftungstext must already hold at least 201 entries. Any
         ' index without a matching text line gets an error text naming that index. The rest of the
         ' form then never finds a gap.
-        For i = 0 To 200
+        For i = 0 To zeilensprachdatei
             Try
                 beschriftungstext(i) = parts(i)
 
@@ -294,16 +294,15 @@ Partial Public Class Form1
 
         Dim sprache As String
         sprache = My.MySettings.Default.beschriftungdeutsch
-        Dim beschrifutngdeutsch As String = sprache.ToString
 
-        Dim parts As Array = beschrifutngdeutsch.Split(New String() {vbCrLf, vbLf}, StringSplitOptions.None)
+        Dim parts As Array = sprache.Split(New String() {vbCrLf, vbLf}, StringSplitOptions.None)
         Dim i As Integer
 
         i = 0
 
         ' Same rule as the English switch: 201 entries are needed. Missing lines get a German
         ' error text with the index.
-        For i = 0 To 200
+        For i = 0 To zeilensprachdatei
             Try
                 beschriftungstext(i) = parts(i)
 
