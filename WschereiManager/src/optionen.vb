@@ -152,95 +152,95 @@ Partial Public Class optionen
     End Sub
     Sub laden()
 
-        Dim datadatum As String
+        Dim hashwert As String
         Dim datadateigröße As String
-        Dim dataendgerät As String
+        Dim zugriffsticks As String
 
-        Dim datadatum2 As String
+        Dim hashwert2 As String
         Dim datadateigröße2 As String
-        Dim dataendgerät2 As String
+        Dim zugriffsticks2 As String
 
-        Dim datadatum3 As String
+        Dim hashwert3 As String
         Dim datadateigröße3 As String
-        Dim dataendgerät3 As String
+        Dim zugriffsticks3 As String
 
-        Dim datadatum4 As String
+        Dim hashwert4 As String
         Dim datadateigröße4 As String
-        Dim dataendgerät4 As String
+        Dim zugriffsticks4 As String
 
-        Dim datadatum5 As String
+        Dim hashwert5 As String
         Dim datadateigröße5 As String
-        Dim dataendgerät5 As String
+        Dim zugriffsticks5 As String
         '######################
         If My.Computer.FileSystem.FileExists(Form1.dateipfadwagenliste & Date.Today.Year.ToString & ".txt") Then
-            dataendgerät = My.Computer.FileSystem.GetFileInfo(Form1.dateipfadwagenliste & Date.Today.Year.ToString & ".txt").LastAccessTime.Ticks
+            zugriffsticks = My.Computer.FileSystem.GetFileInfo(Form1.dateipfadwagenliste & Date.Today.Year.ToString & ".txt").LastAccessTime.Ticks
             datadateigröße = My.Computer.FileSystem.GetFileInfo(Form1.dateipfadwagenliste & Date.Today.Year.ToString & ".txt").Length
             ' The fingerprint is the last-access ticks and the byte length joined as text, then
             ' hashed. For example, ticks 5000 and length 1234 give "50001234", and that string's
             ' GetHashCode result is stored as text.
-            datadatum = dataendgerät & datadateigröße
+            hashwert = zugriffsticks & datadateigröße
             ' String.GetHashCode is not guaranteed to be equal across runtime versions or between
             ' 32- and 64-bit processes, so a stored value only matches one computed under the same
             ' runtime.
-            datadatum = datadatum.GetHashCode
-            My.Settings.hashwertlistewagen = datadatum.ToString
+            hashwert = hashwert.GetHashCode
+            My.Settings.hashwertlistewagen = hashwert.ToString
             PictureBox1.Visible = True
         Else
             PictureBox8.Visible = True
         End If
         '########################
         If My.Computer.FileSystem.FileExists(My.Application.Info.DirectoryPath & "\liste1\" & Date.Today.Year.ToString & ".txt") Then
-            dataendgerät2 = My.Computer.FileSystem.GetFileInfo(My.Application.Info.DirectoryPath & "\liste1\" & Date.Today.Year.ToString & ".txt").LastAccessTime.Ticks
+            zugriffsticks2 = My.Computer.FileSystem.GetFileInfo(My.Application.Info.DirectoryPath & "\liste1\" & Date.Today.Year.ToString & ".txt").LastAccessTime.Ticks
             datadateigröße2 = My.Computer.FileSystem.GetFileInfo(My.Application.Info.DirectoryPath & "\liste1\" & Date.Today.Year.ToString & ".txt").Length
-            datadatum2 = dataendgerät2 & datadateigröße2
-            datadatum2 = datadatum2.GetHashCode
-            My.Settings.hashwertlisteprodukt = datadatum2.ToString
+            hashwert2 = zugriffsticks2 & datadateigröße2
+            hashwert2 = hashwert2.GetHashCode
+            My.Settings.hashwertlisteprodukt = hashwert2.ToString
             PictureBox2.Visible = True
         Else
             PictureBox9.Visible = True
         End If
         '########################
         If My.Computer.FileSystem.FileExists(My.Application.Info.DirectoryPath & "\liste2\" & Date.Today.Year.ToString & ".txt") Then
-            dataendgerät3 = My.Computer.FileSystem.GetFileInfo(My.Application.Info.DirectoryPath & "\liste2\" & Date.Today.Year.ToString & ".txt").LastAccessTime.Ticks
+            zugriffsticks3 = My.Computer.FileSystem.GetFileInfo(My.Application.Info.DirectoryPath & "\liste2\" & Date.Today.Year.ToString & ".txt").LastAccessTime.Ticks
             datadateigröße3 = My.Computer.FileSystem.GetFileInfo(My.Application.Info.DirectoryPath & "\liste2\" & Date.Today.Year.ToString & ".txt").Length
-            datadatum3 = dataendgerät3 & datadateigröße3
-            datadatum3 = datadatum3.GetHashCode
-            My.Settings.hashwertliste2 = datadatum3.ToString
+            hashwert3 = zugriffsticks3 & datadateigröße3
+            hashwert3 = hashwert3.GetHashCode
+            My.Settings.hashwertliste2 = hashwert3.ToString
             PictureBox3.Visible = True
         Else
             PictureBox10.Visible = True
         End If
         '########################
         If My.Computer.FileSystem.FileExists(Form1.dateipfadposten & Date.Today.Year.ToString & ".txt") Then
-            dataendgerät4 = My.Computer.FileSystem.GetFileInfo(Form1.dateipfadposten & Date.Today.Year.ToString & ".txt").LastAccessTime.Ticks
+            zugriffsticks4 = My.Computer.FileSystem.GetFileInfo(Form1.dateipfadposten & Date.Today.Year.ToString & ".txt").LastAccessTime.Ticks
             datadateigröße4 = My.Computer.FileSystem.GetFileInfo(Form1.dateipfadposten & Date.Today.Year.ToString & ".txt").Length
-            datadatum4 = dataendgerät4 & datadateigröße4
-            datadatum4 = datadatum4.GetHashCode
-            My.Settings.hashwertlisteposten = datadatum4.ToString
+            hashwert4 = zugriffsticks4 & datadateigröße4
+            hashwert4 = hashwert4.GetHashCode
+            My.Settings.hashwertlisteposten = hashwert4.ToString
             PictureBox4.Visible = True
         Else
             PictureBox11.Visible = True
         End If
         '######################
         If My.Computer.FileSystem.FileExists(My.Application.Info.DirectoryPath & "\stoerungen\" & Date.Today.Year.ToString & ".txt") Then
-            dataendgerät5 = My.Computer.FileSystem.GetFileInfo(My.Application.Info.DirectoryPath & "\stoerungen\" & Date.Today.Year.ToString & ".txt").LastAccessTime.Ticks
+            zugriffsticks5 = My.Computer.FileSystem.GetFileInfo(My.Application.Info.DirectoryPath & "\stoerungen\" & Date.Today.Year.ToString & ".txt").LastAccessTime.Ticks
             datadateigröße5 = My.Computer.FileSystem.GetFileInfo(My.Application.Info.DirectoryPath & "\stoerungen\" & Date.Today.Year.ToString & ".txt").Length
-            datadatum5 = dataendgerät5 & datadateigröße5
-            datadatum5 = datadatum5.GetHashCode
-            My.Settings.hashwertstörungen = datadatum5.ToString
+            hashwert5 = zugriffsticks5 & datadateigröße5
+            hashwert5 = hashwert5.GetHashCode
+            My.Settings.hashwertstörungen = hashwert5.ToString
             PictureBox5.Visible = True
         Else
             PictureBox12.Visible = True
         End If
         ' ordner testen
         If My.Computer.FileSystem.DirectoryExists(My.Application.Info.DirectoryPath & "\" & "wartungsdaten") = True Then
-            Dim data As String
-            Dim endgerät As String
+            Dim ordnerhash As String
+            Dim ordnerticks As String
             ' Folders are fingerprinted by last-access time alone, with no size part, unlike the
             ' list files.
-            endgerät = My.Computer.FileSystem.GetDirectoryInfo(My.Application.Info.DirectoryPath & "\wartungsdaten").LastAccessTime.Ticks
-            data = endgerät.GetHashCode
-            My.Settings.hashwertlistewartung = data
+            ordnerticks = My.Computer.FileSystem.GetDirectoryInfo(My.Application.Info.DirectoryPath & "\wartungsdaten").LastAccessTime.Ticks
+            ordnerhash = ordnerticks.GetHashCode
+            My.Settings.hashwertlistewartung = ordnerhash
             PictureBox6.Visible = True
         Else
             PictureBox13.Visible = True
@@ -248,12 +248,12 @@ Partial Public Class optionen
 
         ' ordner testen
         If My.Computer.FileSystem.DirectoryExists(My.Application.Info.DirectoryPath & "\datenbank") = True Then
-            Dim data As String
-            Dim endgerät As String
+            Dim ordnerhash As String
+            Dim ordnerticks As String
 
-            endgerät = My.Computer.FileSystem.GetDirectoryInfo(My.Application.Info.DirectoryPath & "\datenbank").LastAccessTime.Ticks
-            data = endgerät.GetHashCode
-            My.Settings.hashwertdatenbank = data
+            ordnerticks = My.Computer.FileSystem.GetDirectoryInfo(My.Application.Info.DirectoryPath & "\datenbank").LastAccessTime.Ticks
+            ordnerhash = ordnerticks.GetHashCode
+            My.Settings.hashwertdatenbank = ordnerhash
             ' Recording a new database fingerprint also clears the tampering flag, making the
             ' folder's current state the reference.
             My.Settings.datenbankmanipuliert = False
@@ -278,13 +278,12 @@ Partial Public Class optionen
 
     Private Sub Button2_Click_1(sender As Object, e As EventArgs) Handles Button2.Click
         Dim hashcode As String
-        Dim data As String
-        Dim endgerät As String
+        Dim ordnerticks As String
 
-        Dim dirx As DirectoryInfo
-        dirx = My.Computer.FileSystem.GetDirectoryInfo(My.Application.Info.DirectoryPath & "\datenbank")
-        endgerät = dirx.LastAccessTime.Ticks
-        hashcode = endgerät.GetHashCode()
+        Dim ordner As DirectoryInfo
+        ordner = My.Computer.FileSystem.GetDirectoryInfo(My.Application.Info.DirectoryPath & "\datenbank")
+        ordnerticks = ordner.LastAccessTime.Ticks
+        hashcode = ordnerticks.GetHashCode()
 
 
         ' Accepts the database folder as it is now: the flag is cleared and the reference value
