@@ -112,7 +112,7 @@ Partial Public Class optionen
             For Each fi As FileInfo In arr
                 ' Every file in the folder is listed, with each ".txt" removed from its name.
                 ' Calling init again adds the names a second time.
-                ComboBox1.Items.Add(fi.Name.ToString.Replace(".txt", ""))
+                ComboBox1.Items.Add(fi.Name.Replace(".txt", ""))
             Next
         Else
             ComboBox1.Text = "keine Sprachen gefunden"
@@ -373,15 +373,15 @@ Partial Public Class optionen
         ' Only the two default packs can be loaded, and any other selection does nothing. Files
         ' are read with Encoding.Default, the system ANSI code page.
         If ComboBox1.Text = "deutschdefault" Then
-            Dim xx As String
-            xx = ""
+            Dim sprachpaket As String
+            sprachpaket = ""
             ' On a read error the stored text stays unchanged and the error is shown.
             Try
                 Dim objReader As StreamReader
                 objReader = My.Computer.FileSystem.OpenTextFileReader(My.Application.Info.DirectoryPath & "\sprachen\" & "deutschdefault.txt", System.Text.Encoding.Default)
-                xx = objReader.ReadToEnd
+                sprachpaket = objReader.ReadToEnd
                 objReader.Close()
-                My.Settings.beschriftungdeutsch = xx
+                My.Settings.beschriftungdeutsch = sprachpaket
                 My.Settings.Save()
                 MsgBox("Sprachpaket (Deutsch) geladen.")
                 MsgBox(My.Settings.beschriftungdeutsch)
@@ -390,14 +390,14 @@ Partial Public Class optionen
             End Try
         End If
         If ComboBox1.Text = "englischdefault" Then
-            Dim xx As String
-            xx = ""
+            Dim sprachpaket As String
+            sprachpaket = ""
             Try
                 Dim objReader As StreamReader
                 objReader = My.Computer.FileSystem.OpenTextFileReader(My.Application.Info.DirectoryPath & "\sprachen\" & "englischdefault.txt", System.Text.Encoding.Default)
-                xx = objReader.ReadToEnd
+                sprachpaket = objReader.ReadToEnd
                 objReader.Close()
-                My.Settings.beschriftungenglisch = xx
+                My.Settings.beschriftungenglisch = sprachpaket
                 My.Settings.Save()
                 MsgBox("Sprachpaket (englisch) geladen.")
             Catch ex As Exception
