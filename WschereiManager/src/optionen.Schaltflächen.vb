@@ -39,18 +39,17 @@ Partial Public Class optionen
             AppActivate("explorer")
         Catch ex As ArgumentException
         End Try
-        ' Style 0 is AppWinStyle.Hide, so the new explorer process starts without a visible
-        ' window.
-        Dim I As Integer = Shell("explorer.EXE", 0)
+        ' AppWinStyle.Hide: the new explorer process starts without a visible window.
+        Shell("explorer.EXE", AppWinStyle.Hide)
 
     End Sub
 
     Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button6.Click
-        Dim M As Process
+        Dim prozess As Process
         ' Every explorer process is killed, with one message per process. If none is running,
         ' nothing happens and no message appears.
-        For Each M In Process.GetProcessesByName("explorer")
-            M.Kill()
+        For Each prozess In Process.GetProcessesByName("explorer")
+            prozess.Kill()
             MsgBox("explorer beendet !")
         Next
 
