@@ -83,8 +83,8 @@ Public Class backup
         ' index k in init.
         Dim daten(38) As String
 
-        Dim a As Object
-        Dim b As String
+        Dim programmordner As Object
+        Dim configdatei As String
 
         Dim datenstring As String
 
@@ -132,11 +132,11 @@ Public Class backup
 
         datenstring = daten(0) & daten(1) & daten(2) & daten(3) & daten(4) & daten(5) & daten(6) & daten(7) & daten(8) & daten(9) & daten(10) & daten(11) & daten(12) & daten(13) & daten(14) & daten(15) & daten(16) & daten(17) & daten(18) & daten(19) & daten(20) & daten(21) & daten(22) & daten(23) & daten(24) & daten(25) & daten(26) & daten(27) & daten(28) & daten(29) & daten(30) & daten(31) & daten(32) & daten(33) & daten(34) & daten(35) & daten(36) & daten(37) & daten(38)
 
-        a = My.Application.Info.DirectoryPath
-        b = a + "\" + "config.txt"
+        programmordner = My.Application.Info.DirectoryPath
+        configdatei = programmordner + "\" + "config.txt"
         Dim sw As System.IO.StreamWriter
         ' False overwrites config.txt instead of appending.
-        sw = My.Computer.FileSystem.OpenTextFileWriter(b, False)
+        sw = My.Computer.FileSystem.OpenTextFileWriter(configdatei, False)
         sw.WriteLine(Form1.dateipfadposten)
         sw.WriteLine(Form1.dateipfadstoerungen)
         sw.WriteLine(Form1.dateipfadpostenpowertrans)
