@@ -2,11 +2,11 @@ Partial Public Class optionen
     Inherits System.Windows.Forms.Form
 
     Private Sub PictureBox19_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox19.Click
-        Dim antwort As MsgBoxResult
+        Dim ua As MsgBoxResult
 
-        antwort = MsgBox("Möchten Sie wirklich die Einstellungen zurücksetzen?" & Environment.NewLine & "Die Aktivierung+Registrierung gehen dabei verloren!", MsgBoxStyle.OkCancel)
+        ua = MsgBox("Möchten Sie wirklich die Einstellungen zurücksetzen?" & Environment.NewLine & "Die Aktivierung+Registrierung gehen dabei verloren!", MsgBoxStyle.OkCancel)
 
-        Select Case antwort
+        Select Case ua
             Case MsgBoxResult.Ok
                 My.Settings.Reset()
                 My.Settings.testversion = True
