@@ -12,7 +12,7 @@ Partial Public Class optionen
     Sub export()
         Dim version As String
         version = "Version:" & My.Application.Info.Version.ToString
-        Dim wertersetzt, farbe1, hashwertpasswörter, hashwertpswlöschen, pswadmin, pswlisten, pswexit, ersterstart, aktiviert, aktivierungsdatum, testversion, testdatum, regkey, idnummerdatenbank, bilderplus, textservice, logdaten, bilderlight, datenbankloggen, loglöschdatum, programmname, hashwertlistewagen, hashwertlisteprodukt, hashwertlisteposten, hashwertdatenbank, hashwertlistewartung, hashwertliste2, hashwertstörungen, manipulationprüfen, datenbankmanipuliert, programmstartpsw, nameliste1, nameliste2, sprache, anderesprache, logan, beschriftungdeutsch, beschriftungenglisch, höhe, breite, statusneu, status, fehlermeldungen, autotagesauswahl, quickende, seite1, seite2, seite3, seite4, seite5, seite6, seite7, seite8, seite9, seite10, browser, betafunktionen, fehlermeldungenanzeigen, startnummer As String
+        Dim wertersetzt, farbe1, Passworte, Fälle, pswadmin, pswlisten, pswexit, ersterstart, aktiviert, aktivierungsdatum, testversion, testdatum, regkey, idnummerdatenbank, bilderplus, textservice, logdaten, bilderlight, datenbankloggen, loglöschdatum, programmname, hashwertlistewagen, hashwertlisteprodukt, hashwertlistetiere, hashwertliste1, hashwertliste1b, hashwertliste2, hashwertstörungen, manipulationprüfen, datenbankmanipuliert, programmstartpsw, nameliste1, nameliste2, sprache, anderesprache, logan, beschriftungdeutsch, beschriftungenglisch, höhe, breite, statusneu, status, fehlermeldungen, autotagesauswahl, quickende, seite1, seite2, seite3, seite4, seite5, seite6, seite7, seite8, seite9, seite10, browser, betafunktionen, fehlermeldungenanzeigen, startnummer As String
 
         Try
             If TextBox10.Text = "" Then
@@ -25,9 +25,9 @@ Partial Public Class optionen
         End Try
 
         Try
-            hashwertpasswörter = My.Settings.hashwertpasswörter
+            Passworte = My.Settings.hashwertpasswörter
             farbe1 = My.Settings.farbe1.ToArgb.ToString
-            hashwertpswlöschen = My.Settings.hashwertpswlöschen
+            Fälle = My.Settings.hashwertpswlöschen
             pswadmin = My.Settings.hashwertpswadmin
             pswlisten = My.Settings.hashwertpswlisten
             pswexit = My.Settings.hashwertpswexit
@@ -72,21 +72,21 @@ Partial Public Class optionen
             End Try
             Try
 
-                hashwertlisteposten = My.Settings.hashwertlisteposten.Replace(Environment.NewLine, "")
+                hashwertlistetiere = My.Settings.hashwertlisteposten.Replace(Environment.NewLine, "")
             Catch ex As Exception
-                hashwertlisteposten = My.Settings.hashwertlisteposten
+                hashwertlistetiere = My.Settings.hashwertlisteposten
             End Try
             Try
 
-                hashwertlistewartung = My.Settings.hashwertlistewartung.Replace(Environment.NewLine, "")
+                hashwertliste1b = My.Settings.hashwertlistewartung.Replace(Environment.NewLine, "")
             Catch ex As Exception
-                hashwertlistewartung = My.Settings.hashwertlistewartung
+                hashwertliste1b = My.Settings.hashwertlistewartung
             End Try
             Try
 
-                hashwertdatenbank = My.Settings.hashwertdatenbank.Replace(Environment.NewLine, "")
+                hashwertliste1 = My.Settings.hashwertdatenbank.Replace(Environment.NewLine, "")
             Catch ex As Exception
-                hashwertdatenbank = My.Settings.hashwertdatenbank
+                hashwertliste1 = My.Settings.hashwertdatenbank
             End Try
             manipulationprüfen = My.Settings.manipulationprüfen
             Try
@@ -199,11 +199,11 @@ Partial Public Class optionen
             fehlermeldungenanzeigen = My.Settings.fehlermeldungenanzeigen
             startnummer = My.Settings.startnummer
 
-            Dim config As String = hashwertpasswörter & Environment.NewLine & farbe1 & Environment.NewLine & hashwertpswlöschen & Environment.NewLine & pswadmin & Environment.NewLine & pswlisten & Environment.NewLine & pswexit & Environment.NewLine & wertersetzt & Environment.NewLine & ersterstart & Environment.NewLine & statusneu & Environment.NewLine & aktiviert & Environment.NewLine
+            Dim config As String = Passworte & Environment.NewLine & farbe1 & Environment.NewLine & Fälle & Environment.NewLine & pswadmin & Environment.NewLine & pswlisten & Environment.NewLine & pswexit & Environment.NewLine & wertersetzt & Environment.NewLine & ersterstart & Environment.NewLine & statusneu & Environment.NewLine & aktiviert & Environment.NewLine
 
             config = config & aktivierungsdatum & Environment.NewLine & testversion & Environment.NewLine & testdatum & Environment.NewLine & regkey & Environment.NewLine & idnummerdatenbank & Environment.NewLine & bilderplus & Environment.NewLine & "textservice" & Environment.NewLine & "logdaten" & Environment.NewLine & bilderlight & Environment.NewLine & datenbankloggen & Environment.NewLine
 
-            config = config & loglöschdatum & Environment.NewLine & programmname & Environment.NewLine & hashwertlistewagen & Environment.NewLine & hashwertlisteprodukt & Environment.NewLine & hashwertlisteposten & Environment.NewLine & hashwertlistewartung & Environment.NewLine & hashwertdatenbank & Environment.NewLine & manipulationprüfen & Environment.NewLine & hashwertstörungen & Environment.NewLine & hashwertliste2 & Environment.NewLine
+            config = config & loglöschdatum & Environment.NewLine & programmname & Environment.NewLine & hashwertlistewagen & Environment.NewLine & hashwertlisteprodukt & Environment.NewLine & hashwertlistetiere & Environment.NewLine & hashwertliste1b & Environment.NewLine & hashwertliste1 & Environment.NewLine & manipulationprüfen & Environment.NewLine & hashwertstörungen & Environment.NewLine & hashwertliste2 & Environment.NewLine
 
             config = config & datenbankmanipuliert & Environment.NewLine & programmstartpsw & Environment.NewLine & nameliste1 & Environment.NewLine & nameliste2 & Environment.NewLine & sprache & Environment.NewLine & anderesprache & Environment.NewLine & logan & Environment.NewLine & "beschriftungdeutsch" & Environment.NewLine & "beschriftungenglisch" & Environment.NewLine & höhe & Environment.NewLine
 
