@@ -479,51 +479,51 @@ Public Class wäschewagenliste
 
                     If My.Settings.autotagesauswahl = True Then
                         Dim jetztZeit = Form1.jetzt.TimeOfDay
-                        Dim Montag7 = CDate(jetztZeit.ToString)
+                        Dim uhrzeit = CDate(jetztZeit.ToString)
 
                         Dim Dienstag7 = CDate("07:00:00")
-                        If wochentag = 2 And Montag7 > Dienstag7 Then
+                        If wochentag = 2 And uhrzeit > Dienstag7 Then
                             TabControl1.SelectedIndex = 1
                         End If
                         Dim Dienstag9 = CDate("09:00:00")
-                        If wochentag = 2 And Montag7 > Dienstag9 Then
+                        If wochentag = 2 And uhrzeit > Dienstag9 Then
                             TabControl1.SelectedIndex = 0
                         End If
 
                         Dim mittwoch7 = CDate("07:00:00")
-                        If wochentag = 3 And Montag7 > mittwoch7 Then
+                        If wochentag = 3 And uhrzeit > mittwoch7 Then
                             TabControl1.SelectedIndex = 2
                         End If
                         Dim mittwoch11 = CDate("11:00:00")
-                        If wochentag = 3 And Montag7 > mittwoch11 Then
+                        If wochentag = 3 And uhrzeit > mittwoch11 Then
                             TabControl1.SelectedIndex = 3
                         End If
                         Dim donnerstag6 = CDate("06:00:00")
-                        If wochentag = 4 And Montag7 > donnerstag6 Then
+                        If wochentag = 4 And uhrzeit > donnerstag6 Then
                             TabControl1.SelectedIndex = 3
                         End If
                         Dim donnerstag7 = CDate("07:00:00")
-                        If wochentag = 4 And Montag7 > donnerstag7 Then
+                        If wochentag = 4 And uhrzeit > donnerstag7 Then
                             TabControl1.SelectedIndex = 0
                         End If
                         Dim donnerstag10 = CDate("10:00:00")
-                        If wochentag = 4 And Montag7 > donnerstag10 Then
+                        If wochentag = 4 And uhrzeit > donnerstag10 Then
                             TabControl1.SelectedIndex = 1
                         End If
                         Dim freitag7 = CDate("07:00:00")
-                        If wochentag = 5 And Montag7 > freitag7 Then
+                        If wochentag = 5 And uhrzeit > freitag7 Then
                             TabControl1.SelectedIndex = 2
                         End If
                         Dim freitag11 = CDate("11:00:00")
-                        If wochentag = 5 And Montag7 > freitag11 Then
+                        If wochentag = 5 And uhrzeit > freitag11 Then
                             TabControl1.SelectedIndex = 3
                         End If
                         Dim samstag6 = CDate("06:00:00")
-                        If wochentag = 5 And Montag7 > samstag6 Then
+                        If wochentag = 5 And uhrzeit > samstag6 Then
                             TabControl1.SelectedIndex = 3
                         End If
                         Dim sonntag7 = CDate("07:00:00")
-                        If wochentag = 6 And Montag7 > sonntag7 Then
+                        If wochentag = 6 And uhrzeit > sonntag7 Then
                             TabControl1.SelectedIndex = 0
                         End If
                     End If
